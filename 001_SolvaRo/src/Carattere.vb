@@ -14,6 +14,13 @@ Public Class Carattere
 
 
 
+  ''' <summary>
+  ''' KeyCode of an item that is no font character (a drawn or converted shape).
+  ''' </summary>
+  Public Enum KeyCodes
+    UserDefined = -1
+  End Enum
+
   'dichiarazione degli eventi
   Public Event SelChange(ByVal Selected As Boolean)
 

@@ -5,12 +5,12 @@ Public Class Format
     Private MyStringFormat As String
     Private MyCulture As String
 
-    Public Function f(ByVal Value As Double)
+    Public Function Format(ByVal Value As Double)
         Dim SingleValue As Single = Value
-        Return f(SingleValue, MyStringFormat, MyCulture, False)
+        Return Format(SingleValue, MyStringFormat, MyCulture, False)
     End Function
 
-    Public Function f(ByVal Value As Single, ByVal StringFormat As String, ByVal Culture As String, Optional ByVal UseUserOverride As Boolean = False) As String
+    Public Function Format(ByVal Value As Single, ByVal StringFormat As String, ByVal Culture As String, Optional ByVal UseUserOverride As Boolean = False) As String
         Dim TheCulture As New System.Globalization.CultureInfo(Culture, UseUserOverride)
         Try
             Return String.Format(TheCulture, StringFormat, Value)
@@ -19,7 +19,7 @@ Public Class Format
         End Try
     End Function
 
-    Public Function f(ByVal Value As String) As Double
+    Public Function Format(ByVal Value As String) As Double
         Try
             Return Convert.ToDouble(Value, CultureInfo.InvariantCulture)
         Catch ex As Exception
@@ -253,7 +253,7 @@ End Class
         Return -1
     End Function
 
-    Public Function Rotate(ByVal Alpha As Single, Optional ByVal Point = Nothing)
+    Public Function Rotate(ByVal Alpha As Single, Optional ByVal Point As Object = Nothing)
         For Each C As Carattere In Car
             C.Rotate(Alpha, Point)
             C.UpdatePath()
@@ -290,7 +290,7 @@ End Class
         Next
     End Sub
 
-    Public Function IsMouseOnRegion(ByVal GraphicObj, ByVal Graphic As System.Drawing.Graphics) As Boolean
+    Public Function IsMouseOnRegion(ByVal GraphicObj As Object, ByVal Graphic As System.Drawing.Graphics) As Boolean
         For I = 0 To Car.Count - 1
             If Car(I).IsMouseOnRegion(GraphicObj, Graphic) Then
                 Return True
@@ -299,7 +299,7 @@ End Class
         Return False
     End Function
 
-    Function IsOriginInRect(ByVal GraphicObj, ByVal Graphic As System.Drawing.Graphics, ByVal Rectangle As Rectangle) As Boolean
+    Function IsOriginInRect(ByVal GraphicObj As Object, ByVal Graphic As System.Drawing.Graphics, ByVal Rectangle As Rectangle) As Boolean
         For I = 0 To Car.Count - 1
             If Car(I).IsOriginInRect(GraphicObj, Graphic, Rectangle) Then
                 Return True
@@ -478,7 +478,7 @@ End Class
 
 
     Sub New(ByVal Diameter As Single, ByVal Label As String, ByVal SlaveWorkPos As Single, _
-            ByVal SlaveReleasePos As Single, ByVal Spindle As Single, Optional ByVal VideoColor = Nothing, _
+            ByVal SlaveReleasePos As Single, ByVal Spindle As Single, Optional ByVal VideoColor As Object = Nothing, _
             Optional ByVal Description As String = "", Optional ByVal ID As Integer = 0, Optional ByVal Active As Boolean = False, Optional ByVal Feed As Single = 0)
 
         Me.MyID = ID

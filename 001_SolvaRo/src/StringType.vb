@@ -5,5 +5,12 @@ Public Enum StringType
     HORIZONTAL = 0
     VERTICAL = 1
     ROUND = 2
+    HORIZONTAL_GCODE = 3
+    VERTICAL_GCODE = 4
+    HOLES = 5
+    Free = 6
+    Mill = 7
+    Path = 8
+    CarType = 9
     UNKNOWN = 32
 End Enum

@@ -1,8 +1,22 @@
 ''' <summary>
+''' The positioning token: a rapid move to the point.
+''' </summary>
+Public Enum eTypeToken As Byte
+    Point = GlobalConst.G100
+End Enum
+
+''' <summary>
 ''' One path point. Serialization is by key name, so renaming a key breaks streams written earlier.
 ''' </summary>
 <Serializable()> Public Class Token
     Implements System.Runtime.Serialization.ISerializable
+
+    Public Enum Type As Byte
+        G0 = GlobalConst.G100
+        G1 = GlobalConst.G1
+        G2 = GlobalConst.G2
+        G3 = GlobalConst.G3
+    End Enum
 
     Public RunMode As Byte
     Public Y, X, Z, R As Single

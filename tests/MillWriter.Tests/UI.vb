@@ -1,0 +1,103 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test code on one long-lived UI thread (WinForms wants every form on the thread that made
+''' it), answers the dialogs that code opens, and feeds mouse events to controls.
+''' </summary>
+Public Module UI
+    Private Marshal As Control
+    Private ReadOnly Started As New ManualResetEvent(False)
+
+    ''' <summary>Texts of the dialogs answered since the last Run started.</summary>
+    Public ReadOnly Answered As New List(Of String)
+    ''' <summary>Per dialog, what to do with it; Nothing closes it with Cancel.</summary>
+    Public Answer As Func(Of Form, Boolean)
+
+    Private Sub Loop_()
+        Marshal = New Control
+        Marshal.CreateControl()
+        Dim H = Marshal.Handle
+        Dim T As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler T.Tick, AddressOf Tick
+        T.Start()
+        Started.Set()
+        Application.Run()
+    End Sub
+
+    ''' <summary>Closes every modal form (MsgBox, InputBox, ShowDialog) that Answer does not handle.</summary>
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not F.Modal OrElse Not F.Visible Then Continue For
+            Dim Text As String = F.Text
+            For Each C As Control In AllControls(F)
+                If TypeOf C IsNot Button AndAlso C.Text <> "" Then Text &= " | " & C.Text
+            Next
+            If F.Tag Is "answered" Then Continue For
+            F.Tag = "answered"
+            Answered.Add(Text)
+            If Answer Is Nothing OrElse Not Answer(F) Then F.DialogResult = DialogResult.Cancel : F.Close()
+        Next
+    End Sub
+
+    Public Function AllControls(ByVal Parent As Control) As List(Of Control)
+        Dim L As New List(Of Control)
+        For Each C As Control In Parent.Controls
+            L.Add(C)
+            L.AddRange(AllControls(C))
+        Next
+        Return L
+    End Function
+
+    Public Function Find(Of T As Control)(ByVal Parent As Control, ByVal Name As String) As T
+        Return AllControls(Parent).OfType(Of T).First(Function(C) C.Name = Name)
+    End Function
+
+    ''' <summary>Clicks the dialog's button with this text (case-insensitive, ampersands ignored).</summary>
+    Public Function Click(ByVal F As Form, ByVal Text As String) As Boolean
+        For Each B As Button In AllControls(F).OfType(Of Button)
+            If B.Text.Replace("&", "").Equals(Text, StringComparison.OrdinalIgnoreCase) Then B.PerformClick() : Return True
+        Next
+        Return False
+    End Function
+
+    Public Sub Run(ByVal Work As Action)
+        SyncLock Started
+            If Marshal Is Nothing Then
+                Dim Th As New Thread(AddressOf Loop_) With {.IsBackground = True}
+                Th.SetApartmentState(ApartmentState.STA)
+                Th.Start()
+                Started.WaitOne()
+            End If
+        End SyncLock
+        Answered.Clear()
+        Dim Failure As Exception = Nothing
+        Marshal.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 Work()
+                                             Catch ex As Exception
+                                                 Failure = ex
+                                             Finally
+                                                 Answer = Nothing
+                                             End Try
+                                         End Sub))
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ''' <summary>Lets the message loop run for a while (painting, timers).</summary>
+    Public Sub Pump(Optional ByVal Milliseconds As Integer = 100)
+        Dim Until As Date = Date.Now.AddMilliseconds(Milliseconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Date.Now < Until
+    End Sub
+
+    ''' <summary>Raises a mouse event on a control as the user's mouse would, the cursor put there first.</summary>
+    Public Sub Mouse(ByVal C As Control, ByVal EventName As String, ByVal P As Point, Optional ByVal Button As MouseButtons = MouseButtons.Left)
+        Cursor.Position = C.PointToScreen(P)
+        Dim M = GetType(Control).GetMethod("On" & EventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        M.Invoke(C, New Object() {New MouseEventArgs(Button, 1, P.X, P.Y, 0)})
+    End Sub
+End Module
