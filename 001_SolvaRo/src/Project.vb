@@ -65,7 +65,10 @@ Public Class Project
     Private MyState As State
     Private MyStringhe As New ArrayList
     Private MyToolTable As New Tools
-    Private WorkSets As New ArrayList
+    ''' <summary>
+    ''' The workspaces (WorkSet) painted under the items; Load replaces the list.
+    ''' </summary>
+    Public WorkSets As New ArrayList
     Private ClipboardItems As New ArrayList
     Private MyOverlapItems As New ArrayList
 

@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.Windows.Forms
+Imports System.Text.RegularExpressions
 
 Partial Public Class NewMachineWizard
     Inherits System.Windows.Forms.Form
@@ -95,4 +96,130 @@ Partial Public Class NewMachineWizard
     Public CurrentPage As Integer = 1
 
     Public Event PageChange As PageChangeEventHandler
+
+    Private MachinesPath As String = AppDomain.CurrentDomain.BaseDirectory & "Machines\"
+
+    Private Sub NewMachineWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If FillMachineList(MachineList) Then MachineList.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Shows one page over the others' area and raises PageChange with its number.
+    ''' </summary>
+    Private Sub ShowPage(ByVal Page As Integer)
+        CurrentPage = Page
+        Panel001.Visible = (Page = 1)
+        Panel002.Visible = (Page = 2)
+        Panel003.Visible = (Page = 3)
+        Panel004.Visible = (Page = 4)
+        BtnBack.Enabled = (Page > 1)
+        BtnNext.Text = Language.Items(If(Page = 4, 1, 0))
+        RaiseEvent PageChange(Page)
+    End Sub
+
+    Private Function Labels() As String()
+        Return New String() {TxtPrimary.Text.Trim, TxtSecondary.Text.Trim, TxtSlave.Text.Trim}
+    End Function
+
+    Private Function ConfigName() As String
+        Return IO.Path.ChangeExtension(TxtConfigName.Text.Trim, ".ini")
+    End Function
+
+    Private Sub BtnBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnBack.Click
+        ShowPage(CurrentPage - 1)
+    End Sub
+
+    Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Each page is checked before the next one shows; a refusal shows its Language message and
+    ''' keeps the page. The Next of page 4 creates the machine and ends the wizard.
+    ''' </summary>
+    Private Sub BtnNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        Dim Refused As Integer = -1
+        If CurrentPage = 2 AndAlso Not (MachineCreate.Checked Or MachineClone1.Checked Or MachineClone2.Checked) Then
+            Refused = 2
+        ElseIf CurrentPage = 2 AndAlso Not MachineCreate.Checked AndAlso MachineList.SelectedIndex < 0 Then
+            Refused = 3
+        ElseIf CurrentPage = 3 AndAlso Not IsValidFileName(MachineName.Text) Then
+            Refused = 4
+        ElseIf CurrentPage = 3 AndAlso IO.Directory.Exists(MachinesPath & MachineName.Text.Trim) Then
+            Refused = 5
+        ElseIf CurrentPage = 3 AndAlso LabelsBox.Enabled AndAlso (Labels.Contains("") Or Labels.Distinct.Count < 3) Then
+            Refused = 6
+        ElseIf CurrentPage = 3 AndAlso LabelsBox.Enabled AndAlso Not IsValidFileName(TxtConfigName.Text) Then
+            Refused = 10
+        End If
+
+        If Refused >= 0 Then
+            MsgBox(Language.Items(Refused), MsgBoxStyle.Exclamation)
+        ElseIf CurrentPage < 4 Then
+            If CurrentPage = 2 Then
+                ' A clone that keeps the source's labels and settings takes none from page 3.
+                If Not MachineCreate.Checked Then MachineName.Text = SuggestFileName(MachineList.Text)
+                LabelsBox.Enabled = Not MachineClone1.Checked
+            End If
+            ShowPage(CurrentPage + 1)
+        ElseIf CreateMachine() Then
+            If ConfigureNow.Checked Then
+                Explorer = New Machine_Explorer.Explorer
+                Explorer.Show()
+            End If
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Creates Machines\name\ from the sample machine built into this library, or as a copy of the
+    ''' chosen machine with its script renamed name.vb. A failure is shown and keeps the wizard open.
+    ''' </summary>
+    Private Function CreateMachine() As Boolean
+        Dim Folder As String = MachinesPath & MachineName.Text.Trim & "\"
+        Dim Script As String = Folder & MachineName.Text.Trim & ".vb"
+        Try
+            If MachineCreate.Checked Then
+                IO.Directory.CreateDirectory(Folder)
+                IO.File.WriteAllText(Script, Template("Standard.vb"))
+                IO.File.WriteAllText(Folder & ConfigName(), Template("Standard.ini"))
+            Else
+                CopyDirectory(MachinesPath & MachineList.Text, Folder, Language)
+                IO.File.Move(Folder & MachineList.Text & ".vb", Script)
+            End If
+            If Not MachineClone1.Checked Then ApplyLabels(Folder, Script)
+            Return True
+        Catch ex As Exception
+            MsgBox(Language.Items(11) & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+            Return False
+        End Try
+    End Function
+
+    Private Function Template(ByVal Name As String) As String
+        Using Reader As New IO.StreamReader(GetType(NewMachineWizard).Assembly.GetManifestResourceStream(Name))
+            Return Reader.ReadToEnd
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Writes the labels of page 3 into the script's {{primary; secondary; slave}} lines and
+    ''' ValidCombination calls, and the settings file name into its "name.ini" text, renaming the
+    ''' file it named when the folder holds it.
+    ''' </summary>
+    Private Sub ApplyLabels(ByVal Folder As String, ByVal Script As String)
+        Dim Text As String = IO.File.ReadAllText(Script)
+        Dim OldConfig As String = Regex.Match(Text, """([^""]+\.ini)""", RegexOptions.IgnoreCase).Groups(1).Value
+        If OldConfig <> "" AndAlso OldConfig <> ConfigName() AndAlso IO.File.Exists(Folder & OldConfig) Then
+            IO.File.Move(Folder & OldConfig, Folder & ConfigName())
+        End If
+        Text = Regex.Replace(Text, """[^""]+\.ini""", Function(M As Match) """" & ConfigName() & """", RegexOptions.IgnoreCase)
+        Text = Regex.Replace(Text, "[{][{][^;]+[;][^;]+[;][^;]+[}][}]", Function(M As Match) "{{" & String.Join("; ", Labels) & "}}")
+        Text = Regex.Replace(Text, "ValidCombination\(""[^""]*"", *""[^""]*"", *""[^""]*""\)", Function(M As Match) "ValidCombination(""" & String.Join(""", """, Labels) & """)")
+        IO.File.WriteAllText(Script, Text)
+    End Sub
 End Class
+
+''' <summary>
+''' The type of NewMachineWizard.PageChange: Page is the number of the page just shown.
+''' </summary>
+Public Delegate Sub PageChangeEventHandler(ByVal Page As Integer)

@@ -31,6 +31,9 @@ Public Module UI
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
             If Not F.Modal OrElse Not F.Visible Then Continue For
             Dim Text As String = F.Text
+            ' Mono's message box paints its text itself, keeping it in a private field.
+            Dim Message = F.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If Message IsNot Nothing Then Text &= " | " & CStr(Message.GetValue(F))
             For Each C As Control In AllControls(F)
                 If TypeOf C IsNot Button AndAlso C.Text <> "" Then Text &= " | " & C.Text
             Next
