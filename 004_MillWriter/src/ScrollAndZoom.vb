@@ -64,11 +64,11 @@ Public Class ScrollAndZoom
     Private Sub MMove(ByVal sender As Object, ByVal args As System.Windows.Forms.MouseEventArgs)
 
         ' The string Tag converts to a number here, so tag "3" shows hover image 11.
-        sender.Image = ScrollImages.Images(sender.tag + 8)
+        sender.Image = ScrollImages.Images(CInt(sender.tag) + 8)
 
     End Sub
     Private Sub MLeave(ByVal sender As Object, ByVal args As System.EventArgs) Handles NE.MouseLeave
-        sender.Image = ScrollImages.Images(sender.tag)
+        sender.Image = ScrollImages.Images(CInt(sender.tag))
         ' Keyboard focus goes back to the editor as the pointer leaves the button.
         Project.Form.Focus()
     End Sub
