@@ -56,12 +56,12 @@ Partial Public Class Converting
 		If ExitCode = -1 Then
 			DxfConvert.Kill()
 		Else
-			Dispose()
+			Close()
 		End If
 	End Sub
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         DxfConvert.Kill()
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub Output(ByVal TmpString As String)
         OutPutWindow.Text = TmpString

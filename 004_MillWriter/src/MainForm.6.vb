@@ -101,7 +101,7 @@ Partial Public Class MainForm
                 Try
                     Dim ProcessRefreshProjects As New System.Diagnostics.Process
                     ProcessRefreshProjects.StartInfo.FileName = "Notepad.exe"
-                    ProcessRefreshProjects.StartInfo.Arguments = CategoryPath
+                    ProcessRefreshProjects.StartInfo.Arguments = """" & CategoryPath & """"
                     ProcessRefreshProjects.Start()
                 Catch Ex1 As Exception
                     MsgBox(Ex1.Message)
@@ -135,7 +135,7 @@ Partial Public Class MainForm
         Try
             Dim ProcessRefreshProjects As New System.Diagnostics.Process
             ProcessRefreshProjects.StartInfo.FileName = "Notepad.exe"
-            ProcessRefreshProjects.StartInfo.Arguments = ME1.FileName
+            ProcessRefreshProjects.StartInfo.Arguments = """" & ME1.FileName & """"
             ProcessRefreshProjects.Start()
         Catch Ex As Exception
             MsgBox(Ex.Message)

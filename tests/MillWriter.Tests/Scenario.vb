@@ -9,6 +9,9 @@ Public Module Program
     Public Function Main() As Integer
         Dim Name = Environment.GetEnvironmentVariable("MW_SCENARIO").Split("."c)
         Dim Method = GetType(Program).Assembly.GetType("MillWriter.Tests." & Name(0)).GetMethod(Name(1))
+        ' End (a bad file named on the command line, File > Exit) ends the process at once: the
+        ' dialogs answered until then are still told.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("DIALOGS: " & String.Join(" || ", UI.Answered))
         Try
             UI.Run(Sub()
                        Dim F As New MainForm
@@ -23,6 +26,13 @@ Public Module Program
             Return 1
         End Try
     End Function
+
+    Private Sub Append(ByVal Output As Text.StringBuilder, ByVal Line As String)
+        If Line Is Nothing Then Exit Sub
+        SyncLock Output
+            Output.AppendLine(Line)
+        End SyncLock
+    End Sub
 End Module
 
 Public Module Scenario
@@ -34,6 +44,14 @@ Public Module Scenario
     ''' test fails with that text unless the scenario passed.
     ''' </summary>
     Public Function Run(ByVal Name As String, ByVal ParamArray Arguments() As String) As String
+        Return RunIn(Home, False, Name, Arguments)
+    End Function
+
+    ''' <summary>
+    ''' Run with the settings in another HOME. With Ends, for a program that ends itself (End): the
+    ''' process must exit by itself, with code 0, before the scenario finishes.
+    ''' </summary>
+    Public Function RunIn(ByVal Home As String, ByVal Ends As Boolean, ByVal Name As String, ByVal ParamArray Arguments() As String) As String
         Dim Exe = New Uri(GetType(Scenario).Assembly.CodeBase).LocalPath
         Dim Info As New ProcessStartInfo("mono", """" & Exe & """ " & String.Join(" ", Arguments.Select(Function(A) """" & A & """"))) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True,
@@ -41,14 +59,35 @@ Public Module Scenario
         Info.EnvironmentVariables("MW_SCENARIO") = Name
         Info.EnvironmentVariables("MONO_IOMAP") = "all"
         Info.EnvironmentVariables("HOME") = Home
-        Using P = Process.Start(Info)
-            Dim Err = P.StandardError.ReadToEndAsync
-            Dim Out = P.StandardOutput.ReadToEndAsync
+        ' Read line by line: a program the scenario started (Notepad.exe) may keep the pipes open
+        ' after the child has ended.
+        Dim Output As New Text.StringBuilder
+        Using P As New Process With {.StartInfo = Info}
+            AddHandler P.OutputDataReceived, Sub(S, E) Append(Output, E.Data)
+            AddHandler P.ErrorDataReceived, Sub(S, E) Append(Output, E.Data)
+            P.Start()
+            P.BeginOutputReadLine()
+            P.BeginErrorReadLine()
             If Not P.WaitForExit(180000) Then P.Kill()
-            P.WaitForExit()
-            Dim Text = Out.Result & Err.Result
-            Assert.True(Text.Contains("SCENARIO PASSED"), "exit " & P.ExitCode & ": " & Text)
+            P.WaitForExit(5000)
+            Threading.Thread.Sleep(200)
+            Dim Text As String
+            SyncLock Output
+                Text = Output.ToString
+            End SyncLock
+            If Ends Then
+                Assert.True(P.ExitCode = 0 AndAlso Not Text.Contains("SCENARIO "), "exit " & P.ExitCode & ": " & Text)
+            Else
+                Assert.True(Text.Contains("SCENARIO PASSED"), "exit " & P.ExitCode & ": " & Text)
+            End If
             Return Text
         End Using
     End Function
+
+    Private Sub Append(ByVal Output As Text.StringBuilder, ByVal Line As String)
+        If Line Is Nothing Then Exit Sub
+        SyncLock Output
+            Output.AppendLine(Line)
+        End SyncLock
+    End Sub
 End Module

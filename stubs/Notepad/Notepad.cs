@@ -1,0 +1,34 @@
+// Stand-in for Windows Notepad (Notepad.exe), which MillWriter's Edit > Edit machine script and Edit
+// machine settings and the Machine Explorer start (by name, found in the current folder: the program
+// folder) when no program is associated with the file. Like Notepad it takes its whole command line
+// as the name of the file to open. It shows the file's text, read-only, in a window titled with the
+// file's path; a file that does not exist is reported in a message box instead, and it ends with 1.
+using System;
+using System.Drawing;
+using System.IO;
+using System.Windows.Forms;
+
+static class Notepad
+{
+    [STAThread]
+    static int Main(string[] args)
+    {
+        string path = string.Join(" ", args);
+        string text = "";
+        if (path != "")
+        {
+            if (!File.Exists(path))
+            {
+                MessageBox.Show("Cannot find the file " + path + ".", "Notepad", MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                return 1;
+            }
+            text = File.ReadAllText(path);
+        }
+        var form = new Form { Text = path == "" ? "Untitled - Notepad" : path, ClientSize = new Size(640, 480),
+                              StartPosition = FormStartPosition.CenterScreen };
+        form.Controls.Add(new TextBox { Multiline = true, ReadOnly = true, ScrollBars = ScrollBars.Both, WordWrap = false,
+                                        Dock = DockStyle.Fill, Font = new Font(FontFamily.GenericMonospace, 10), Text = text });
+        Application.Run(form);
+        return 0;
+    }
+}
