@@ -48,6 +48,8 @@ Public Class Properties
         AddHandler ToolsList.TextChanged, AddressOf MultiTextChanged
         AddHandler ToolsList.Leave, AddressOf CheckToolValue
         AddHandler ToolsList.GotFocus, AddressOf OldValue
+        ' The selection made before this first Show raised no SelChange that reached Populate.
+        Populate()
     End Sub
     Private Sub Properties_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
