@@ -142,6 +142,7 @@ Public Class DxfConvert
             If File.Exists(Temp2) Then File.Delete(Temp2)
             If File.Exists(Temp3) Then File.Delete(Temp3)
 
+            Project.Draw.Cursor = Cursors.Cross
             RaiseEvent ExitCode(0)
             Timer.Enabled = False
 
@@ -159,6 +160,9 @@ Public Class DxfConvert
 #Region "Public Methods"
     'Se l'utente annulla la conversione DWG/DXF allora killa tutti i processi e cancella i files temporanei
     Public Sub Kill()
+        ' A conversion still running must not be polled on: its killed shell would read as a failure.
+        Timer.Stop()
+        Project.Draw.Cursor = Cursors.Cross
         Try
             ' DtoG is the shell process, and Dtog.exe runs as its child, so every process named
             ' DTOG is ended. This matches by name, not just the one started here.
@@ -171,8 +175,11 @@ Public Class DxfConvert
             Next i
 
             If DtoG.HasExited = False Then DtoG.Kill()
-            If RayConv.HasExited = False Then DtoG.Kill()
-
+            If RayConv.HasExited = False Then RayConv.Kill()
+        Catch ex As Exception
+            ' HasExited throws for a process never started (Rayconv) or already closed (Dtog).
+        End Try
+        Try
             If File.Exists(Temp1) Then File.Delete(Temp1)
             If File.Exists(Temp2) Then File.Delete(Temp2)
             If File.Exists(Temp3) Then File.Delete(Temp3)

@@ -5,6 +5,8 @@
 Module FormToRegistry
     Public Sub GetFormSize(ByVal F As Form)
         Dim Section As String = F.GetType.Name
+        ' A place kept from the last run wins over StartPosition, which Mono applies after Load.
+        If GetSetting(Application.ProductName, Section, "Left", "") <> "" Then F.StartPosition = FormStartPosition.Manual
         F.Left = CInt(GetSetting(Application.ProductName, Section, "Left", CStr(F.Left)))
         F.Top = CInt(GetSetting(Application.ProductName, Section, "Top", CStr(F.Top)))
         F.Width = CInt(GetSetting(Application.ProductName, Section, "Width", CStr(F.Width)))

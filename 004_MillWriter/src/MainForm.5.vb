@@ -87,8 +87,6 @@ Partial Public Class MainForm
                 ' the Open menu leaves the current project in place.
                 If Project.Load(Args(1)) Then
                     Project.Refresh()
-                    'Imposta posizione degli assi nella schermata principale
-                    SetAxesPos()
                     'Imposta progetto in uso
                     ProjectFilename = Args(1)
                     'Carica il menu macchine
@@ -99,6 +97,10 @@ Partial Public Class MainForm
                     End
                 End If
             End If
+
+            ' The axis labels are placed at every start, with a project file or not: Activated, which
+            ' places them too, does not come everywhere (not under Mono without a window manager).
+            SetAxesPos()
 
             'Attiva l'evento Filename impostando il titolo della form
             RaiseEvent FilenameChange(ProjectFilename)

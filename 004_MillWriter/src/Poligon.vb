@@ -41,6 +41,7 @@ Public Class Poligon
             If System.IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "Poligon.txt") = True Then
                 System.IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "Poligon.txt")
             End If
+            Project.Draw.Cursor = Cursors.Cross
             Timer.Enabled = False
         Catch ex As Exception
             Project.Draw.Cursor = Cursors.Cross

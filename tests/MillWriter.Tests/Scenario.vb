@@ -59,6 +59,9 @@ Public Module Scenario
         Info.EnvironmentVariables("MW_SCENARIO") = Name
         Info.EnvironmentVariables("MONO_IOMAP") = "all"
         Info.EnvironmentVariables("HOME") = Home
+        ' Xvfb resets when its last client has gone and refuses connections meanwhile: the UI thread
+        ' of this process stays connected to it between the children.
+        UI.Run(Sub() Return)
         ' Read line by line: a program the scenario started (Notepad.exe) may keep the pipes open
         ' after the child has ended.
         Dim Output As New Text.StringBuilder
