@@ -40,25 +40,11 @@ Public Class DialogsTests
                                  Nothing, {Args.GetType}, Nothing).Invoke(Target, {Args})
     End Sub
 
-    Private Shared Function PixelOf(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single) As Point
-        Dim S As Double = F.Project.GraphicScale / ScreenScale.g
-        Return New Point(CInt(F.Output.ClientSize.Width / 2 + X * S), CInt(F.Output.ClientSize.Height / 2 - Y * S))
-    End Function
-
-    Private Shared Sub ClickAt(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single)
-        UI.Mouse(F.Output, "MouseDown", PixelOf(F, X, Y))
-        UI.Mouse(F.Output, "MouseUp", PixelOf(F, X, Y))
-    End Sub
-
     ''' <summary>Insert > Circle with the mouse last over (X, Y): a selected 1 x 1 circle there.</summary>
     Private Shared Function Circle(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single) As Carattere
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, X, Y))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, X, Y))
         F.MnuCircle.PerformClick()
         Return F.Project.GetSingleSelectedItem
-    End Function
-
-    Private Shared Function Items(ByVal F As MainForm) As List(Of Carattere)
-        Return (From S As Stringa In F.Project.Stringhe From C As Carattere In S.Car Select C).ToList
     End Function
 
     Private Shared Sub Popup(ByVal F As MainForm)
@@ -96,7 +82,7 @@ Public Class DialogsTests
         Assert.False(F.MnuShowItemCode.Visible)
         F.MnuShowItemCode.PerformClick()
         Assert.Empty(UI.Answered)
-        ClickAt(F, 62, -22)
+        ClickAt(F.Project, 62, -22)
         Dim C = F.Project.GetSingleSelectedItem
         Assert.Equal("CIRCLE", C.FontName)
         Popup(F)
@@ -156,13 +142,13 @@ Public Class DialogsTests
 
     Public Shared Sub Overlap(ByVal F As MainForm)
         ' A copy of the sample's circle pasted 4 mm to its right, then a click where both lie.
-        ClickAt(F, 62, -22)
+        ClickAt(F.Project, 62, -22)
         Dim Low = F.Project.GetSingleSelectedItem
         F.MnuCopy.PerformClick()
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, 66, -22))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 66, -22))
         F.MnuPaste.PerformClick()
         Dim High = F.Project.GetSingleSelectedItem
-        ClickAt(F, 64, -22)
+        ClickAt(F.Project, 64, -22)
         Dim L = F.Overlap.OverlapItems
         Assert.True(F.Overlap.Visible)
         Assert.Equal({Low, High}, L.Items.Cast(Of Carattere))
@@ -176,9 +162,9 @@ Public Class DialogsTests
         Assert.False(High.Selected)
         Assert.Same(Low, F.Project.GetSingleSelectedItem)
         ' A click on fewer than two items hides the window; closing only hides it.
-        ClickAt(F, 0, 40)
+        ClickAt(F.Project, 0, 40)
         Assert.False(F.Overlap.Visible)
-        ClickAt(F, 64, -22)
+        ClickAt(F.Project, 64, -22)
         Assert.True(F.Overlap.Visible)
         F.Overlap.Close()
         Assert.False(F.Overlap.IsDisposed)
@@ -239,7 +225,7 @@ Public Class DialogsTests
         Circle(F, 30, 0) : Circle(F, -30, 0) : Circle(F, 0, 0)
         Modal(Of Play)(F.MnuPlay, Sub(D)
                                       ' Each step lights one item: Next forward, Previous back, stopping at the ends.
-                                      Dim Lit = Function() String.Join("+", From C In Items(F) Where C.HighLightBorders Select Math.Round(C.GetOrigin.X))
+                                      Dim Lit = Function() String.Join("+", From C In Items(F.Project) Where C.HighLightBorders Select Math.Round(C.GetOrigin.X))
                                       Dim Walk = Function() As String
                                                      Dim Seen As New List(Of String)
                                                      For I = 1 To 4 : Seen.Add(Lit()) : D.Up.PerformClick() : Next
@@ -276,10 +262,10 @@ Public Class DialogsTests
         ' A field left at "varies" keeps each item's own value: only the tool is applied here.
         D.ToolsList.SelectedIndex = 1
         D.BtnApply.PerformClick()
-        Assert.All(Items(F), Sub(C) Assert.Equal(1, C.Tool.ID))
-        Assert.Equal({10.0F, 6.0F, 20.0F}, Items(F).Select(Function(C) C.Height).Distinct)
+        Assert.All(Items(F.Project), Sub(C) Assert.Equal(1, C.Tool.ID))
+        Assert.Equal({10.0F, 6.0F, 20.0F}, Items(F.Project).Select(Function(C) C.Height).Distinct)
         ' One item: its own values, applied; origin Y is the primary axis.
-        ClickAt(F, 62, -22)
+        ClickAt(F.Project, 62, -22)
         Dim Ring = F.Project.GetSingleSelectedItem
         Assert.Equal("[ID:  1] T0202|20|-22|62", Shown())
         D.ToolsList.SelectedIndex = 0
@@ -363,7 +349,7 @@ Public Class DialogsTests
 
     ''' <summary>Pixels of this colour drawn around the sample's circle of tool 1 at (62, -22).</summary>
     Private Shared Function Drawn(ByVal F As MainForm, ByVal Colour As Color) As Integer
-        Dim Centre = PixelOf(F, 62, -22), N As Integer = 0
+        Dim Centre = PixelOf(F.Project, 62, -22), N As Integer = 0
         Using B As New Bitmap(F.Output.Width, F.Output.Height)
             F.Output.DrawToBitmap(B, New Rectangle(Point.Empty, B.Size))
             For X = Centre.X - 60 To Centre.X + 60

@@ -49,4 +49,18 @@ Public Module Fixtures
     Public Function Origins(ByVal P As Project) As List(Of PointF)
         Return (From S As Stringa In P.Stringhe From C As Carattere In S.Car Select C.GetOrigin).ToList
     End Function
+    ''' <summary>The client pixel of Draw where a drawing point is painted at the project's view.</summary>
+    Public Function PixelOf(ByVal P As Project, ByVal X As Single, ByVal Y As Single) As Point
+        Dim S As Double = P.GraphicScale / ScreenScale.g
+        Return New Point(CInt(P.Draw.ClientSize.Width / 2 + X * S), CInt(P.Draw.ClientSize.Height / 2 - Y * S))
+    End Function
+
+    Public Sub ClickAt(ByVal P As Project, ByVal X As Single, ByVal Y As Single)
+        UI.Mouse(P.Draw, "MouseDown", PixelOf(P, X, Y))
+        UI.Mouse(P.Draw, "MouseUp", PixelOf(P, X, Y))
+    End Sub
+
+    Public Function Items(ByVal P As Project) As List(Of Carattere)
+        Return (From S As Stringa In P.Stringhe From C As Carattere In S.Car Select C).ToList
+    End Function
 End Module

@@ -13,10 +13,6 @@ Public Class ImportTests
         Return Name
     End Function
 
-    Private Shared Function Items(ByVal F As MainForm) As List(Of Carattere)
-        Return (From S As Stringa In F.Project.Stringhe From C As Carattere In S.Car Select C).ToList
-    End Function
-
     ''' <summary>The path tokens (index 6 on) relative to the item's origin: "G1 20,-15", arcs with "R10".</summary>
     Private Shared Function PathOf(ByVal C As Carattere) As String
         Dim O = C.GetOrigin
@@ -108,7 +104,7 @@ Public Class ImportTests
         Assert.Equal({"10 Status: reading the DXF file...", "15 Status: drawing read, converting the paths...", "33 Status: paths converted, reading them...",
                       "66 Status: building the item...", "100 Status: done, the drawing has been added."}, Log)
         Assert.Equal("Drawing read.", Output)
-        Dim C = Assert.Single(Items(F))
+        Dim C = Assert.Single(Items(F.Project))
         Assert.True(C.Selected)
         Assert.Equal(30, C.GetOrigin.X, 0)
         Assert.Equal(10, C.GetOrigin.Y, 0)
@@ -174,7 +170,7 @@ Public Class ImportTests
                                 Process.Start("timeout", "5 sh -c "": > '" & Pipe & "'""").WaitForExit()
                             End Try
                         End Sub)
-        Assert.Empty(Items(F))
+        Assert.Empty(Items(F.Project))
         Assert.Equal(Cursors.Cross, F.Project.Draw.Cursor)
     End Sub
 
@@ -189,9 +185,9 @@ Public Class ImportTests
         Dim Typist = Process.Start(New ProcessStartInfo("sh", "-c ""W=$(timeout 30 xdotool search --sync --name '^Polygon$' | head -1) && " &
                                                         "xdotool mousemove --window $W 10 95 click 1 sleep 0.3 type 6 && xdotool sleep 0.2 key Tab sleep 0.2 type 40 && xdotool sleep 0.2 key Return""") With {.UseShellExecute = False})
         F.MnuPoligon.PerformClick()
-        Assert.True(WaitFor(Function() Items(F).Count > 0), "no polygon added")
+        Assert.True(WaitFor(Function() Items(F.Project).Count > 0), "no polygon added")
         If Not Typist.WaitForExit(5000) Then Typist.Kill()
-        Dim C = Items(F).Single
+        Dim C = Items(F.Project).Single
         Dim O = C.GetOrigin
         Dim P = C.Tokens.Cast(Of Token).Skip(6).ToList
         ' A rapid to the first corner and six sides of 20 back to it, 40 across the corners.

@@ -18,22 +18,11 @@ Public Class MainWindowTests
         Return H
     End Function
 
-    ''' <summary>The client pixel of the drawing where the point (X, Y) is painted, the view neither shifted nor inverted.</summary>
-    Private Shared Function PixelOf(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single) As Point
-        Dim S As Double = F.Project.GraphicScale / ScreenScale.g
-        Return New Point(CInt(F.Output.ClientSize.Width / 2 + X * S), CInt(F.Output.ClientSize.Height / 2 - Y * S))
-    End Function
-
     ''' <summary>The drawing point that the mouse at the pixel of (X, Y) stands for.</summary>
     Private Shared Function Snapped(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single) As PointF
-        Dim S As Double = F.Project.GraphicScale / ScreenScale.g, Px = PixelOf(F, X, Y)
+        Dim S As Double = F.Project.GraphicScale / ScreenScale.g, Px = PixelOf(F.Project, X, Y)
         Return New PointF(CSng((Px.X - F.Output.ClientSize.Width / 2) / S), CSng((F.Output.ClientSize.Height / 2 - Px.Y) / S))
     End Function
-
-    Private Shared Sub ClickAt(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single)
-        UI.Mouse(F.Output, "MouseDown", PixelOf(F, X, Y))
-        UI.Mouse(F.Output, "MouseUp", PixelOf(F, X, Y))
-    End Sub
 
     ''' <summary>Opens a menu as the user does, so its Popup handler sets its items.</summary>
     Private Shared Sub Popup(ByVal M As Menu)
@@ -52,10 +41,6 @@ Public Class MainWindowTests
 
     Private Shared Function Place(ByVal P As PointF) As String
         Return Math.Round(P.X, 2) & " " & Math.Round(P.Y, 2)
-    End Function
-
-    Private Shared Function Items(ByVal F As MainForm) As List(Of Carattere)
-        Return (From S As Stringa In F.Project.Stringhe From C As Carattere In S.Car Select C).ToList
     End Function
 
     ''' <summary>Clicks the menu item; the InputBox it opens (unless Text is empty) gets this text and OK. Returns the messages shown after it.</summary>
@@ -156,7 +141,7 @@ Public Class MainWindowTests
         ' The axes cross at the centre of the drawing, as it paints itself.
         Using B As New Bitmap(F.Output.Width, F.Output.Height), G = Graphics.FromImage(B)
             GetType(Control).GetMethod("OnPaint", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.Output, {New PaintEventArgs(G, New Rectangle(Point.Empty, B.Size))})
-            Dim Centre = PixelOf(F, 0, 0), Lit = Function(X As Integer, Y As Integer) B.GetPixel(X, Y).ToArgb <> Color.Black.ToArgb
+            Dim Centre = PixelOf(F.Project, 0, 0), Lit = Function(X As Integer, Y As Integer) B.GetPixel(X, Y).ToArgb <> Color.Black.ToArgb
             Assert.InRange(Assert.Single(Enumerable.Range(0, B.Width).Where(Function(X) Lit(X, 20))), Centre.X - 1, Centre.X)
             Assert.InRange(Assert.Single(Enumerable.Range(0, B.Height).Where(Function(Y) Lit(20, Y))), Centre.Y - 1, Centre.Y)
         End Using
@@ -164,7 +149,7 @@ Public Class MainWindowTests
 
     Public Shared Sub StartWithSample(ByVal F As MainForm)
         Assert.Equal("MillWriter - Projects\Sample.dw2", F.Text)
-        Assert.NotEmpty(Items(F))
+        Assert.NotEmpty(Items(F.Project))
         Assert.Equal("Standard", F.MnuMachines.MenuItems.Cast(Of MenuItem).Single(Function(M) M.Checked).Text)
         AxesLabels(F, F.Project.PrimaryAxes, F.Project.SecondaryAxes, F.Project.InvertX)
     End Sub
@@ -191,11 +176,11 @@ Public Class MainWindowTests
         Open(F, Path.GetFullPath("Fonts/Stroke.bin"))
         Assert.Contains("Unable to open the project", UI.Answered.Last)
         Assert.Equal("MillWriter - Untitled", F.Text)
-        Assert.Empty(Items(F))
+        Assert.Empty(Items(F.Project))
 
         Open(F, Sample)
         Assert.Equal("MillWriter - " & Sample, F.Text)
-        Assert.NotEmpty(Items(F))
+        Assert.NotEmpty(Items(F.Project))
         Popup(F.MnuMachines)
         Assert.Equal(F.Project.MachineName, F.MnuMachines.MenuItems.Cast(Of MenuItem).Single(Function(M) M.Checked).Text)
         Assert.Equal("Standard", F.Project.MachineName)
@@ -249,15 +234,15 @@ Public Class MainWindowTests
         ' A click takes the item, or its whole string; a band takes the items whose origins it holds.
         F.MnuStringSel.PerformClick()
         Assert.Equal("False,True", F.MnuSingleItemSel.Checked & "," & F.MnuStringSel.Checked)
-        ClickAt(F, -30, 0)
+        ClickAt(F.Project, -30, 0)
         Assert.Equal("-30 0,-10 0", Selected(F))
         F.MnuSingleItemSel.PerformClick()
         Assert.Equal("True,False", F.MnuSingleItemSel.Checked & "," & F.MnuStringSel.Checked)
-        ClickAt(F, -30, 0)
+        ClickAt(F.Project, -30, 0)
         Assert.Equal("-30 0", Selected(F))
-        UI.Mouse(F.Output, "MouseDown", PixelOf(F, -20, 10))
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, 40, -10))
-        UI.Mouse(F.Output, "MouseUp", PixelOf(F, 40, -10))
+        UI.Mouse(F.Output, "MouseDown", PixelOf(F.Project, -20, 10))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 40, -10))
+        UI.Mouse(F.Output, "MouseUp", PixelOf(F.Project, 40, -10))
         Assert.Equal("-10 0,30 0", Selected(F))
         F.MnuInvertSelection.PerformClick()
         Assert.Equal("-30 0", Selected(F))
@@ -265,33 +250,33 @@ Public Class MainWindowTests
         ' Copy and paste where the mouse was last; undo; cut, paste, delete, undo.
         F.MnuCopy.PerformClick()
         Assert.Contains("Paste", Menus())
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, 0, 40))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 0, 40))
         F.MnuPaste.PerformClick()
         Assert.Equal(Place(Snapped(F, 0, 40)), Selected(F))
-        Assert.Equal(4, Items(F).Count)
+        Assert.Equal(4, Items(F.Project).Count)
         Assert.StartsWith("Undo,", Menus())
         F.MnuUndo.PerformClick()
-        Assert.Equal(3, Items(F).Count)
+        Assert.Equal(3, Items(F.Project).Count)
         F.MnuSelectAll.PerformClick()
         F.MnuInvertSelection.PerformClick()
-        ClickAt(F, 30, 0)
+        ClickAt(F.Project, 30, 0)
         F.MnuCut.PerformClick()
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, 0, 40))
-        Assert.Equal("-30 0,-10 0", String.Join(",", Items(F).Select(Function(C) Place(C.GetOrigin))))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 0, 40))
+        Assert.Equal("-30 0,-10 0", String.Join(",", Items(F.Project).Select(Function(C) Place(C.GetOrigin))))
         F.MnuPaste.PerformClick()
         Assert.Equal(Place(Snapped(F, 0, 40)), Selected(F))
         F.MnuDelete.PerformClick()
-        Assert.Equal(2, Items(F).Count)
+        Assert.Equal(2, Items(F.Project).Count)
         F.MnuUndo.PerformClick()
-        Assert.Equal("-30 0,-10 0," & Place(Snapped(F, 0, 40)), String.Join(",", Items(F).Select(Function(C) Place(C.GetOrigin))))
+        Assert.Equal("-30 0,-10 0," & Place(Snapped(F, 0, 40)), String.Join(",", Items(F.Project).Select(Function(C) Place(C.GetOrigin))))
 
         ' Items on top of each other go to the Overlap window; a click on none hides it.
         AddString(P, Square(P, 0, -40), Square(P, 2, -38))
-        ClickAt(F, 1, -39)
+        ClickAt(F.Project, 1, -39)
         Assert.True(F.Overlap.Visible)
         Assert.Equal("False,True", F.Overlap.OverlapItems.GetItemChecked(0) & "," & F.Overlap.OverlapItems.GetItemChecked(1))
         Assert.Equal("2 -38", Selected(F))
-        ClickAt(F, -60, -60)
+        ClickAt(F.Project, -60, -60)
         Assert.False(F.Overlap.Visible)
         Assert.Equal("", Selected(F))
 
@@ -324,12 +309,12 @@ Public Class MainWindowTests
         UI.Answered.Clear()
         T.BtnInsert.PerformClick()
         Assert.Contains("The height must be a number greater than 0", Assert.Single(UI.Answered))
-        Assert.Empty(Items(F))
+        Assert.Empty(Items(F.Project))
         T.TxtHeight.Text = "20"
         T.TxtOriginSecondary.Text = "10"
         T.TxtOriginPrimary.Text = "-5"
         T.BtnInsert.PerformClick()
-        Dim Word = Items(F)
+        Dim Word = Items(F.Project)
         Assert.Equal("M,I,L,L", String.Join(",", Word.Select(Function(C) ChrW(C.KeyCode))))
         Assert.All(Word, Sub(C)
                              Assert.Equal(20, C.Height, 3)
@@ -344,12 +329,12 @@ Public Class MainWindowTests
         Assert.True(F.Enabled)
 
         ' Point, circle and line go where the mouse was last, with the first tool.
-        UI.Mouse(F.Output, "MouseMove", PixelOf(F, 0, 40))
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 0, 40))
         Dim Added = Function(Item As MenuItem, Text As String) As Carattere
-                        Dim Count = Items(F).Count
+                        Dim Count = Items(F.Project).Count
                         Assert.Empty(Typed(Item, Text))
-                        Assert.Equal(Count + 1, Items(F).Count)
-                        Dim C = Items(F).Last
+                        Assert.Equal(Count + 1, Items(F.Project).Count)
+                        Dim C = Items(F.Project).Last
                         Assert.Equal(Place(Snapped(F, 0, 40)) & "|True", Place(C.GetOrigin) & "|" & C.Selected)
                         Assert.Same(P.ToolTable.Tol(0), C.Tool)
                         Return C
@@ -361,7 +346,7 @@ Public Class MainWindowTests
         For Each Bad In {"0", "2000"}
             Assert.Equal(NotValid, Assert.Single(Typed(F.MnuLine, Bad)).Split("|"c).Last.Trim)
         Next
-        Assert.Equal(7, Items(F).Count)
+        Assert.Equal(7, Items(F.Project).Count)
 
         ' A rectangular workspace, added in the Workspaces dialog.
         UI.Answer = Function(D)
@@ -430,7 +415,7 @@ Public Class MainWindowTests
         ' Convert to lines: a step from 1 to 360 degrees; the circle's two half arcs become a line each at 360.
         Now = Pose(C)
         F.MnuCircle.PerformClick()
-        Dim Circle = Items(F).Last
+        Dim Circle = Items(F.Project).Last
         Dim Modes = Function() String.Join("", From K As Token In Circle.Tokens Skip 6 Select K.RunMode)
         Assert.Equal("033", Modes())
         For Each Bad In {"0", "361", "x"}
@@ -522,7 +507,7 @@ Public Class MainWindowTests
         F.MnuG18.PerformClick()
         Assert.Equal("ZXY True False -30 10", Plane())
         AxesLabels(F, "Z", "X", True)
-        ClickAt(F, 30, 10)
+        ClickAt(F.Project, 30, 10)
         Assert.True(C.Selected)
         F.MnuG19.PerformClick()
         Assert.Equal("ZYX False False 30 10", Plane())
@@ -548,16 +533,16 @@ Public Class MainWindowTests
                       End Function
         Assert.Equal("", Offered())
         F.MnuSelectAll.PerformClick()
-        UI.Mouse(F.Output, "MouseDown", PixelOf(F, -20, 15), MouseButtons.Right)
+        UI.Mouse(F.Output, "MouseDown", PixelOf(F.Project, -20, 15), MouseButtons.Right)
         Assert.Equal("Properties...,Move items here", Offered())
         F.MnuMoveItems.PerformClick()
         Dim Here = Snapped(F, -20, 15)
         Assert.Equal(Place(Here) & "," & Place(New PointF(Here.X + 10, Here.Y + 5)), Selected(F))
-        Assert.Equal(2, Items(F).Count)
-        ClickAt(F, -20, 15)
+        Assert.Equal(2, Items(F.Project).Count)
+        ClickAt(F.Project, -20, 15)
         Assert.Equal("Properties...,Move items here,Show item code...", Offered())
         F.MnuUndo.PerformClick()
-        Assert.Equal("30 0,40 5", String.Join(",", Items(F).Select(Function(I) Place(I.GetOrigin))))
+        Assert.Equal("30 0,40 5", String.Join(",", Items(F.Project).Select(Function(I) Place(I.GetOrigin))))
     End Sub
 #End Region
 End Class

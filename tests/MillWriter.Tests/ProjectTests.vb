@@ -2,17 +2,6 @@ Imports System.IO
 Imports System.Runtime.Serialization.Formatters.Binary
 
 Public Class ProjectTests
-    ''' <summary>The client pixel of Draw where a drawing point is painted at the project's view.</summary>
-    Private Shared Function PixelOf(ByVal P As Project, ByVal X As Single, ByVal Y As Single) As Point
-        Dim S As Double = P.GraphicScale / ScreenScale.g
-        Return New Point(CInt(P.Draw.ClientSize.Width / 2 + X * S), CInt(P.Draw.ClientSize.Height / 2 - Y * S))
-    End Function
-
-    Private Shared Sub ClickAt(ByVal P As Project, ByVal X As Single, ByVal Y As Single)
-        UI.Mouse(P.Draw, "MouseDown", PixelOf(P, X, Y))
-        UI.Mouse(P.Draw, "MouseUp", PixelOf(P, X, Y))
-    End Sub
-
     Private Shared Function Selected(ByVal P As Project) As String
         Return String.Join(",", From S As Stringa In P.Stringhe From C As Carattere In S.Car Where C.Selected Select C.GetOrigin.X)
     End Function
