@@ -55,11 +55,6 @@ Public Class Project
     Public SortPreserveTool As Boolean = True
     Public SortLowIdToHighId As Boolean = True
 
-    ' GraphicScale is kept within the 1% to 3000% that ScrollAndZoom accepts, so GDI+ never
-    ' overflows while painting.
-    Private Const MIN_SCALE As Single = 0.01
-    Private Const MAX_SCALE As Single = 30
-
     Private MyForm As Form
     Private WithEvents MyDraw As PictureBox
     Private MyState As State
@@ -129,19 +124,17 @@ Public Class Project
             Return MyStringhe
         End Get
         Set(ByVal value As ArrayList)
-            MyStringhe = If(value, New ArrayList)
+            MyStringhe = value
             MyOverlapItems.Clear()
             RaiseEvent SelChange()
+            RaiseEvent OverlapItems(False)
         End Set
     End Property
 
-    Public Property ToolTable As Tools
+    Public ReadOnly Property ToolTable As Tools
         Get
             Return MyToolTable
         End Get
-        Set(ByVal value As Tools)
-            If value IsNot Nothing Then MyToolTable = value
-        End Set
     End Property
 
     Public Property PrimaryAxes As String
@@ -185,7 +178,10 @@ Public Class Project
         Set(ByVal value As Boolean)
             If value = MyInvertX Then Exit Property
             MyInvertX = value
-            For Each C As Carattere In AllItems()
+            ' The clipboard too, so that a later Paste reads like the items already there.
+            Dim Items As ArrayList = AllItems()
+            Items.AddRange(ItemsOf(ClipboardItems))
+            For Each C As Carattere In Items
                 C.MirrorX()
                 C.UpdatePath()
             Next
@@ -201,7 +197,10 @@ Public Class Project
         Set(ByVal value As Boolean)
             If value = MyInvertY Then Exit Property
             MyInvertY = value
-            For Each C As Carattere In AllItems()
+            ' The clipboard too, so that a later Paste reads like the items already there.
+            Dim Items As ArrayList = AllItems()
+            Items.AddRange(ItemsOf(ClipboardItems))
+            For Each C As Carattere In Items
                 C.MirrorY()
                 C.UpdatePath()
             Next
@@ -226,8 +225,6 @@ Public Class Project
             Return MyGraphicScale
         End Get
         Set(ByVal value As Single)
-            If Single.IsNaN(value) Then Exit Property
-            value = Math.Max(MIN_SCALE, Math.Min(MAX_SCALE, value))
             If value = MyGraphicScale Then Exit Property
             MyGraphicScale = value
             RaiseEvent ScaleChange(value)
@@ -279,7 +276,11 @@ Public Class Project
     ''' </summary>
     Private Function ViewMatrix() As Matrix
         Dim S As Single = MyGraphicScale * PixelsPerMm
-        Return New Matrix(If(MyInvertX, -S, S), 0, 0, If(MyInvertY, S, -S), _
+        Dim SX As Single = S
+        Dim SY As Single = -S
+        If MyInvertX Then SX = -S
+        If MyInvertY Then SY = S
+        Return New Matrix(SX, 0, 0, SY, _
                           MyDraw.ClientSize.Width / 2.0F + MyGraphicHShift * S, _
                           MyDraw.ClientSize.Height / 2.0F + MyGraphicVShift * S)
     End Function
@@ -328,21 +329,29 @@ Public Class Project
         Next
 
         Dim PenWidth As Single = 1 / G.DpiX
-        Using PenBounds As New Pen(Color.FromArgb(Alpha, 110, 110, 110), PenWidth), _
-              PenRapid As New Pen(Color.FromArgb(Alpha, 255, 255, 0), PenWidth), _
-              PenPath As New Pen(Color.FromArgb(Alpha, 0, 255, 0), PenWidth)
+        Dim PenBounds As New Pen(Color.FromArgb(Alpha, 110, 110, 110), PenWidth)
+        Dim PenRapid As New Pen(Color.FromArgb(Alpha, 255, 255, 0), PenWidth)
+        Dim PenPath As New Pen(Color.FromArgb(Alpha, 0, 255, 0), PenWidth)
+        Try
             For Each Str As Stringa In MyStringhe
                 Str.Draw(G, PenBounds, PenRapid, PenPath, PenPath, PenPath, ShowRapid, ShowBorders, False, Alpha, ShowModes, ShowHideTool)
             Next
-        End Using
+        Finally
+            PenBounds.Dispose()
+            PenRapid.Dispose()
+            PenPath.Dispose()
+        End Try
 
         If Dragging Then
             G.ResetTransform()
             G.SmoothingMode = SmoothingMode.None
-            Using PenBand As New Pen(Color.White)
+            Dim PenBand As New Pen(Color.White)
+            Try
                 PenBand.DashStyle = DashStyle.Dash
                 G.DrawRectangle(PenBand, BandRect)
-            End Using
+            Finally
+                PenBand.Dispose()
+            End Try
         End If
     End Sub
 
@@ -383,13 +392,16 @@ Public Class Project
 
     Public ReadOnly Property IsOutputEmpty As Boolean
         Get
-            Return Not AllItems().Any(AddressOf IsActive)
+            For Each C As Carattere In AllItems()
+                If IsActive(C) Then Return False
+            Next
+            Return True
         End Get
     End Property
 
     Public Function GetSingleSelectedItem() As Carattere
-        Dim Items As List(Of Carattere) = SelectedItems()
-        If Items.Count = 1 Then Return Items(0)
+        Dim Items As ArrayList = SelectedItems()
+        If Items.Count = 1 Then Return CType(Items(0), Carattere)
         Return Nothing
     End Function
 
@@ -415,12 +427,17 @@ Public Class Project
         Refresh()
     End Sub
 
-    Private Function AllItems() As List(Of Carattere)
-        Dim Items As New List(Of Carattere)
-        For Each Str As Stringa In MyStringhe
-            For Each C As Carattere In Str.Car
-                Items.Add(C)
-            Next
+    Private Function AllItems() As ArrayList
+        Return ItemsOf(MyStringhe)
+    End Function
+
+    ''' <summary>
+    ''' The Carattere of every Stringa in Strings.
+    ''' </summary>
+    Private Shared Function ItemsOf(ByVal Strings As ArrayList) As ArrayList
+        Dim Items As New ArrayList
+        For Each Str As Stringa In Strings
+            Items.AddRange(Str.Car)
         Next
         Return Items
     End Function
@@ -428,8 +445,12 @@ Public Class Project
     ''' <summary>
     ''' Carattere.Selected is always False for an inactive tool.
     ''' </summary>
-    Private Function SelectedItems() As List(Of Carattere)
-        Return AllItems().Where(Function(C) C.Selected).ToList()
+    Private Function SelectedItems() As ArrayList
+        Dim Items As New ArrayList
+        For Each C As Carattere In AllItems()
+            If C.Selected Then Items.Add(C)
+        Next
+        Return Items
     End Function
 
     Private Shared Function IsActive(ByVal C As Carattere) As Boolean
@@ -467,37 +488,38 @@ Public Class Project
     End Sub
 
     ''' <summary>
-    ''' With Ctrl held, a click toggles the item under the pointer and a rubber band adds to the
-    ''' selection instead of replacing it.
+    ''' A click or a rubber band replaces the selection.
     ''' </summary>
     Private Sub MyDraw_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyDraw.MouseUp
         If e.Button <> MouseButtons.Left OrElse Not LeftDown Then Exit Sub
         LeftDown = False
-        Dim Additive As Boolean = (Control.ModifierKeys And Keys.Control) = Keys.Control
         If Dragging Then
             Dragging = False
-            SelectInRect(BandRect, Additive)
+            SelectInRect(BandRect)
         Else
-            SelectAtMouse(Additive)
+            SelectAtMouse()
         End If
     End Sub
 
-    Private Sub SelectInRect(ByVal Rect As Rectangle, ByVal Additive As Boolean)
-        Dim Found As New List(Of Carattere)
-        Using G As Graphics = ViewGraphics()
+    Private Sub SelectInRect(ByVal Rect As Rectangle)
+        Dim Found As New ArrayList
+        Dim G As Graphics = ViewGraphics()
+        Try
             For Each Str As Stringa In MyStringhe
-                Dim Hits As New List(Of Carattere)
+                Dim Hits As New ArrayList
                 For Each C As Carattere In Str.Car
                     If C.IsOriginInRect(MyDraw, G, Rect) Then Hits.Add(C)
                 Next
                 If SelectAllString AndAlso Hits.Count > 0 Then
-                    Found.AddRange(Str.Car.Cast(Of Carattere))
+                    Found.AddRange(Str.Car)
                 Else
                     Found.AddRange(Hits)
                 End If
             Next
-        End Using
-        If Not Additive Then ClearSelection()
+        Finally
+            G.Dispose()
+        End Try
+        ClearSelection()
         For Each C As Carattere In Found
             C.Selected = True
         Next
@@ -509,10 +531,11 @@ Public Class Project
     ''' Selects the item under the pointer painted last, that is on top; the others under it go to
     ''' Overlap_Items for the Overlap window.
     ''' </summary>
-    Private Sub SelectAtMouse(ByVal Additive As Boolean)
+    Private Sub SelectAtMouse()
         Dim Hits As New ArrayList
         Dim Owner As Stringa = Nothing
-        Using G As Graphics = ViewGraphics()
+        Dim G As Graphics = ViewGraphics()
+        Try
             For Each Str As Stringa In MyStringhe
                 For Each C As Carattere In Str.Car
                     If C.IsMouseOnRegion(MyDraw, G) Then
@@ -521,18 +544,18 @@ Public Class Project
                     End If
                 Next
             Next
-        End Using
+        Finally
+            G.Dispose()
+        End Try
 
-        If Not Additive Then ClearSelection()
+        ClearSelection()
         If Hits.Count > 0 Then
-            Dim TopItem As Carattere = CType(Hits(Hits.Count - 1), Carattere)
-            Dim NewValue As Boolean = Not (Additive AndAlso TopItem.Selected)
             If SelectAllString Then
                 For Each C As Carattere In Owner.Car
-                    C.Selected = NewValue
+                    C.Selected = True
                 Next
             Else
-                TopItem.Selected = NewValue
+                CType(Hits(Hits.Count - 1), Carattere).Selected = True
             End If
         End If
 
@@ -636,6 +659,7 @@ Public Class Project
         MyOverlapItems.Clear()
         RaiseEvent SelChange()
         Refresh()
+        RaiseEvent OverlapItems(False)
     End Sub
 
     ''' <summary>
@@ -643,7 +667,11 @@ Public Class Project
     ''' own origin.
     ''' </summary>
     Public Sub Rotate(ByVal Alpha As Single, ByVal Point As Object)
-        EditSelection(Sub(C) C.Rotate(Alpha, Point), True)
+        Dim Items As ArrayList = StartEdit(True)
+        For Each C As Carattere In Items
+            C.Rotate(Alpha, Point)
+        Next
+        EndEdit(Items)
     End Sub
 
     ''' <summary>
@@ -651,27 +679,35 @@ Public Class Project
     ''' the primary axis (X = 0).
     ''' </summary>
     Public Sub SwapX(ByVal Mirror As Boolean)
-        EditSelection(Sub(C)
-                          If Mirror Then
-                              C.MirrorX()
-                          Else
-                              C.FlipX()
-                          End If
-                      End Sub, True)
+        Dim Items As ArrayList = StartEdit(True)
+        For Each C As Carattere In Items
+            If Mirror Then
+                C.MirrorX()
+            Else
+                C.FlipX()
+            End If
+        Next
+        EndEdit(Items)
     End Sub
 
     Public Sub SwapY(ByVal Mirror As Boolean)
-        EditSelection(Sub(C)
-                          If Mirror Then
-                              C.MirrorY()
-                          Else
-                              C.FlipY()
-                          End If
-                      End Sub, True)
+        Dim Items As ArrayList = StartEdit(True)
+        For Each C As Carattere In Items
+            If Mirror Then
+                C.MirrorY()
+            Else
+                C.FlipY()
+            End If
+        Next
+        EndEdit(Items)
     End Sub
 
     Public Sub ConvertToLines(ByVal StepAngle As Single)
-        EditSelection(Sub(C) C.ConvertToLine(StepAngle), True)
+        Dim Items As ArrayList = StartEdit(True)
+        For Each C As Carattere In Items
+            C.ConvertToLine(StepAngle)
+        Next
+        EndEdit(Items)
     End Sub
 
     ''' <summary>
@@ -679,11 +715,13 @@ Public Class Project
     ''' afterwards.
     ''' </summary>
     Public Sub DeformAspectRatio(ByVal WidthPercent As Single, ByVal StepAngle As Single)
-        EditSelection(Sub(C)
-                          Dim Origin As PointF = C.GetOrigin
-                          C.DeformAspectRatio(WidthPercent, StepAngle)
-                          C.SetOrigin(Origin)
-                      End Sub, True)
+        Dim Items As ArrayList = StartEdit(True)
+        For Each C As Carattere In Items
+            Dim Origin As PointF = C.GetOrigin
+            C.DeformAspectRatio(WidthPercent, StepAngle)
+            C.SetOrigin(Origin)
+        Next
+        EndEdit(Items)
     End Sub
 
     ''' <summary>
@@ -691,18 +729,27 @@ Public Class Project
     ''' No undo state is kept for these small steps.
     ''' </summary>
     Public Sub Shift()
-        EditSelection(Sub(C)
-                          C.ShiftX(HShift)
-                          C.ShiftY(VShift)
-                      End Sub, False)
+        Dim Items As ArrayList = StartEdit(False)
+        For Each C As Carattere In Items
+            C.ShiftX(HShift)
+            C.ShiftY(VShift)
+        Next
+        EndEdit(Items)
     End Sub
 
-    Private Sub EditSelection(ByVal Edit As Action(Of Carattere), ByVal SaveState As Boolean)
-        Dim Items As List(Of Carattere) = SelectedItems()
+    ''' <summary>
+    ''' The selected items; when there are some and SaveState is set, the undo state is saved
+    ''' before they change.
+    ''' </summary>
+    Private Function StartEdit(ByVal SaveState As Boolean) As ArrayList
+        Dim Items As ArrayList = SelectedItems()
+        If Items.Count > 0 And SaveState Then SaveUndo()
+        Return Items
+    End Function
+
+    Private Sub EndEdit(ByVal Items As ArrayList)
         If Items.Count = 0 Then Exit Sub
-        If SaveState Then SaveUndo()
         For Each C As Carattere In Items
-            Edit(C)
             C.UpdatePath()
         Next
         ' Properties shows origin, size and angle of the selection, so it is told to read them again.
@@ -719,7 +766,8 @@ Public Class Project
     ''' no such entry.
     ''' </summary>
     Private Function FindTool(ByVal T As Tool) As Tool
-        Dim ID As Integer = If(T Is Nothing, 0, T.ID)
+        Dim ID As Integer = 0
+        If T IsNot Nothing Then ID = T.ID
         For Each Entry As Tool In MyToolTable.Tol
             If Entry.ID = ID Then Return Entry
         Next
@@ -744,8 +792,16 @@ Public Class Project
 
         Dim Order As New ComplexComparer((Not SortUptoDown) Xor MyInvertY, (Not SortLeftToRight) Xor MyInvertX, _
                                          SortPreserveTool, SortLowIdToHighId)
-        ' OrderBy is stable, so items the comparer finds equal keep their insertion order.
-        Return New ArrayList(Items.Cast(Of Object).OrderBy(Function(O) O, Comparer(Of Object).Create(AddressOf Order.Compare)).ToList())
+        ' An insertion sort, so items the comparer finds equal keep their insertion order.
+        Dim Sorted As New ArrayList
+        For Each C As Carattere In Items
+            Dim I As Integer = Sorted.Count
+            While I > 0 AndAlso Order.Compare(Sorted(I - 1), C) > 0
+                I -= 1
+            End While
+            Sorted.Insert(I, C)
+        Next
+        Return Sorted
     End Function
 
     ''' <summary>
@@ -765,10 +821,11 @@ Public Class Project
     ''' </summary>
     Public Function Format(ByVal Value As Single, ByVal StringFormat As String, ByVal Culture As String) As String
         Dim Formatter As SolvaRo.Format
+        If Culture Is Nothing Then Culture = ""
         If String.IsNullOrEmpty(StringFormat) Then
-            Formatter = New SolvaRo.Format(, If(Culture, ""))
+            Formatter = New SolvaRo.Format(, Culture)
         Else
-            Formatter = New SolvaRo.Format(StringFormat, If(Culture, ""))
+            Formatter = New SolvaRo.Format(StringFormat, Culture)
         End If
         Return CStr(Formatter.Format(CDbl(Value)))
     End Function
@@ -780,18 +837,15 @@ Public Class Project
     Public Function Load(ByVal Filename As String) As Boolean
         Dim Data As ProjectFile
         Try
-            Using FS As New FileStream(Filename, FileMode.Open, FileAccess.Read)
+            Dim FS As New FileStream(Filename, FileMode.Open, FileAccess.Read)
+            Try
                 Dim BF As New BinaryFormatter()
                 Data = TryCast(BF.Deserialize(FS), ProjectFile)
-            End Using
+            Finally
+                FS.Close()
+            End Try
             If Data Is Nothing Then Throw New InvalidDataException("Not a project file.")
             If Data.Stringhe Is Nothing Then Data.Stringhe = New ArrayList
-            For Each Str As Object In Data.Stringhe
-                If Not TypeOf Str Is Stringa OrElse CType(Str, Stringa).Car Is Nothing Then Throw New InvalidDataException("Invalid string in project.")
-                For Each C As Object In CType(Str, Stringa).Car
-                    If Not TypeOf C Is Carattere OrElse CType(C, Carattere).Tokens.Count = 0 Then Throw New InvalidDataException("Invalid item in project.")
-                Next
-            Next
         Catch ex As Exception
             MsgBox("Unable to open the project " & Filename & ControlChars.CrLf & ex.Message, MsgBoxStyle.Exclamation)
             Return False
@@ -799,7 +853,8 @@ Public Class Project
 
         If Data.ToolTable IsNot Nothing AndAlso Data.ToolTable.Tol IsNot Nothing Then MyToolTable = Data.ToolTable
         MyStringhe = Data.Stringhe
-        WorkSets = If(Data.WorkSets, New ArrayList)
+        WorkSets = Data.WorkSets
+        If WorkSets Is Nothing Then WorkSets = New ArrayList
         If Data.MachineName IsNot Nothing Then MachineName = Data.MachineName
         If Data.PrimaryAxes IsNot Nothing Then MyPrimaryAxes = Data.PrimaryAxes
         If Data.SecondaryAxes IsNot Nothing Then MySecondaryAxes = Data.SecondaryAxes
@@ -818,6 +873,7 @@ Public Class Project
         RaiseEvent LabelChange()
         RaiseEvent SelChange()
         Refresh()
+        RaiseEvent OverlapItems(False)
         Return True
     End Function
 

@@ -38,10 +38,6 @@ Partial Public Class Explorer
         OpenFile(e.Node)
     End Sub
 
-    Private Sub MachineTree_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MachineTree.KeyDown
-        If e.KeyCode = Keys.Enter Then OpenFile(MachineTree.SelectedNode)
-    End Sub
-
     ''' <summary>
     ''' Only file nodes can be renamed; a machine folder keeps its name.
     ''' </summary>

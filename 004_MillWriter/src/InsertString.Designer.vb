@@ -22,11 +22,6 @@ Partial Class InsertString
     Friend WithEvents TxtHeight As System.Windows.Forms.TextBox
     Friend WithEvents LblTool As System.Windows.Forms.Label
     Friend WithEvents ToolsList As System.Windows.Forms.ComboBox
-    Friend WithEvents Origin As System.Windows.Forms.GroupBox
-    Friend WithEvents LblOriginSecondary As System.Windows.Forms.Label
-    Friend WithEvents TxtOriginSecondary As System.Windows.Forms.TextBox
-    Friend WithEvents LblOriginPrimary As System.Windows.Forms.Label
-    Friend WithEvents TxtOriginPrimary As System.Windows.Forms.TextBox
     Friend WithEvents BtnInsert As System.Windows.Forms.Button
     Friend WithEvents BtnScrollAndZoom As System.Windows.Forms.Button
     Friend WithEvents BtnClose As System.Windows.Forms.Button
@@ -44,16 +39,10 @@ Partial Class InsertString
         Me.TxtHeight = New System.Windows.Forms.TextBox
         Me.LblTool = New System.Windows.Forms.Label
         Me.ToolsList = New System.Windows.Forms.ComboBox
-        Me.Origin = New System.Windows.Forms.GroupBox
-        Me.LblOriginSecondary = New System.Windows.Forms.Label
-        Me.TxtOriginSecondary = New System.Windows.Forms.TextBox
-        Me.LblOriginPrimary = New System.Windows.Forms.Label
-        Me.TxtOriginPrimary = New System.Windows.Forms.TextBox
         Me.BtnInsert = New System.Windows.Forms.Button
         Me.BtnScrollAndZoom = New System.Windows.Forms.Button
         Me.BtnClose = New System.Windows.Forms.Button
         Me.Language = New System.Windows.Forms.ListBox
-        Me.Origin.SuspendLayout()
         Me.SuspendLayout()
         '
         'LblFont
@@ -115,74 +104,33 @@ Partial Class InsertString
         Me.ToolsList.Size = New System.Drawing.Size(210, 21)
         Me.ToolsList.TabIndex = 3
         '
-        'Origin
-        '
-        Me.Origin.Controls.Add(Me.LblOriginSecondary)
-        Me.Origin.Controls.Add(Me.TxtOriginSecondary)
-        Me.Origin.Controls.Add(Me.LblOriginPrimary)
-        Me.Origin.Controls.Add(Me.TxtOriginPrimary)
-        Me.Origin.Location = New System.Drawing.Point(12, 134)
-        Me.Origin.Name = "Origin"
-        Me.Origin.Size = New System.Drawing.Size(306, 54)
-        Me.Origin.TabIndex = 4
-        Me.Origin.TabStop = False
-        Me.Origin.Text = "Origin (left empty: at the last mouse point)"
-        '
-        'LblOriginSecondary
-        '
-        Me.LblOriginSecondary.Location = New System.Drawing.Point(10, 25)
-        Me.LblOriginSecondary.Name = "LblOriginSecondary"
-        Me.LblOriginSecondary.Size = New System.Drawing.Size(30, 16)
-        Me.LblOriginSecondary.Text = "X"
-        '
-        'TxtOriginSecondary
-        '
-        Me.TxtOriginSecondary.Location = New System.Drawing.Point(44, 22)
-        Me.TxtOriginSecondary.Name = "TxtOriginSecondary"
-        Me.TxtOriginSecondary.Size = New System.Drawing.Size(90, 20)
-        Me.TxtOriginSecondary.TabIndex = 0
-        '
-        'LblOriginPrimary
-        '
-        Me.LblOriginPrimary.Location = New System.Drawing.Point(160, 25)
-        Me.LblOriginPrimary.Name = "LblOriginPrimary"
-        Me.LblOriginPrimary.Size = New System.Drawing.Size(30, 16)
-        Me.LblOriginPrimary.Text = "Y"
-        '
-        'TxtOriginPrimary
-        '
-        Me.TxtOriginPrimary.Location = New System.Drawing.Point(194, 22)
-        Me.TxtOriginPrimary.Name = "TxtOriginPrimary"
-        Me.TxtOriginPrimary.Size = New System.Drawing.Size(90, 20)
-        Me.TxtOriginPrimary.TabIndex = 1
-        '
         'BtnInsert
         '
-        Me.BtnInsert.Location = New System.Drawing.Point(12, 200)
+        Me.BtnInsert.Location = New System.Drawing.Point(12, 140)
         Me.BtnInsert.Name = "BtnInsert"
         Me.BtnInsert.Size = New System.Drawing.Size(90, 26)
-        Me.BtnInsert.TabIndex = 5
+        Me.BtnInsert.TabIndex = 4
         Me.BtnInsert.Text = "Insert"
         '
         'BtnScrollAndZoom
         '
-        Me.BtnScrollAndZoom.Location = New System.Drawing.Point(110, 200)
+        Me.BtnScrollAndZoom.Location = New System.Drawing.Point(110, 140)
         Me.BtnScrollAndZoom.Name = "BtnScrollAndZoom"
         Me.BtnScrollAndZoom.Size = New System.Drawing.Size(110, 26)
-        Me.BtnScrollAndZoom.TabIndex = 6
+        Me.BtnScrollAndZoom.TabIndex = 5
         Me.BtnScrollAndZoom.Text = "Scroll and zoom"
         '
         'BtnClose
         '
-        Me.BtnClose.Location = New System.Drawing.Point(228, 200)
+        Me.BtnClose.Location = New System.Drawing.Point(228, 140)
         Me.BtnClose.Name = "BtnClose"
         Me.BtnClose.Size = New System.Drawing.Size(90, 26)
-        Me.BtnClose.TabIndex = 7
+        Me.BtnClose.TabIndex = 6
         Me.BtnClose.Text = "Close"
         '
         'Language
         '
-        Me.Language.Items.AddRange(New Object() {"Please choose a font and a tool.", "The height must be a number greater than 0 and not over 1000.", "The origin must be two numbers, or both fields left empty.", "The font has no character for: ", "Unable to read the font "})
+        Me.Language.Items.AddRange(New Object() {"Please choose a font and a tool.", "The height must be a number greater than 0 and not over 1000.", "The font has no character for: ", "Unable to read the font "})
         Me.Language.Location = New System.Drawing.Point(0, 0)
         Me.Language.Name = "Language"
         Me.Language.Size = New System.Drawing.Size(10, 10)
@@ -192,7 +140,7 @@ Partial Class InsertString
         '
         Me.AcceptButton = Me.BtnInsert
         Me.CancelButton = Me.BtnClose
-        Me.ClientSize = New System.Drawing.Size(330, 238)
+        Me.ClientSize = New System.Drawing.Size(330, 178)
         Me.Controls.Add(Me.LblFont)
         Me.Controls.Add(Me.FontList)
         Me.Controls.Add(Me.LblText)
@@ -201,7 +149,6 @@ Partial Class InsertString
         Me.Controls.Add(Me.TxtHeight)
         Me.Controls.Add(Me.LblTool)
         Me.Controls.Add(Me.ToolsList)
-        Me.Controls.Add(Me.Origin)
         Me.Controls.Add(Me.BtnInsert)
         Me.Controls.Add(Me.BtnScrollAndZoom)
         Me.Controls.Add(Me.BtnClose)
@@ -214,7 +161,6 @@ Partial Class InsertString
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Insert text"
         Me.TopMost = True
-        Me.Origin.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

@@ -58,8 +58,6 @@ Public Class InsertString
         Next
         ToolsList.SelectedItem = Chosen
         If ToolsList.SelectedIndex < 0 AndAlso ToolsList.Items.Count > 0 Then ToolsList.SelectedIndex = 0
-        LblOriginSecondary.Text = Project.SecondaryAxes
-        LblOriginPrimary.Text = Project.PrimaryAxes
     End Sub
 
     Private Sub InsertString_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
@@ -78,8 +76,9 @@ Public Class InsertString
     End Sub
 
     ''' <summary>
-    ''' Language holds the messages: 0 no font or tool, 1 a bad height, 2 a bad origin, 3 characters
-    ''' the font lacks, 4 an unreadable font.
+    ''' Language holds the messages: 0 no font or tool, 1 a bad height, 2 characters the font lacks,
+    ''' 3 an unreadable font. The text goes where Paste puts it, at the last mouse point over the
+    ''' drawing.
     ''' </summary>
     Private Sub BtnInsert_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnInsert.Click
         If FontList.SelectedIndex < 0 Or ToolsList.SelectedIndex < 0 Then
@@ -93,19 +92,12 @@ Public Class InsertString
             MsgBox(Language.Items(1), MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        ' Both origin fields empty: the text goes where Paste puts it, at the last mouse point over the
-        ' drawing.
-        Dim Place As Boolean = TxtOriginSecondary.Text.Trim <> "" Or TxtOriginPrimary.Text.Trim <> ""
-        If Place AndAlso Not (Input_Validate.IsNumber(TxtOriginSecondary.Text) And Input_Validate.IsNumber(TxtOriginPrimary.Text)) Then
-            MsgBox(Language.Items(2), MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
 
         Dim Glyphs As SolvaRo.Stringa
         Try
             Glyphs = New SolvaRo.Stringa(AppDomain.CurrentDomain.BaseDirectory & "Fonts\" & FontList.Text & ".bin")
         Catch ex As Exception
-            MsgBox(Language.Items(4) & FontList.Text & ControlChars.CrLf & ex.Message, MsgBoxStyle.Exclamation)
+            MsgBox(Language.Items(3) & FontList.Text & ControlChars.CrLf & ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 
@@ -133,15 +125,8 @@ Public Class InsertString
             Next
             Project.Copy(Str)
             Project.Paste(True)
-            If Place Then
-                ' The pasted text is the selection; its first character's origin goes to the typed point.
-                Dim First As SolvaRo.Carattere = Project.Stringhe(Project.Stringhe.Count - 1).Car(0)
-                Project.HShift = Convert.ToSingle(TxtOriginSecondary.Text) - First.GetOX
-                Project.VShift = Convert.ToSingle(TxtOriginPrimary.Text) - First.GetOY
-                Project.Shift()
-            End If
         End If
-        If Missing <> "" Then MsgBox(Language.Items(3) & Missing, MsgBoxStyle.Exclamation)
+        If Missing <> "" Then MsgBox(Language.Items(2) & Missing, MsgBoxStyle.Exclamation)
     End Sub
 
 End Class

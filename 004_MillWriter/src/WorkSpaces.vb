@@ -4,21 +4,14 @@
 ''' </summary>
 Public Class WorkSpaces
 
-    ''' <summary>
-    ''' Must be set before Load; the parameterless constructor leaves it Nothing.
-    ''' </summary>
     Public Project As SolvaRo.Project
 
-    Public Sub New()
+    Public Sub New(ByVal Project As SolvaRo.Project)
         MyBase.New()
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
 
-    End Sub
-
-    Public Sub New(ByVal Project As SolvaRo.Project)
-        Me.New()
         Me.Project = Project
     End Sub
 

@@ -113,12 +113,24 @@ Partial Public Class NewMachineWizard
         Panel003.Visible = (Page = 3)
         Panel004.Visible = (Page = 4)
         BtnBack.Enabled = (Page > 1)
-        BtnNext.Text = Language.Items(If(Page = 4, 1, 0))
+        If Page = 4 Then
+            BtnNext.Text = Language.Items(1)
+        Else
+            BtnNext.Text = Language.Items(0)
+        End If
         RaiseEvent PageChange(Page)
     End Sub
 
     Private Function Labels() As String()
         Return New String() {TxtPrimary.Text.Trim, TxtSecondary.Text.Trim, TxtSlave.Text.Trim}
+    End Function
+
+    ''' <summary>
+    ''' The three labels are filled in and differ from each other.
+    ''' </summary>
+    Private Function LabelsAreValid() As Boolean
+        Dim L() As String = Labels()
+        Return L(0) <> "" And L(1) <> "" And L(2) <> "" And L(0) <> L(1) And L(0) <> L(2) And L(1) <> L(2)
     End Function
 
     Private Function ConfigName() As String
@@ -147,7 +159,7 @@ Partial Public Class NewMachineWizard
             Refused = 4
         ElseIf CurrentPage = 3 AndAlso IO.Directory.Exists(MachinesPath & MachineName.Text.Trim) Then
             Refused = 5
-        ElseIf CurrentPage = 3 AndAlso LabelsBox.Enabled AndAlso (Labels.Contains("") Or Labels.Distinct.Count < 3) Then
+        ElseIf CurrentPage = 3 AndAlso LabelsBox.Enabled AndAlso Not LabelsAreValid() Then
             Refused = 6
         ElseIf CurrentPage = 3 AndAlso LabelsBox.Enabled AndAlso Not IsValidFileName(TxtConfigName.Text) Then
             Refused = 10
@@ -196,9 +208,12 @@ Partial Public Class NewMachineWizard
     End Function
 
     Private Function Template(ByVal Name As String) As String
-        Using Reader As New IO.StreamReader(GetType(NewMachineWizard).Assembly.GetManifestResourceStream(Name))
+        Dim Reader As New IO.StreamReader(GetType(NewMachineWizard).Assembly.GetManifestResourceStream(Name))
+        Try
             Return Reader.ReadToEnd
-        End Using
+        Finally
+            Reader.Close()
+        End Try
     End Function
 
     ''' <summary>
@@ -212,9 +227,10 @@ Partial Public Class NewMachineWizard
         If OldConfig <> "" AndAlso OldConfig <> ConfigName() AndAlso IO.File.Exists(Folder & OldConfig) Then
             IO.File.Move(Folder & OldConfig, Folder & ConfigName())
         End If
-        Text = Regex.Replace(Text, """[^""]+\.ini""", Function(M As Match) """" & ConfigName() & """", RegexOptions.IgnoreCase)
-        Text = Regex.Replace(Text, "[{][{][^;]+[;][^;]+[;][^;]+[}][}]", Function(M As Match) "{{" & String.Join("; ", Labels) & "}}")
-        Text = Regex.Replace(Text, "ValidCombination\(""[^""]*"", *""[^""]*"", *""[^""]*""\)", Function(M As Match) "ValidCombination(""" & String.Join(""", """, Labels) & """)")
+        ' "$" doubled: the replacements are plain text.
+        Text = Regex.Replace(Text, """[^""]+\.ini""", ("""" & ConfigName() & """").Replace("$", "$$"), RegexOptions.IgnoreCase)
+        Text = Regex.Replace(Text, "[{][{][^;]+[;][^;]+[;][^;]+[}][}]", ("{{" & String.Join("; ", Labels) & "}}").Replace("$", "$$"))
+        Text = Regex.Replace(Text, "ValidCombination\(""[^""]*"", *""[^""]*"", *""[^""]*""\)", ("ValidCombination(""" & String.Join(""", """, Labels) & """)").Replace("$", "$$"))
         IO.File.WriteAllText(Script, Text)
     End Sub
 End Class

@@ -1,8 +1,7 @@
 // Stand-in for the Windows command shell (Cmd.exe), which DxfConvert starts as
 //   Cmd.exe /C Dtog.exe "<dxf>" "<temp1>" <key> <0|1>  >"<temp3>"
-// It runs the command after /C: the program, found in the current folder, this folder or
-// the PATH, gets the remaining arguments; "> file" ("1> file", ">> file" to append) sends its
-// standard output to the file as it comes. The exit code is the program's, or 1 when no such
+// It runs the command after /C: the program, found in the current folder or this folder, gets
+// the remaining arguments; "> file" sends its standard output to the file as it comes. The exit code is the program's, or 1 when no such
 // program is found (the real shell gives 9009, which a one-byte exit code here cannot hold).
 using System;
 using System.Collections.Generic;
@@ -25,15 +24,12 @@ static class Cmd
         // Mono hands the words over already split and unquoted: >"x" arrives as >x.
         var words = new List<string>();
         string target = null;
-        bool append = false;
         for (int i = c + 1; i < args.Length; i++)
         {
             string w = args[i];
-            if (w.StartsWith("1>")) w = w.Substring(1);
             if (w.StartsWith(">"))
             {
-                append = w.StartsWith(">>");
-                target = w.TrimStart('>');
+                target = w.Substring(1);
                 if (target == "" && i + 1 < args.Length) target = args[++i];
             }
             else words.Add(w);
@@ -42,7 +38,7 @@ static class Cmd
         // The shell opens the output file before the program runs, so it exists even on failure.
         FileStream output = null;
         if (target != null)
-            output = new FileStream(target, append ? FileMode.Append : FileMode.Create, FileAccess.Write, FileShare.ReadWrite);
+            output = new FileStream(target, FileMode.Create, FileAccess.Write, FileShare.ReadWrite);
         try
         {
             string program = Find(words[0]);
@@ -81,13 +77,11 @@ static class Cmd
         }
     }
 
-    // The current folder first, as the real shell searches, then this program's folder, then PATH.
+    // The current folder first, as the real shell searches, then this program's folder.
     static string Find(string name)
     {
         if (Path.IsPathRooted(name)) return File.Exists(name) ? name : null;
-        var folders = new List<string> { Environment.CurrentDirectory, AppDomain.CurrentDomain.BaseDirectory };
-        folders.AddRange((Environment.GetEnvironmentVariable("PATH") ?? "").Split(Path.PathSeparator));
-        foreach (string folder in folders.Where(f => f != ""))
+        foreach (string folder in new[] { Environment.CurrentDirectory, AppDomain.CurrentDomain.BaseDirectory })
         {
             string file = Path.Combine(folder, name);
             if (File.Exists(file)) return Path.GetFullPath(file);

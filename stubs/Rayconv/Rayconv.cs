@@ -11,7 +11,7 @@
 // it cannot read or one with no piece.
 //
 // Piece list: plain text, one piece a line, fields split by spaces, numbers with a dot, Y upwards;
-// blank lines and lines starting with ';' are skipped.
+// blank lines are skipped.
 //   L x1 y1 x2 y2            a line from (x1, y1) to (x2, y2)
 //   A cx cy r start sweep    an arc about (cx, cy) with radius r, from the angle start (degrees from
 //                            the X axis) through sweep degrees: counter-clockwise when positive,
@@ -40,7 +40,7 @@ static class Rayconv
         {
             foreach (string line in File.ReadAllLines(args[0]).Select(l => l.Trim()))
             {
-                if (line == "" || line.StartsWith(";")) continue;
+                if (line == "") continue;
                 string[] w = line.Split((char[])null, StringSplitOptions.RemoveEmptyEntries);
                 double[] f = w.Skip(1).Select(s => double.Parse(s, NumberStyles.Float, Dot)).ToArray();
                 if (!((w[0] == "L" || w[0] == "A") && f.Length == (w[0] == "L" ? 4 : 5)))

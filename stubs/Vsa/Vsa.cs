@@ -6,13 +6,12 @@ namespace Microsoft.Vsa
 {
     public enum VsaItemType { Reference = 0, AppGlobal = 1, Code = 2 }
 
-    public enum VsaItemFlag { None = 0, Module = 1, Class = 2 }
+    public enum VsaItemFlag { None = 0, Class = 2 }
 
     /// <summary>Error codes, valued as in the original engine (HRESULTs 0x80133xxx).</summary>
     public enum VsaError
     {
         EngineNotInitialized = unchecked((int)0x8013300D),
-        EngineClosed = unchecked((int)0x80133011),
         EngineNotCompiled = unchecked((int)0x80133013),
         EventSourceInvalid = unchecked((int)0x8013301D),
         GlobalInstanceInvalid = unchecked((int)0x8013301F),
@@ -20,7 +19,6 @@ namespace Microsoft.Vsa
         ItemTypeNotSupported = unchecked((int)0x80133029),
         RootMonikerNotSet = unchecked((int)0x80133050),
         SiteNotSet = unchecked((int)0x80133055),
-        InternalCompilerError = unchecked((int)0x80133058),
     }
 
     [Serializable]
@@ -28,17 +26,8 @@ namespace Microsoft.Vsa
     {
         public VsaException(VsaError error) : base("VSA error 0x" + ((int)error).ToString("X8") + " (" + error + ")")
         {
-            ErrorCode = error;
             HResult = (int)error;
         }
-
-        public VsaException(VsaError error, string message) : base(message)
-        {
-            ErrorCode = error;
-            HResult = (int)error;
-        }
-
-        public VsaError ErrorCode { get; }
     }
 
     public interface IVsaSite
@@ -54,13 +43,6 @@ namespace Microsoft.Vsa
     {
         int Line { get; }
         string LineText { get; }
-        int StartColumn { get; }
-        int EndColumn { get; }
-        string Description { get; }
-        int Number { get; }
-        int Severity { get; }
-        IVsaItem SourceItem { get; }
-        string SourceMoniker { get; }
     }
 
     public interface IVsaItem
@@ -86,7 +68,6 @@ namespace Microsoft.Vsa
 
     public interface IVsaItems : System.Collections.IEnumerable
     {
-        int Count { get; }
         IVsaItem this[string name] { get; }
         IVsaItem CreateItem(string name, VsaItemType itemType, VsaItemFlag itemFlag);
     }

@@ -51,16 +51,16 @@ namespace Microsoft.VisualBasic.Vsa
             Assembly = null;
 
             var parseOptions = new VisualBasicParseOptions(LanguageVersion.Latest);
-            var trees = new Dictionary<SyntaxTree, IVsaItem>();
+            var trees = new List<SyntaxTree>();
             foreach (var code in items.OfType<CodeItem>())
-                trees[Parse(code.SourceText ?? "", parseOptions, code.Name)] = code;
+                trees.Add(Parse(code.SourceText ?? "", parseOptions, code.Name));
             var globals = items.OfType<GlobalItem>().ToList();
             if (globals.Count > 0)
             {
                 var src = "Public Module " + GlobalsModule + "\r\n" + string.Concat(globals.Select(g =>
                     "    Public " + g.Name + " As " + (g.TypeString.StartsWith("Global.", StringComparison.OrdinalIgnoreCase) ? "" : "Global.") + g.TypeString + "\r\n"))
                     + "End Module\r\n";
-                trees[Parse(src, parseOptions, GlobalsModule)] = null;
+                trees.Add(Parse(src, parseOptions, GlobalsModule));
             }
 
             var references = new List<MetadataReference>();
@@ -86,11 +86,11 @@ namespace Microsoft.VisualBasic.Vsa
                                                   "System.Drawing", "System.Windows.Forms", "System.IO"),
                 optionStrict: OptionStrict.Off, optionInfer: true, optionExplicit: true, optionCompareText: false,
                 optimizationLevel: GenerateDebugInfo ? OptimizationLevel.Debug : OptimizationLevel.Release);
-            var compilation = VisualBasicCompilation.Create("VsaScript_" + Guid.NewGuid().ToString("N"), trees.Keys, references, compileOptions);
+            var compilation = VisualBasicCompilation.Create("VsaScript_" + Guid.NewGuid().ToString("N"), trees, references, compileOptions);
 
             bool carryOn = true;
             foreach (var name in missing)
-                carryOn = carryOn && Site.OnCompilerError(new Error(0, "", 0, 0, "Reference '" + name + "' could not be found.", 0, null));
+                carryOn = carryOn && Site.OnCompilerError(new Error(0, "Reference '" + name + "' could not be found."));
             using (var pe = new MemoryStream())
             using (var pdb = new MemoryStream())
             {
@@ -100,17 +100,14 @@ namespace Microsoft.VisualBasic.Vsa
                 foreach (var d in result.Diagnostics.Where(d => d.Severity == DiagnosticSeverity.Error))
                 {
                     if (!carryOn) break;
-                    var span = d.Location.GetLineSpan();
-                    int line = 0; string text = ""; IVsaItem item = null;
+                    int line = 0; string text = "";
                     if (d.Location.IsInSource)
                     {
-                        trees.TryGetValue(d.Location.SourceTree, out item);
-                        line = span.StartLinePosition.Line + 1;
+                        line = d.Location.GetLineSpan().StartLinePosition.Line + 1;
                         var lines = d.Location.SourceTree.GetText().Lines;
-                        if (span.StartLinePosition.Line < lines.Count) text = lines[span.StartLinePosition.Line].ToString();
+                        if (line <= lines.Count) text = lines[line - 1].ToString();
                     }
-                    carryOn = Site.OnCompilerError(new Error(line, text, span.StartLinePosition.Character + 1,
-                        span.EndLinePosition.Character + 1, d.Id + ": " + d.GetMessage(), ParseNumber(d.Id), item));
+                    carryOn = Site.OnCompilerError(new Error(line, text));
                 }
                 if (!result.Success || missing.Count > 0) return false;
                 try { Assembly = GenerateDebugInfo ? Assembly.Load(pe.ToArray(), pdb.ToArray()) : Assembly.Load(pe.ToArray()); }
@@ -177,12 +174,6 @@ namespace Microsoft.VisualBasic.Vsa
         private static SyntaxTree Parse(string source, VisualBasicParseOptions options, string path) =>
             VisualBasicSyntaxTree.ParseText(SourceText.From(source, System.Text.Encoding.UTF8), options, path);
 
-        private static int ParseNumber(string id)
-        {
-            int.TryParse(new string(id.Where(char.IsDigit).ToArray()), out var n);
-            return n;
-        }
-
         // An assembly loaded from bytes has no folder to probe, so its references outside
         // ApplicationBase are found through the paths it was compiled against.
         private static readonly Dictionary<string, string> ReferencePaths = InstallResolver();
@@ -230,7 +221,6 @@ namespace Microsoft.VisualBasic.Vsa
         private sealed class ItemList : IVsaItems
         {
             private readonly List<IVsaItem> list = new List<IVsaItem>();
-            public int Count => list.Count;
             public IVsaItem this[string name] => list.FirstOrDefault(i => string.Equals(i.Name, name, StringComparison.OrdinalIgnoreCase));
             public IEnumerator GetEnumerator() => list.GetEnumerator();
             public IEnumerable<T> OfType<T>() => list.OfType<T>();
@@ -253,20 +243,9 @@ namespace Microsoft.VisualBasic.Vsa
 
         private sealed class Error : IVsaError
         {
-            public Error(int line, string lineText, int startColumn, int endColumn, string description, int number, IVsaItem item)
-            {
-                Line = line; LineText = lineText; StartColumn = startColumn; EndColumn = endColumn;
-                Description = description; Number = number; SourceItem = item;
-            }
+            public Error(int line, string lineText) { Line = line; LineText = lineText; }
             public int Line { get; }
             public string LineText { get; }
-            public int StartColumn { get; }
-            public int EndColumn { get; }
-            public string Description { get; }
-            public int Number { get; }
-            public int Severity => 0;
-            public IVsaItem SourceItem { get; }
-            public string SourceMoniker => SourceItem?.Name ?? "";
         }
     }
 }

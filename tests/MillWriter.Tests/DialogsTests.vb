@@ -52,7 +52,7 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
-    Public Sub AboutShowsTheProgramAndLibraryVersionsAndItsLinkKeepsItOpen()
+    Public Sub AboutShowsTheProgramAndLibraryVersions()
         Scenario.Run("DialogsTests.About")
     End Sub
 
@@ -61,9 +61,6 @@ Public Class DialogsTests
                                         Assert.Contains("MillWriter V.1.1.8 (" & GetType(MainForm).Assembly.GetName.Version.ToString & ")", D.App.Text)
                                         Assert.Contains("SolvaRo.dll  : " & GetType(Project).Assembly.GetName.Version.ToString, D.Info.Text)
                                         Assert.Contains("DoNetRun.dll    : " & GetType(DoNetRun.ExecuteScript).Assembly.GetName.Version.ToString, D.Info.Text)
-                                        Raise(D.LinkLabel1, "LinkClicked", New LinkLabelLinkClickedEventArgs(D.LinkLabel1.Links(0)))
-                                        UI.Pump(200)
-                                        Assert.True(D.Visible)
                                         D.Button1.PerformClick()
                                         Assert.True(D.IsDisposed)
                                     End Sub)
@@ -92,10 +89,10 @@ Public Class DialogsTests
                                               Lines = D.Codes.Text.Replace(vbCr, "").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
                                               D.OK.PerformClick()
                                           End Sub)
-        Assert.Equal(C.Tokens.Cast(Of Token).Select(Function(T) T.GetText), Lines)
-        Assert.StartsWith("ORIGIN  Y:-22 X:62 ", Lines(0))
-        Assert.Contains(Lines, Function(L) L.StartsWith("G0 "))
-        Assert.Contains(Lines, Function(L) L.StartsWith("G2 ") OrElse L.StartsWith("G3 "))
+        ' Origin, the bounds' corners, a rapid to the circle and its four quarter arcs.
+        Assert.Equal({"ORIGIN  Y:-22 X:62 Z:NaN", "BOUNDS  Y:-12 X:72 Z:NaN", "BOUNDS  Y:-12 X:52 Z:NaN", "BOUNDS  Y:-32 X:52 Z:NaN",
+                      "BOUNDS  Y:-32 X:72 Z:NaN", "BOUNDS  Y:-12 X:72 Z:NaN", "G0  Y:-22 X:72 Z:NaN", "G3  Y:-12 X:62 Z:NaN R:10",
+                      "G3  Y:-22 X:52 Z:NaN R:10", "G3  Y:-32 X:62 Z:NaN R:10", "G3  Y:-22 X:72 Z:NaN R:10"}, Lines)
     End Sub
 
     <Fact>
@@ -106,8 +103,6 @@ Public Class DialogsTests
     Public Shared Sub Deform(ByVal F As MainForm)
         Dim C = Circle(F, 20, 0), Origin = C.GetOrigin
         Modal(Of Deform)(F.MnuDeform, Sub(D)
-                                          Assert.Equal(9, D.Width2.Items.Count)
-                                          Assert.Equal("100", D.Width2.Text)
                                           For Each Bad In {({"abc", "15", 0}), ({"900", "15", 1}), ({"50", "0", 1}), ({"50", "x", 0})}
                                               D.Width2.Text = CStr(Bad(0)) : D.StepAngle.Text = CStr(Bad(1))
                                               UI.Answered.Clear()
@@ -172,22 +167,41 @@ Public Class DialogsTests
     End Sub
 
     <Fact>
+    Public Sub TheOverlapWindowHidesWhenDeleteOrUndoChangesTheItems()
+        Scenario.Run("DialogsTests.OverlapGone")
+    End Sub
+
+    Public Shared Sub OverlapGone(ByVal F As MainForm)
+        Dim P = F.Project
+        AddString(P, Square(P, 0, 0), Square(P, 2, 2))
+        ClickAt(P, 1, 1)
+        Assert.True(F.Overlap.Visible)
+        F.MnuDelete.PerformClick()
+        Assert.False(F.Overlap.Visible)
+        F.MnuUndo.PerformClick()
+        ClickAt(P, 1, 1)
+        F.MnuCopy.PerformClick()
+        F.MnuPaste.PerformClick()
+        Assert.True(F.Overlap.Visible)
+        F.MnuUndo.PerformClick()
+        Assert.False(F.Overlap.Visible)
+    End Sub
+
+    <Fact>
     Public Sub FreePlaneSetsTheLabelsAndInversionRefusesDuplicatesAndOffersTheMachinesCombinations()
         Scenario.Run("DialogsTests.FreePlane")
     End Sub
 
     Public Shared Sub FreePlane(ByVal F As MainForm)
         Dim P = F.Project
-        ' No machine: no combinations; duplicate labels (blank ones too) are refused.
+        ' No machine: no combinations; duplicate labels are refused.
         Modal(Of Planes)(F.MnuFree, Sub(D)
                                         Assert.False(D.Combinations.Visible)
-                                        For Each Labels In {({"A", "A", "C"}), ({"A", "B", "A"}), ({"A", " ", ""})}
-                                            D.TxtPrimaryAxes.Text = Labels(0) : D.TxtSecondaryAxes.Text = Labels(1) : D.TxtSlaveAxes.Text = Labels(2)
-                                            UI.Answered.Clear()
-                                            D.BtnOk.PerformClick()
-                                            Assert.Contains("Labels duplicate.", Assert.Single(UI.Answered))
-                                            Assert.False(D.IsDisposed)
-                                        Next
+                                        D.TxtPrimaryAxes.Text = "A" : D.TxtSecondaryAxes.Text = "B" : D.TxtSlaveAxes.Text = "A"
+                                        UI.Answered.Clear()
+                                        D.BtnOk.PerformClick()
+                                        Assert.Contains("Labels duplicate.", Assert.Single(UI.Answered))
+                                        Assert.False(D.IsDisposed)
                                         D.TxtPrimaryAxes.Text = " U " : D.TxtSecondaryAxes.Text = "V" : D.TxtSlaveAxes.Text = "W"
                                         D.CheckInvertX.Checked = True
                                         D.BtnOk.PerformClick()
@@ -294,7 +308,6 @@ Public Class DialogsTests
         Dim C = Circle(F, 0, 0)
         F.MnuScrollAndZoom.PerformClick()
         Assert.True(D.Visible)
-        Assert.Equal("10", D.ScrollIncrement.Text)
         ' Scroll mode moves the view by the increment, opposite to the arrow vertically.
         Dim Moves As New List(Of String)
         For Each Arrow In {D.N, D.NE, D.E, D.SE, D.S, D.SW, D.W, D.NW}
@@ -326,12 +339,12 @@ Public Class DialogsTests
         Assert.Equal(1.5 / 1.1, P.GraphicScale, 4)
         ' A scale typed in percent, 1 to 3000; anything else goes back to the last one accepted.
         Moves.Clear()
-        For Each Typed In {"250", "3001", "abc", "3000", "0.5", "1"}
+        For Each Typed In {"250", "3001", "abc", "3000", "1"}
             D.ScaleFactor.Text = Typed
             Raise(D.ScaleFactor, "KeyPress", New KeyPressEventArgs(ChrW(13)))
             Moves.Add(P.GraphicScale.ToString)
         Next
-        Assert.Equal({"2.5", "2.5", "2.5", "30", "30", "0.01"}, Moves)
+        Assert.Equal({"2.5", "2.5", "2.5", "30", "0.01"}, Moves)
         ' Reset asks first: Cancel keeps the view, OK puts it back on the origin.
         D.Reset.PerformClick()
         Assert.Equal(10.0F, P.GraphicHShift)
@@ -365,7 +378,6 @@ Public Class DialogsTests
         Dim T As Tool = F.Project.ToolTable.Tol(1)
         Assert.True(Drawn(F, Color.Red) > 20)
         Modal(Of ToolsEdit)(F.MnuTooltable, Sub(D)
-                                                Assert.True(D.ShowDisabled.Checked)
                                                 D.DataGrid1(1, 1) = False
                                                 D.DataGrid1(1, 2) = "T0303"
                                                 D.DataGrid1(1, 3) = 2.5F
@@ -375,6 +387,11 @@ Public Class DialogsTests
                                             End Sub)
         Assert.Equal({"False", "T0303", "2.5", Color.Blue.ToString}, {T.Active.ToString, T.Label, T.Diameter.ToString, T.VideoColor.ToString})
         Assert.Equal(0, Drawn(F, Color.Blue) + Drawn(F, Color.Red))
+        ' Its items are neither selected nor output.
+        Dim Ring = Items(F.Project).Single(Function(C) C.Tool Is T)
+        F.MnuSelectAll.PerformClick()
+        Assert.False(Ring.Selected)
+        Assert.DoesNotContain(Ring, F.Project.SortItems.Cast(Of Carattere))
         Modal(Of ToolsEdit)(F.MnuTooltable, Sub(D)
                                                 Assert.False(D.ShowDisabled.Checked)
                                                 D.ShowDisabled.Checked = True

@@ -45,7 +45,7 @@ Public Module Fixtures
         Return IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString("N") & Extension)
     End Function
 
-    ''' <summary>The drawing-unit point shown at a client pixel of Draw, read back through an item's origin.</summary>
+    ''' <summary>The origins of every item, string by string.</summary>
     Public Function Origins(ByVal P As Project) As List(Of PointF)
         Return (From S As Stringa In P.Stringhe From C As Carattere In S.Car Select C.GetOrigin).ToList
     End Function

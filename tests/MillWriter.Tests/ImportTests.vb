@@ -20,12 +20,6 @@ Public Class ImportTests
             "G{0} {1:0.##},{2:0.##}{3}", T.RunMode, T.X - O.X, T.Y - O.Y, If(T.RunMode > 1, " R" & Math.Round(T.R, 2), ""))))
     End Function
 
-    ''' <summary>The mouse over the drawing point (X, Y): where Paste puts a new item's origin.</summary>
-    Private Shared Sub MouseAt(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single)
-        Dim S As Double = F.Project.GraphicScale / ScreenScale.g
-        UI.Mouse(F.Output, "MouseMove", New Point(CInt(F.Output.ClientSize.Width / 2 + X * S), CInt(F.Output.ClientSize.Height / 2 - Y * S)))
-    End Sub
-
     ''' <summary>Pumps until Done or Seconds pass.</summary>
     Private Shared Function WaitFor(ByVal Done As Func(Of Boolean), Optional ByVal Seconds As Integer = 30) As Boolean
         Dim Until = Date.Now.AddSeconds(Seconds)
@@ -92,7 +86,7 @@ Public Class ImportTests
         Dim Line = Function(X1 As Integer, Y1 As Integer, X2 As Integer, Y2 As Integer) {"0", "LINE", "10", CStr(X1), "20", CStr(Y1), "11", CStr(X2), "21", CStr(Y2)}
         Dim Name = Dxf(Line(0, 0, 40, 0).Concat(Line(40, 0, 40, 20)).Concat(Line(40, 20, 0, 20)).Concat(Line(0, 20, 0, 0)).Concat(
                        {"0", "ARC", "10", "20", "20", "20", "40", "10", "50", "0", "51", "180"}).ToArray)
-        MouseAt(F, 30, 10)
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 30, 10))
         Dim Output As String = Nothing
         Dim Log = Import(F, Name, Sub(D)
                                       D.Start.PerformClick()

@@ -115,7 +115,7 @@ Public Class MachinesTests
     ' ---- Issue 3 ----
 
     <Fact>
-    Public Sub NewMachineWizardAddsAMachineThatIsListedOffersItsLabelsAndGenerates()
+    Public Sub NewMachineWizardAddsAMachineThatIsListedTakesItsLabelsAndGenerates()
         RunMaking("NewMachine", "Machines/Test Mill")
     End Sub
 
@@ -132,15 +132,8 @@ Public Class MachinesTests
         Assert.Equal({"Mill.ini", "Test Mill.vb"}, Names(Folder))
         Check(F, "Test Mill")
 
-        ' Custom plane offers the machine's labels; choosing them sets the project's axes.
-        WithDialog(Of Planes)(F.MnuFree, Sub(P)
-            Assert.Equal({"A B C"}, P.Combinations.Items.Cast(Of String))
-            P.Combinations.SelectedIndex = -1
-            P.Combinations.SelectedIndex = 0
-            P.BtnOk.PerformClick()
-        End Sub)
-        Assert.Equal("ABC", F.Project.PrimaryAxes & F.Project.SecondaryAxes & F.Project.SlaveAxes)
-
+        ' The machine takes the labels typed in the wizard.
+        F.Project.PrimaryAxes = "A" : F.Project.SecondaryAxes = "B" : F.Project.SlaveAxes = "C"
         AddString(F.Project, Square(F.Project, 20, 30))
         Generate(F)
         Assert.Contains("ISO program written to", UI.Answered.Last)
@@ -199,8 +192,7 @@ Public Class MachinesTests
             Fill(W)
             Assert.Contains("Choose whether to create a new machine or to clone one.", UI.Answered.Last)
             Fill(W, "MachineCreate", "")
-            For Each Case_ In {"A/B|The machine name is not valid", "A:B|The machine name is not valid",
-                               "Standard|A machine with this name already exists"}
+            For Each Case_ In {"A/B|The machine name is not valid", "Standard|A machine with this name already exists"}
                 Fill(W, "MachineName", Case_.Split("|"c)(0))
                 Assert.Contains(Case_.Split("|"c)(1), UI.Answered.Last)
             Next
@@ -221,7 +213,7 @@ Public Class MachinesTests
             Assert.Equal(4, W.CurrentPage)
             UI.Click(W, "Cancel")
         End Sub)
-        Assert.Equal(7, UI.Answered.Count)
+        Assert.Equal(6, UI.Answered.Count)
         Assert.False(Directory.Exists(Bin & "Machines/Mill"))
     End Sub
 

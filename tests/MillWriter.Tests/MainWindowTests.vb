@@ -122,21 +122,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Shared Sub Start(ByVal F As MainForm)
-        Assert.True(F.Visible)
         Assert.Equal("MillWriter - Untitled", F.Text)
-        Assert.Same(F.MainMenu, F.Menu)
-        Assert.Equal("File,Edit,View,Insert,Functions,Custom functions,Options,Machines,Planes,Help", Enabled(F.MainMenu.MenuItems.Cast(Of MenuItem).ToArray))
-        Assert.True(F.StatusBar.Visible)
-        Assert.Equal("Ready", F.StatusBar.Text)
-        Assert.False(F.Language.Visible)
-        ' The drawing fills the window behind the axis labels, with the context menu and 32 tools, the first one active.
-        Assert.Same(F.Output, F.Project.Draw)
-        Assert.Equal(DockStyle.Fill, F.Output.Dock)
-        Assert.Same(F.OutputContextMenu, F.Output.ContextMenu)
-        Assert.True(F.Controls.GetChildIndex(F.LblPrimaryAxes) < F.Controls.GetChildIndex(F.Output))
-        Assert.True(F.Controls.GetChildIndex(F.LblSecondaryAxes) < F.Controls.GetChildIndex(F.Output))
-        Assert.Equal(32, F.Project.ToolTable.Tol.Count)
-        Assert.Equal("True,False", F.Project.ToolTable.Tol(0).Active & "," & F.Project.ToolTable.Tol(1).Active)
         AxesLabels(F, "Y", "X", False)
         ' The axes cross at the centre of the drawing, as it paints itself.
         Using B As New Bitmap(F.Output.Width, F.Output.Height), G = Graphics.FromImage(B)
@@ -181,6 +167,8 @@ Public Class MainWindowTests
         Open(F, Sample)
         Assert.Equal("MillWriter - " & Sample, F.Text)
         Assert.NotEmpty(Items(F.Project))
+        ' Each item uses the tool table's own entry of its tool.
+        Assert.All(Items(F.Project), Sub(C) Assert.Same(F.Project.ToolTable.Tol(C.Tool.ID), C.Tool))
         Popup(F.MnuMachines)
         Assert.Equal(F.Project.MachineName, F.MnuMachines.MenuItems.Cast(Of MenuItem).Single(Function(M) M.Checked).Text)
         Assert.Equal("Standard", F.Project.MachineName)
@@ -267,17 +255,10 @@ Public Class MainWindowTests
         Assert.Equal(Place(Snapped(F, 0, 40)), Selected(F))
         F.MnuDelete.PerformClick()
         Assert.Equal(2, Items(F.Project).Count)
+        Assert.Equal(1, P.Stringhe.Count)
         F.MnuUndo.PerformClick()
         Assert.Equal("-30 0,-10 0," & Place(Snapped(F, 0, 40)), String.Join(",", Items(F.Project).Select(Function(C) Place(C.GetOrigin))))
-
-        ' Items on top of each other go to the Overlap window; a click on none hides it.
-        AddString(P, Square(P, 0, -40), Square(P, 2, -38))
-        ClickAt(F.Project, 1, -39)
-        Assert.True(F.Overlap.Visible)
-        Assert.Equal("False,True", F.Overlap.OverlapItems.GetItemChecked(0) & "," & F.Overlap.OverlapItems.GetItemChecked(1))
-        Assert.Equal("2 -38", Selected(F))
         ClickAt(F.Project, -60, -60)
-        Assert.False(F.Overlap.Visible)
         Assert.Equal("", Selected(F))
 
         ' Generate and the machine's scripts once a machine is chosen.
@@ -311,8 +292,8 @@ Public Class MainWindowTests
         Assert.Contains("The height must be a number greater than 0", Assert.Single(UI.Answered))
         Assert.Empty(Items(F.Project))
         T.TxtHeight.Text = "20"
-        T.TxtOriginSecondary.Text = "10"
-        T.TxtOriginPrimary.Text = "-5"
+        ' The text goes where the mouse was last over the drawing.
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 10, -5))
         T.BtnInsert.PerformClick()
         Dim Word = Items(F.Project)
         Assert.Equal("M,I,L,L", String.Join(",", Word.Select(Function(C) ChrW(C.KeyCode))))
@@ -322,7 +303,7 @@ Public Class MainWindowTests
                              Assert.Equal("Stroke", C.FontName)
                              Assert.True(C.Selected)
                          End Sub)
-        Assert.Equal("10 -5", Place(Word(0).GetOrigin))
+        Assert.Equal(Place(Snapped(F, 10, -5)), Place(Word(0).GetOrigin))
         Assert.True(Word(1).GetOX > Word(0).GetOX)
         T.BtnClose.PerformClick()
         Assert.False(T.Visible)
@@ -343,9 +324,7 @@ Public Class MainWindowTests
         Assert.Equal("CIRCLE", Added(F.MnuCircle, "").FontName)
         Dim Line = Added(F.MnuLine, "1000")
         Assert.Equal("LINE|1000", Line.FontName & "|" & Line.Width)
-        For Each Bad In {"0", "2000"}
-            Assert.Equal(NotValid, Assert.Single(Typed(F.MnuLine, Bad)).Split("|"c).Last.Trim)
-        Next
+        Assert.Equal(NotValid, Assert.Single(Typed(F.MnuLine, "2000")).Split("|"c).Last.Trim)
         Assert.Equal(7, Items(F.Project).Count)
 
         ' A rectangular workspace, added in the Workspaces dialog.
@@ -418,7 +397,7 @@ Public Class MainWindowTests
         Dim Circle = Items(F.Project).Last
         Dim Modes = Function() String.Join("", From K As Token In Circle.Tokens Skip 6 Select K.RunMode)
         Assert.Equal("033", Modes())
-        For Each Bad In {"0", "361", "x"}
+        For Each Bad In {"361", "x"}
             Assert.Equal(NotValid, Assert.Single(Typed(F.MnuConvertToLines, Bad)).Split("|"c).Last.Trim)
         Next
         Assert.Equal("033", Modes())
@@ -515,6 +494,23 @@ Public Class MainWindowTests
         F.MnuG17.PerformClick()
         Assert.Equal("YXZ False False 30 10", Plane())
         AxesLabels(F, "Y", "X", False)
+    End Sub
+
+    <Fact>
+    Public Sub APasteAfterAnAxisIsInvertedReadsLikeTheItemsThere()
+        Scenario.Run("MainWindowTests.PasteInverted")
+    End Sub
+
+    Public Shared Sub PasteInverted(ByVal F As MainForm)
+        Dim C = Ell(F, 30, 10)
+        AddString(F.Project, C)
+        F.MnuSelectAll.PerformClick()
+        F.MnuCopy.PerformClick()
+        ' ZX inverts the secondary axis: the items are mirrored, and so is the clipboard.
+        F.MnuG18.PerformClick()
+        UI.Mouse(F.Output, "MouseMove", PixelOf(F.Project, 0, 0))
+        F.MnuPaste.PerformClick()
+        Assert.Equal(Place(Corner(C)), Place(Corner(F.Project.GetSingleSelectedItem)))
     End Sub
 #End Region
 

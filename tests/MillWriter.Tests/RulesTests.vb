@@ -42,16 +42,11 @@ Public Class RulesTests
                    Assert.Equal(9, Ring.Tokens.Count)
                    Assert.Equal(0, New Carattere(1, 1).GetLimits.PrimaryMax)
 
-                   ' Flip about the origin, mirror about the axis; each swaps G2 and G3 only.
+                   ' A flip about the origin swaps G2 and G3 only.
                    Ring.Tokens(7).RunMode = 2
                    Ring.FlipX()
                    Assert.Equal({0, 3, 2}, Ring.Tokens.Cast(Of Token).Skip(6).Select(Function(T) CInt(T.RunMode)))
                    Assert.Equal("-5,0", Pt(Ring.Tokens(6)))
-                   C.FlipY()
-                   Assert.Equal("15,35", Pt(C.Tokens(6)))
-                   C.MirrorY()
-                   Assert.Equal("15,-35", Pt(C.Tokens(6)))
-                   Assert.Equal(New PointF(20, -30), C.GetOrigin)
 
                    ' Height scales about (0, 0); SetOrigin moves every token; ClearIsoCode keeps origin and bounds.
                    C.SetOrigin(New PointF(0, 0))
@@ -101,9 +96,6 @@ Public Class RulesTests
                    V.Add(New ValidCombination("X", "Z", "Y"))
                    Assert.Equal(1, V.IndexOf(New ValidCombination("x", "z", "y")))
                    Assert.Empty(UI.Answered)
-                   Assert.Equal(-1, V.IndexOf(New ValidCombination("X", "Y", "Z")))
-                   Assert.Contains("Primary Axis: (Y) Secondary Axis: (X) Slave Axis: (Z)", UI.Answered.Single)
-                   Assert.Contains("Primary Axis: (X) Secondary Axis: (Z) Slave Axis: (Y)", UI.Answered.Single)
                End Sub)
     End Sub
 

@@ -26,13 +26,6 @@ Public Module Program
             Return 1
         End Try
     End Function
-
-    Private Sub Append(ByVal Output As Text.StringBuilder, ByVal Line As String)
-        If Line Is Nothing Then Exit Sub
-        SyncLock Output
-            Output.AppendLine(Line)
-        End SyncLock
-    End Sub
 End Module
 
 Public Module Scenario

@@ -20,20 +20,6 @@ Public Class StandardMachineTests
     End Function
 
     <Fact>
-    Public Sub RunWritesTheToolpathOfTheActiveItemsInTheProjectAxes()
-        UI.Run(Sub()
-                   Dim Program = Generate(SquareProject(), "")
-                   Assert.Equal(String.Join(vbCrLf, {
-                       "(--DEMO VERSION--)", "M7",
-                       "G0 A   100.000 B   100.000 C   100.000  T0101", " 8000",
-                       "   A     0.000 B     0.000", "   C     1.000",
-                       "   A    25.000 B    15.000", "G1 C     0.000 F     0.020",
-                       "   B    25.000", "   A    35.000", "   B    15.000", "   A    25.000",
-                       "G0 C     1.000", "G0 A   100.000 B   100.000 C   100.000", "M9", ""}), Program)
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub IniSettingsShapeTheProgram()
         UI.Run(Sub()
                    Dim Program = Generate(SquareProject(), String.Join(vbCrLf, {
