@@ -3,12 +3,12 @@
 ''' put in it. Call from UI.Run.
 ''' </summary>
 Public Module Fixtures
-    Public Function NewProject(Optional ByVal SelectAllString As Boolean = False) As Project
+    Public Function NewProject() As Project
         Dim F As New Form With {.ClientSize = New Size(400, 300), .StartPosition = FormStartPosition.Manual, .Location = New Point(0, 0)}
         Dim Draw As New PictureBox With {.Dock = DockStyle.Fill}
         F.Controls.Add(Draw)
         F.Show()
-        Dim P As New Project(F, Draw, New State(10), SelectAllString, 1)
+        Dim P As New Project(F, Draw, New State(10), False, 1)
         P.ToolTable.AddTool(New Tool(0.1, "T0101", 0, 1, 8000, Color.Green, "Default Tool", 0, True, 0.02))
         P.ToolTable.AddTool(New Tool(1, "T0202", -2, 3, 6000, Color.Red, "Second", 1, True, 0.05))
         For Each T As Tool In P.ToolTable.Tol
