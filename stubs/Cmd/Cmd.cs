@@ -1,8 +1,9 @@
 // Stand-in for the Windows command shell (Cmd.exe), which DxfConvert starts as
 //   Cmd.exe /C Dtog.exe "<dxf>" "<temp1>" <key> <0|1>  >"<temp3>"
 // It runs the command after /C: the program, found in the current folder or this folder, gets
-// the remaining arguments; "> file" sends its standard output to the file as it comes. The exit code is the program's, or 1 when no such
-// program is found (the real shell gives 9009, which a one-byte exit code here cannot hold).
+// the remaining arguments; "> file" sends its standard output to the file as it comes. The exit
+// code is the program's, or 1 when no such program is found (the real shell gives 9009, which a
+// one-byte exit code here cannot hold).
 using System;
 using System.Collections.Generic;
 using System.Diagnostics;
