@@ -178,15 +178,7 @@ Public Class Project
         Set(ByVal value As Boolean)
             If value = MyInvertX Then Exit Property
             MyInvertX = value
-            ' The clipboard too, so that a later Paste reads like the items already there.
-            Dim Items As ArrayList = AllItems()
-            Items.AddRange(ItemsOf(ClipboardItems))
-            For Each C As Carattere In Items
-                C.MirrorX()
-                C.UpdatePath()
-            Next
-            RaiseEvent LabelChange()
-            MyDraw.Invalidate()
+            MirrorAll(True)
         End Set
     End Property
 
@@ -197,17 +189,28 @@ Public Class Project
         Set(ByVal value As Boolean)
             If value = MyInvertY Then Exit Property
             MyInvertY = value
-            ' The clipboard too, so that a later Paste reads like the items already there.
-            Dim Items As ArrayList = AllItems()
-            Items.AddRange(ItemsOf(ClipboardItems))
-            For Each C As Carattere In Items
-                C.MirrorY()
-                C.UpdatePath()
-            Next
-            RaiseEvent LabelChange()
-            MyDraw.Invalidate()
+            MirrorAll(False)
         End Set
     End Property
+
+    ''' <summary>
+    ''' Mirrors every item about the primary axis (AboutX) or the secondary one, and the clipboard
+    ''' too, so that a later Paste reads like the items already there.
+    ''' </summary>
+    Private Sub MirrorAll(ByVal AboutX As Boolean)
+        Dim Items As ArrayList = AllItems()
+        Items.AddRange(ItemsOf(ClipboardItems))
+        For Each C As Carattere In Items
+            If AboutX Then
+                C.MirrorX()
+            Else
+                C.MirrorY()
+            End If
+            C.UpdatePath()
+        Next
+        RaiseEvent LabelChange()
+        MyDraw.Invalidate()
+    End Sub
 
     Public Sub SetStatus(ByVal Text As String)
         RaiseEvent Status(Text)
