@@ -16,8 +16,7 @@ Public Class Code
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        ' Disposing closes this window for good; it cannot be shown again.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Code_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -56,9 +56,9 @@ Public Class Deform
         End If
 
         ' Runs only after both fields pass their checks, so the project is never deformed with a
-        ' rejected value. Dispose then closes the dialog.
+        ' rejected value.
         Project.DeformAspectRatio(Width, Angle)
-        Dispose()
+        Close()
     End Sub
 
     Private Sub Deform_Load( _

@@ -965,6 +965,7 @@ Partial Public Class MainForm
 
         Dim Planes As New Planes(Project)
         Planes.ShowDialog()
+        SetAxesPos()
 
     End Sub
 

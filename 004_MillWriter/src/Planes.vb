@@ -29,7 +29,7 @@ Partial Public Class Planes
     Project.InvertY = CheckInvertY.Checked
     Project.InvertX = CheckInvertX.Checked
     Project.Refresh()
-    Me.Dispose()
+    Me.Close()
   End Sub
 
   Private Sub Planes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

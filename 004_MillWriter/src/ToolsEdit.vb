@@ -84,7 +84,7 @@ Partial Public Class ToolsEdit
     End Sub
 
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 

@@ -107,13 +107,13 @@ Public Class DialogsTests
                                               D.Width2.Text = CStr(Bad(0)) : D.StepAngle.Text = CStr(Bad(1))
                                               UI.Answered.Clear()
                                               D.BtnOk.PerformClick()
-                                              Assert.False(D.IsDisposed)
+                                              Assert.True(D.Visible)
                                               Assert.Contains(CStr(D.Language.Items(CInt(Bad(2)))), Assert.Single(UI.Answered))
                                           Next
                                           Assert.Equal(9, C.Tokens.Count)
                                           D.StepAngle.Text = "90"
                                           D.BtnOk.PerformClick()
-                                          Assert.True(D.IsDisposed)
+                                          Assert.False(D.Visible)
                                       End Sub)
         ' Each half circle became two lines; half the width, about the item's own origin.
         Assert.Equal({0, 0, 0, 0, 0, 0, 0, 1, 1, 1, 1}, C.Tokens.Cast(Of Token).Select(Function(T) If(T.RunMode = 1, 1, 0)))
@@ -201,12 +201,13 @@ Public Class DialogsTests
                                         UI.Answered.Clear()
                                         D.BtnOk.PerformClick()
                                         Assert.Contains("Labels duplicate.", Assert.Single(UI.Answered))
-                                        Assert.False(D.IsDisposed)
+                                        Assert.True(D.Visible)
                                         D.TxtPrimaryAxes.Text = " U " : D.TxtSecondaryAxes.Text = "V" : D.TxtSlaveAxes.Text = "W"
                                         D.CheckInvertX.Checked = True
                                         D.BtnOk.PerformClick()
                                     End Sub)
         Assert.Equal({"U", "V", "W"}, {P.PrimaryAxes, P.SecondaryAxes, P.SlaveAxes})
+        Assert.Equal("+ U (Prim) ", F.LblPrimaryAxes.Text)
         Assert.True(P.InvertX)
         Assert.False(P.InvertY)
         ' Machines > Standard: its script's {{Y; X; Z}} line is offered and fills the labels.
@@ -228,6 +229,42 @@ Public Class DialogsTests
         Assert.Equal({"Y", "X", "Z"}, {P.PrimaryAxes, P.SecondaryAxes, P.SlaveAxes})
         Assert.False(P.InvertX)
         Assert.True(P.InvertY)
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowTakesClicksAgainAfterCustomPlaneToolTableItemCodeAndDeform()
+        Scenario.Run("DialogsTests.ClicksAfterOk", "Projects/Sample.dw2")
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the drawing at (X, Y) with the X server's own pointer (xdotool): unlike UI.Mouse, this
+    ''' click reaches the item only while the window takes input.
+    ''' </summary>
+    Private Shared Sub PointerClick(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single)
+        Dim At = F.Project.Draw.PointToScreen(PixelOf(F.Project, X, Y))
+        Dim Xdo = Process.Start(New ProcessStartInfo("xdotool", "mousemove " & At.X & " " & At.Y & " click 1") With {.UseShellExecute = False})
+        While Not Xdo.HasExited
+            UI.Pump(50)
+        End While
+        UI.Pump(300)
+    End Sub
+
+    Public Shared Sub ClicksAfterOk(ByVal F As MainForm)
+        Dim Ring = Items(F.Project).Single(Function(C) C.FontName = "CIRCLE")
+        Dim Check = Sub(Dialog As String)
+                        ClickAt(F.Project, 0, -60)
+                        Assert.False(Ring.Selected)
+                        PointerClick(F, 62, -22)
+                        Assert.True(Ring.Selected, "the click after " & Dialog & " > OK selected nothing")
+                    End Sub
+        Modal(Of Planes)(F.MnuFree, Sub(D) D.BtnOk.PerformClick())
+        Check("Custom plane")
+        Modal(Of ToolsEdit)(F.MnuTooltable, Sub(D) D.BtnOk.PerformClick())
+        Check("Tool table")
+        Modal(Of Code)(F.MnuShowItemCode, Sub(D) D.OK.PerformClick())
+        Check("Show item code")
+        Modal(Of Deform)(F.MnuDeform, Sub(D) D.BtnOk.PerformClick())
+        Check("Deform")
     End Sub
 
     <Fact>
