@@ -6,12 +6,13 @@ Imports System.IO
 ''' scenario to run named in MW_SCENARIO and the command line as the user would give it.
 ''' </summary>
 Public Module Program
-    Public Function Main() As Integer
+    Public Sub Main()
         Dim Name = Environment.GetEnvironmentVariable("MW_SCENARIO").Split("."c)
         Dim Method = GetType(Program).Assembly.GetType("MillWriter.Tests." & Name(0)).GetMethod(Name(1))
         ' End (a bad file named on the command line, File > Exit) ends the process at once: the
         ' dialogs answered until then are still told.
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("DIALOGS: " & String.Join(" || ", UI.Answered))
+        Dim Code As Integer = 0
         Try
             UI.Run(Sub()
                        Dim F As New MainForm
@@ -20,12 +21,15 @@ Public Module Program
                        Method.Invoke(Nothing, New Object() {F})
                    End Sub)
             Console.WriteLine("SCENARIO PASSED")
-            Return 0
         Catch ex As Exception
             Console.WriteLine("SCENARIO FAILED: " & If(ex.InnerException, ex).ToString)
-            Return 1
+            Code = 1
         End Try
-    End Function
+        ' Returning from Main, Mono aborts the UI thread and waits for it to end; an abort that comes
+        ' while a window paints is caught by WinForms and lost, and the process never ends. Exit only
+        ' stops the other threads.
+        Environment.Exit(Code)
+    End Sub
 End Module
 
 Public Module Scenario

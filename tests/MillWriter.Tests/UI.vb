@@ -8,6 +8,9 @@ Imports System.Threading
 ''' </summary>
 Public Module UI
     Private Marshal As Control
+    Private Looper As Thread
+    ''' <summary>What ended the UI thread.</summary>
+    Private Broken As Exception
     Private ReadOnly Started As New ManualResetEvent(False)
 
     ''' <summary>Texts of the dialogs answered since the last Run started.</summary>
@@ -15,15 +18,30 @@ Public Module UI
     ''' <summary>Per dialog, what to do with it; Nothing closes it with Cancel.</summary>
     Public Answer As Func(Of Form, Boolean)
 
+    ''' <summary>
+    ''' Xvfb resets when its last client has gone and refuses connections meanwhile. System.Drawing
+    ''' opens and closes a connection just before WinForms opens its own, so on a display with no
+    ''' other client WinForms could be refused: a connection held for good is opened first.
+    ''' </summary>
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal Name As IntPtr) As IntPtr
+
     Private Sub Loop_()
-        Marshal = New Control
-        Marshal.CreateControl()
-        Dim H = Marshal.Handle
-        Dim T As New System.Windows.Forms.Timer With {.Interval = 150}
-        AddHandler T.Tick, AddressOf Tick
-        T.Start()
-        Started.Set()
-        Application.Run()
+        Try
+            XOpenDisplay(IntPtr.Zero)
+            Marshal = New Control
+            Marshal.CreateControl()
+            Dim H = Marshal.Handle
+            Dim T As New System.Windows.Forms.Timer With {.Interval = 150}
+            AddHandler T.Tick, AddressOf Tick
+            T.Start()
+            Started.Set()
+            Application.Run()
+        Catch ex As Exception
+            Broken = ex
+            Marshal = Nothing
+        Finally
+            Started.Set()
+        End Try
     End Sub
 
     ''' <summary>Closes every modal form (MsgBox, InputBox, ShowDialog) that Answer does not handle.</summary>
@@ -67,24 +85,29 @@ Public Module UI
 
     Public Sub Run(ByVal Work As Action)
         SyncLock Started
-            If Marshal Is Nothing Then
-                Dim Th As New Thread(AddressOf Loop_) With {.IsBackground = True}
-                Th.SetApartmentState(ApartmentState.STA)
-                Th.Start()
+            If Looper Is Nothing Then
+                Looper = New Thread(AddressOf Loop_) With {.IsBackground = True}
+                Looper.SetApartmentState(ApartmentState.STA)
+                Looper.Start()
                 Started.WaitOne()
             End If
         End SyncLock
+        If Marshal Is Nothing Then Throw New Exception("The UI thread has ended: " & Broken.Message, Broken)
         Answered.Clear()
         Dim Failure As Exception = Nothing
-        Marshal.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 Work()
-                                             Catch ex As Exception
-                                                 Failure = ex
-                                             Finally
-                                                 Answer = Nothing
-                                             End Try
-                                         End Sub))
+        Dim Done = Marshal.BeginInvoke(New MethodInvoker(Sub()
+                                                             Try
+                                                                 Work()
+                                                             Catch ex As Exception
+                                                                 Failure = ex
+                                                             Finally
+                                                                 Answer = Nothing
+                                                             End Try
+                                                         End Sub))
+        ' Waits only while the UI thread lives.
+        Do Until Done.AsyncWaitHandle.WaitOne(500)
+            If Not Looper.IsAlive Then Throw New Exception("The UI thread has ended.", Broken)
+        Loop
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
