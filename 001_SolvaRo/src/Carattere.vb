@@ -335,6 +335,13 @@ Public Class Carattere
     BoundsTypes = GraphBounds.PathData.Types
 
     Region = New Region(GraphBounds)
+    Region.Dispose()
+    GraphBounds.Dispose()
+    Path100.Dispose()
+    Path1.Dispose()
+    path2.Dispose()
+    path3.Dispose()
+    Return True
 
   End Function
 
@@ -463,11 +470,15 @@ Public Class Carattere
     CurrentRegion = New Region(ScaledRect)
 
     'Agiungo ed oppure la condizione del Tool 
-    If Tool Is Nothing Then
-      Return CurrentRegion.IsVisible(PointF)
-    Else
-      Return (CBool(Tool.Active)) AndAlso CurrentRegion.IsVisible(PointF)
-    End If
+    Try
+      If Tool Is Nothing Then
+        Return CurrentRegion.IsVisible(PointF)
+      Else
+        Return (CBool(Tool.Active)) AndAlso CurrentRegion.IsVisible(PointF)
+      End If
+    Finally
+      CurrentRegion.Dispose()
+    End Try
   End Function
 
   Private Function IsInRegion(ByVal X As Single, ByVal Y As Single) As Boolean
@@ -478,11 +489,16 @@ Public Class Carattere
     Region = New Region(GP)
 
     'Agiungo ed oppure la condizione del Tool 
-    If Tool Is Nothing Then
-      Return Region.IsVisible(X, Y)
-    Else
-      Return (CBool(Tool.Active)) AndAlso Region.IsVisible(X, Y)
-    End If
+    Try
+      If Tool Is Nothing Then
+        Return Region.IsVisible(X, Y)
+      Else
+        Return (CBool(Tool.Active)) AndAlso Region.IsVisible(X, Y)
+      End If
+    Finally
+      Region.Dispose()
+      GP.Dispose()
+    End Try
 
   End Function
 
@@ -530,11 +546,11 @@ Public Class Carattere
                   Optional ByVal ShowHideTool As Boolean = True)
     'disegna il percorso del char
 
-    Dim Path100Pen As Pen = New Pen(Color.Transparent)
-    Dim PathBoundsPen As Pen = New Pen(Color.Transparent)
-    Dim Path1Pen As Pen = New Pen(Color.Transparent)
-    Dim Path2Pen As Pen = New Pen(Color.Transparent)
-    Dim Path3Pen As Pen = New Pen(Color.Transparent)
+    Dim Path100Pen As Pen
+    Dim PathBoundsPen As Pen
+    Dim Path1Pen As Pen
+    Dim Path2Pen As Pen
+    Dim Path3Pen As Pen
 
     ' Pens are cloned so colour and width changes never reach the caller's pens; the clones are
     ' disposed at the end.
@@ -590,6 +606,7 @@ Public Class Carattere
         Dim GP As New GraphicsPath(BoundsPoints, BoundsTypes)
         Dim SolidBrush As New SolidBrush(Color.FromArgb(200, 255, 255, 0))
         Gr.FillPath(SolidBrush, GP)
+        SolidBrush.Dispose()
         GP.Dispose()
       End If
 

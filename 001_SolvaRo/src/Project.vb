@@ -843,6 +843,7 @@ Public Class Project
             Dim FS As New FileStream(Filename, FileMode.Open, FileAccess.Read)
             Try
                 Dim BF As New BinaryFormatter()
+                BF.Binder = New SavedTypesBinder
                 Data = TryCast(BF.Deserialize(FS), ProjectFile)
             Finally
                 FS.Close()

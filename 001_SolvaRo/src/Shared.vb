@@ -100,7 +100,7 @@ End Class
         Carattere.AddToken(New Token(3, Ray, 0, Ray, Single.NaN))
         Carattere.AddToken(New Token(3, 0, -Ray, Ray, Single.NaN))
         Carattere.AddToken(New Token(3, -Ray, 0, Ray, Single.NaN))
-        Carattere.AddToken(New Token(3, Ray, 0, Ray, Single.NaN))
+        Carattere.AddToken(New Token(3, 0, Ray, Ray, Single.NaN))
         Carattere.UpdatePath()
         Type = "Circle"
     End Sub
@@ -200,6 +200,7 @@ End Class
         Dim Car2 As Carattere
         Car2 = C.Clone
         Car.Add(Car2)
+        Return True
     End Function
 
 
@@ -224,6 +225,7 @@ End Class
                 Car2.Row = CurrentRow
                 Car2.UpdatePath()
                 Car.Add(Car2)
+                Return True
             Case StringType.VERTICAL_GCODE
                 MsgBox("Not implemeted")
             Case StringType.HOLES
@@ -236,6 +238,7 @@ End Class
     Public Function RemoveCar(ByVal Index As Integer) As Boolean
         If Index < 0 Or Index > Car.Count - 1 Then Return False
         Car.RemoveAt(Index)
+        Return True
     End Function
 
     Public Sub RemoveLastCar()
@@ -263,8 +266,12 @@ End Class
     Public Function Load(Path As String) As Boolean
         Dim FS As New FileStream(Path, FileMode.Open)
         Dim BF As New BinaryFormatter()
-        Car = BF.Deserialize(FS)
-        FS.Close()
+        BF.Binder = New SavedTypesBinder
+        Try
+            Car = BF.Deserialize(FS)
+        Finally
+            FS.Close()
+        End Try
     End Function
 
 
@@ -274,8 +281,11 @@ End Class
         Next
         Dim FS As New FileStream(Path, FileMode.Create)
         Dim BF As New BinaryFormatter()
-        BF.Serialize(FS, Car)
-        FS.Close()
+        Try
+            BF.Serialize(FS, Car)
+        Finally
+            FS.Close()
+        End Try
     End Function
 
     Public Sub Draw(ByVal Gr As System.Drawing.Graphics, ByVal P As System.Drawing.Pen)
@@ -528,4 +538,27 @@ End Class
         Tol.Clear()
 
     End Sub
+End Class
+
+''' <summary>
+''' Lets BinaryFormatter build only the types that drawing and project files hold: this library's
+''' own, ArrayList, PointF and Color. A file naming any other type fails to load.
+''' </summary>
+Public Class SavedTypesBinder
+    Inherits System.Runtime.Serialization.SerializationBinder
+
+    Public Overrides Function BindToType(ByVal AssemblyName As String, ByVal TypeName As String) As Type
+        If New System.Reflection.AssemblyName(AssemblyName).Name = GetType(SavedTypesBinder).Assembly.GetName.Name Then
+            Return GetType(SavedTypesBinder).Assembly.GetType(TypeName, True)
+        End If
+        Select Case TypeName
+            Case GetType(ArrayList).FullName
+                Return GetType(ArrayList)
+            Case GetType(PointF).FullName
+                Return GetType(PointF)
+            Case GetType(Color).FullName
+                Return GetType(Color)
+        End Select
+        Throw New System.Runtime.Serialization.SerializationException("A saved file cannot hold the type " & TypeName & ".")
+    End Function
 End Class

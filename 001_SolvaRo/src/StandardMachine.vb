@@ -442,9 +442,11 @@ Public Class StandardMachine
     Public Overridable ReadOnly Property Iso_GetZeroReleaseRef(ByVal T As Tool, Optional ByVal AlwaysRapid As Boolean = False) As String
         Get
             AddComment("(Iso_GetZeroReleaseRef)")
-            ' Compared with the stored value, so a repeated lift to the same height writes
-            ' nothing, not even the mode word.
-            If MyLastProgrammedSlave = T.SlaveReleasePos Then
+            ' Compared with the stored value, which is scaled, so a repeated lift to the same height
+            ' writes nothing, not even the mode word.
+            Dim H As Single = T.SlaveReleasePos
+            If ScaleSlave Then H *= ScaleSlaveFactor
+            If MyLastProgrammedSlave = H Then
                 AddComment("(Last Programmed Slave Identic.)")
                 Return ""
             End If
@@ -468,7 +470,9 @@ Public Class StandardMachine
     Public Overridable ReadOnly Property Iso_GetZeroWorkRef(ByVal T As Tool) As String
         Get
             AddComment("(Iso_GetZeroWorkRef)")
-            If MyLastProgrammedSlave = T.SlaveWorkPos Then
+            Dim H As Single = T.SlaveWorkPos
+            If ScaleSlave Then H *= ScaleSlaveFactor
+            If MyLastProgrammedSlave = H Then
                 AddComment("(Iso_GetZeroWorkRef Not Necessary)")
                 Return ""
             End If
@@ -632,57 +636,65 @@ Public Class StandardMachine
 
     Public Sub Run(Optional ByVal InvertPrimaryAxesSort As Boolean = False, Optional ByVal InvertSecondaryAxesSort As Boolean = False)
         Add("(--DEMO VERSION--)")
-        ' The swap changes the stored G2 and G3 codes on this instance, so a second Run swaps them
-        ' back, and Save after Run writes them swapped.
+        ' The stored G2 and G3 codes are swapped for this run only and swapped back at its end.
         If Not Iso_RightHandRuleCompliant Then
             Dim TempVarName As String = MyIso_G2Code
             MyIso_G2Code = MyIso_G3Code
             MyIso_G3Code = TempVarName
             AddComment("(Mode G2/G3 Was Swapped)")
         End If
-        AddComment("(Run)")
-        ' The zone is built per Run with a radius of half the configured diameter.
-        If WarningZoneEnabled Then Wz = New WarningZone(200, WarningZoneDiameter / 2, Nothing, 15, False)
-        Items = SortItems()
-        ' With no items, the demo line is the only output; no program start or end is written.
-        If Items.Count <= 0 Then
-            MsgBox("No active items found; make sure that the tools in use are enabled in the tools table.")
-            Exit Sub
-        Else
-            Dim C As Carattere
-            Dim T, LastTool As Tool
-            ' The first item's tool is used by ProgramStart. LastTool starts as Nothing, so no
-            ' tool change is written before the first item.
-            C = CType(Items.Item(0), Carattere)
-            T = C.Tool
-            ProgramStart(T)
-            LastTool = Nothing
-            For ItemIndex As Integer = 0 To Items.Count - 1
-                C = CType(Items.Item(ItemIndex), Carattere)
-                If Not LastTool Is Nothing Then
-                    ToolChange(C, LastTool)
-                End If
-                'Impostazione del superamento delle coordinate primarie
-                Dim T1 As Integer = C.Tokens.Count \ 2
-                ' Each step pairs token I-1 with token I, so token 5 is only ever a previous
-                ' point. With 20 tokens T1 is 10 and the pairs run from 5→6 to 9→10; with fewer
-                ' than 12 tokens the loop goes on to the last token.
-                If T1 >= 6 Then
-                    For I As Integer = 6 To T1
-                        AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
-                    Next
-                Else
-                    For I As Integer = 6 To C.Tokens.Count - 1
-                        AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
-                    Next
-                End If
-                LastTool = C.Tool
-            Next
-            ' The spindle is always stopped after the last tool, whatever
-            ' StopToolSpindleAtToolChange says.
-            EndTool(LastTool, True)
-            ProgramEnd()
-        End If
+        Try
+            AddComment("(Run)")
+            ' The zone is built per Run with a radius of half the configured diameter.
+            If WarningZoneEnabled Then Wz = New WarningZone(200, WarningZoneDiameter / 2, Nothing, 15, False)
+            Items = SortItems()
+            ' With no items, the demo line is the only output; no program start or end is written.
+            If Items.Count <= 0 Then
+                MsgBox("No active items found; make sure that the tools in use are enabled in the tools table.")
+                If WarningZoneEnabled Then Wz.Dispose()
+                Exit Sub
+            Else
+                Dim C As Carattere
+                Dim T, LastTool As Tool
+                ' The first item's tool is used by ProgramStart. LastTool starts as Nothing, so no
+                ' tool change is written before the first item.
+                C = CType(Items.Item(0), Carattere)
+                T = C.Tool
+                ProgramStart(T)
+                LastTool = Nothing
+                For ItemIndex As Integer = 0 To Items.Count - 1
+                    C = CType(Items.Item(ItemIndex), Carattere)
+                    If Not LastTool Is Nothing Then
+                        ToolChange(C, LastTool)
+                    End If
+                    'Impostazione del superamento delle coordinate primarie
+                    Dim T1 As Integer = C.Tokens.Count \ 2
+                    ' Each step pairs token I-1 with token I, so token 5 is only ever a previous
+                    ' point. With 20 tokens T1 is 10 and the pairs run from 5→6 to 9→10; with fewer
+                    ' than 12 tokens the loop goes on to the last token.
+                    If T1 >= 6 Then
+                        For I As Integer = 6 To T1
+                            AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
+                        Next
+                    Else
+                        For I As Integer = 6 To C.Tokens.Count - 1
+                            AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
+                        Next
+                    End If
+                    LastTool = C.Tool
+                Next
+                ' The spindle is always stopped after the last tool, whatever
+                ' StopToolSpindleAtToolChange says.
+                EndTool(LastTool, True)
+                ProgramEnd()
+            End If
+        Finally
+            If Not Iso_RightHandRuleCompliant Then
+                Dim TempVarName As String = MyIso_G2Code
+                MyIso_G2Code = MyIso_G3Code
+                MyIso_G3Code = TempVarName
+            End If
+        End Try
     End Sub
 
     Public Function GetStream() As String

@@ -76,6 +76,7 @@ Public Class State
         Next
         Project.Stringhe = PreviousState2.Lista
         Project.Refresh()
+        PreviousState = PreviousState2.Lista
         Return PreviousState
     End Function
 

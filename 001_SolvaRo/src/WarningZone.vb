@@ -180,6 +180,11 @@ Public Class WarningZone
             IsInRegion = False
         Else : IsInRegion = True
         End If
-        g.Dispose()
+        ' g belongs to the paint event; what this paint made is released here.
+        m.Dispose()
+        MyPath.Dispose()
+        TargetPath.Dispose()
+        TargetRegion.Dispose()
+        ResultRegion.Dispose()
     End Sub
 End Class

@@ -107,15 +107,15 @@ namespace DoNetRun
 	        engine.Close();
 	        return result;
 	    }
-	    engine.Run();
-	    script_assembly = engine.Assembly;
-	    // The type name is the root namespace plus the code item name, so both must stay in step
-	    // with the script.
-	    script_type = script_assembly.GetType(engine.RootNamespace + ".HandleIsoCode");
-
-	    method_info = script_type.GetMethod("Main");
 	    try
 	    {
+	        engine.Run();
+	        script_assembly = engine.Assembly;
+	        // The type name is the root namespace plus the code item name, so both must stay in step
+	        // with the script.
+	        script_type = script_assembly.GetType(engine.RootNamespace + ".HandleIsoCode");
+
+	        method_info = script_type.GetMethod("Main");
 	        // Main is called as static with no arguments; a script without such a method fails
 	        // here and lands in the catch below.
 	        method_info.Invoke(null, null);

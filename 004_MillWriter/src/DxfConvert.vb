@@ -235,7 +235,7 @@ Public Class DxfConvert
             DtoG.StartInfo.RedirectStandardOutput = True
 
             RayConv.StartInfo.FileName = "Rayconv.exe"
-            RayConv.StartInfo.Arguments = Temp1 & " " & Temp2 & " 1"
+            RayConv.StartInfo.Arguments = """" & Temp1 & """ """ & Temp2 & """ 1"
             RayConv.StartInfo.WorkingDirectory = WorkingDirectory
             DtoG.StartInfo.CreateNoWindow = True
             RayConv.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
@@ -343,6 +343,7 @@ Public Class DxfConvert
             file.Close()
             Return objCaratt
         Catch ex As Exception
+            file.Close()
             RaiseEvent CurrentState(Language.Items(8), 0)
             RaiseEvent ExitCode(-1)
             Project.Draw.Cursor = Cursors.Cross

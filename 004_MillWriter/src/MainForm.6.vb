@@ -140,7 +140,7 @@ Partial Public Class MainForm
         Catch Ex As Exception
             MsgBox(Ex.Message)
         End Try
-        OpenFileDialog.Dispose()
+        ME1.Dispose()
     End Sub
 #End Region
 

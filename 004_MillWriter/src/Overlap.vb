@@ -47,7 +47,7 @@ Public Class Overlap
             If TypeOf Project.Overlap_Items.Item(j) Is SolvaRo.Carattere Then
                 temp = CType(Project.Overlap_Items.Item(j), SolvaRo.Carattere)
                 OverlapItems.Items.Add(temp)
-                OverlapItems.SetItemChecked(j, temp.Selected)
+                OverlapItems.SetItemChecked(OverlapItems.Items.Count - 1, temp.Selected)
             End If
         Next
 
@@ -56,8 +56,8 @@ Public Class Overlap
     End Sub
 
     Private Sub OverlapItems_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OverlapItems.SelectedValueChanged
-        If TypeOf Project.Overlap_Items.Item(OverlapItems.SelectedIndex) Is SolvaRo.Carattere Then
-            Dim temp As SolvaRo.Carattere = CType(Project.Overlap_Items.Item(OverlapItems.SelectedIndex), SolvaRo.Carattere)
+        If TypeOf OverlapItems.SelectedItem Is SolvaRo.Carattere Then
+            Dim temp As SolvaRo.Carattere = CType(OverlapItems.SelectedItem, SolvaRo.Carattere)
             temp.Selected = OverlapItems.GetItemChecked(OverlapItems.SelectedIndex)
             ' Redraws so the drawing shows the new selection.
             Project.Refresh()

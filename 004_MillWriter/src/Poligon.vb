@@ -17,6 +17,7 @@ Public Class Poligon
             If Transmit.ExitCode <> 0 Then
                 Timer.Stop()
                 Transmit.Close()
+                If System.IO.File.Exists(Temp1) = True Then System.IO.File.Delete(Temp1)
                 Project.Draw.Cursor = Cursors.Cross
                 Return
             End If
@@ -30,6 +31,7 @@ Public Class Poligon
             If RayConv.ExitCode <> 0 Then
                 MsgBox("Raiconv Error")
                 RayConv.Close()
+                If System.IO.File.Exists(Temp1) = True Then System.IO.File.Delete(Temp1)
                 Project.Draw.Cursor = Cursors.Cross
                 Return
             End If
@@ -61,7 +63,7 @@ Public Class Poligon
             Transmit.StartInfo.WorkingDirectory = WorkingDirectory
             Transmit.StartInfo.WindowStyle = ProcessWindowStyle.Normal
             RayConv.StartInfo.FileName = "Rayconv.exe"
-            RayConv.StartInfo.Arguments = AppPar + " " + Temp1 + " 1"
+            RayConv.StartInfo.Arguments = AppPar + " """ + Temp1 + """ 1"
             RayConv.StartInfo.WorkingDirectory = WorkingDirectory
             RayConv.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             ' The process is not awaited here. The timer polls it so the UI stays responsive.
@@ -149,6 +151,7 @@ Public Class Poligon
             SR.Close()
             Return C
         Catch ex As Exception
+            SR.Close()
             Project.Draw.Cursor = Cursors.Cross
             MsgBox(ex.Message)
             Exit Function

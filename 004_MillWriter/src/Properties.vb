@@ -197,8 +197,9 @@ Public Class Properties
     End Sub
     Private Sub CheckValue(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Ctrl As TextBox = sender
-        ' Varies passes the check, so leaving an untouched mixed field raises no message.
-        If Ctrl.Text <> Varies AndAlso Not Input_Validate.IsNumber(Ctrl.Text) Then
+        ' Varies and Void pass the check, so leaving an untouched mixed or empty field raises no
+        ' message.
+        If Ctrl.Text <> Varies AndAlso Ctrl.Text <> Void AndAlso Not Input_Validate.IsNumber(Ctrl.Text) Then
             MsgBox(Language.Items(2), MsgBoxStyle.Exclamation)
             Ctrl.Text = LatestText
             Ctrl.Focus()

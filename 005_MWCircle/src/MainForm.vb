@@ -195,6 +195,10 @@ Public Class MainForm
         AddHandler Project.LabelChange, AddressOf UpdateLabels
     End Sub
 
+    Private Sub MainForm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        RemoveHandler Project.LabelChange, AddressOf UpdateLabels
+    End Sub
+
     Private Sub SpacingStd_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpacingStd.CheckedChanged
         If SpacingStd.Checked Then
             ExtraSpace.Enabled = False

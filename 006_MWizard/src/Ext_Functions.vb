@@ -115,7 +115,7 @@ Module Ext_Functions
         End If
 
         ' Check for illegal characters
-        If sFilename Like "*[/\\:*?""<>]*" Then
+        If sFilename Like "*[/\\:*?""<>|" & ChrW(1) & "-" & ChrW(31) & "]*" Then
             Return False
         End If
 
@@ -176,7 +176,7 @@ Module Ext_Functions
             ' Each part is optional, so a match can be a plain "Port12" or "Copy (3) of Port12";
             ' only parts with parentheses give a number below.
             sMiddle = "([ ]){0,}([(]){0,1}[0123456789]{0,}([)]){0,1}([ ]){0,}(" & Conjunction & "){0,1}"
-            sSuffix = "([ ]){0,}(" & FileToClone & "){1}"
+            sSuffix = "([ ]){0,}(" & Regex.Escape(FileToClone) & "){1}"
 
             rx = New Regex(sPrefix & sMiddle & sSuffix)
             ' sList holds one folder name per line, so matches are found across the whole list in
@@ -188,7 +188,9 @@ Module Ext_Functions
             cnt = 0
 
             For Each m In ms
-                sCapture = m.Value
+                ' Only the part before the name is read, so parentheses in the name itself count
+                ' for nothing.
+                sCapture = Left(m.Value, m.Length - FileToClone.Length)
                 nOpen = InStr(sCapture, "(")
                 nClose = InStr(sCapture, ")")
 

@@ -333,6 +333,13 @@ Public Class DialogsTests
         Raise(D.TxtOriginPrimary, "Leave")
         Assert.Contains(CStr(D.Language.Items(2)), Assert.Single(UI.Answered))
         Assert.Equal("-22", D.TxtOriginPrimary.Text)
+        ' With nothing selected the boxes show the void marker, which is left without a message.
+        ClickAt(F.Project, 0, -60)
+        Assert.Equal(CStr(D.Language.Items(1)), D.TxtOriginPrimary.Text)
+        UI.Answered.Clear()
+        Raise(D.TxtOriginPrimary, "GotFocus")
+        Raise(D.TxtOriginPrimary, "Leave")
+        Assert.Empty(UI.Answered)
     End Sub
 
     <Fact>

@@ -76,9 +76,22 @@ Public Class ImportTests
         Return {"Temp1", "Temp2", "Temp3"}.Select(Function(N) Field(Of String)(Field(Of DxfConvert)(D, "DxfConvert"), N)).ToArray
     End Function
 
+    ''' <summary>Runs the scenario with the temporary folder in a path that holds a space.</summary>
+    Private Shared Sub RunSpacedTemp(ByVal Name As String)
+        Dim Spaced = Path.Combine(Path.GetTempPath, "MillWriter Tests Temp")
+        Dim Before = Environment.GetEnvironmentVariable("TMPDIR")
+        Directory.CreateDirectory(Spaced)
+        Environment.SetEnvironmentVariable("TMPDIR", Spaced)
+        Try
+            Scenario.Run(Name)
+        Finally
+            Environment.SetEnvironmentVariable("TMPDIR", Before)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ImportFromDxfAddsTheRectangleAndArcAsOneItemCentredWhereTheMouseWas()
-        Scenario.Run("ImportTests.ImportRectangleAndArc")
+        RunSpacedTemp("ImportTests.ImportRectangleAndArc")
     End Sub
 
     Public Shared Sub ImportRectangleAndArc(ByVal F As MainForm)
@@ -170,7 +183,7 @@ Public Class ImportTests
 
     <Fact>
     Public Sub InsertPolygonAddsTheHexagonTypedIntoThePolygonTool()
-        Scenario.Run("ImportTests.InsertHexagon")
+        RunSpacedTemp("ImportTests.InsertHexagon")
     End Sub
 
     Public Shared Sub InsertHexagon(ByVal F As MainForm)

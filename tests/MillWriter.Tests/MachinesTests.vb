@@ -144,7 +144,7 @@ Public Class MachinesTests
 
     <Fact>
     Public Sub CloningAMachineSuggestsCopyNOfItsNameAndKeepsOrReplacesItsLabels()
-        RunMaking("Clone", "Machines/Copy (1) of Standard", "Machines/Copy (2) of Standard")
+        RunMaking("Clone", "Machines/Copy (1) of Standard", "Machines/Copy (2) of Standard", "Machines/Lathe (A)", "Machines/Copy (1) of Lathe (A)")
     End Sub
 
     Public Shared Sub Clone(ByVal F As MainForm)
@@ -179,6 +179,18 @@ Public Class MachinesTests
         Assert.Equal({"Copy (2) of Standard.vb", "Other.ini"}, Names(Folder))
         Assert.Empty(UI.Answered)
         Check(F, "Copy (2) of Standard")
+
+        ' A name holding parentheses is read as it is: its copy (1) is found.
+        Directory.CreateDirectory(Bin & "Machines/Lathe (A)")
+        File.WriteAllText(Bin & "Machines/Lathe (A)/Lathe (A).vb", Standard)
+        Directory.CreateDirectory(Bin & "Machines/Copy (1) of Lathe (A)")
+        WithDialog(Of MWizard.NewMachineWizard)(WizardItem(F), Sub(W)
+            Fill(W)
+            Fill(W, "MachineClone1", "", "MachineList", "Lathe (A)")
+            Suggested = UI.Find(Of TextBox)(W, "MachineName").Text
+            UI.Click(W, "Cancel")
+        End Sub)
+        Assert.Equal("Copy (2) of Lathe (A)", Suggested)
     End Sub
 
     <Fact>

@@ -245,6 +245,10 @@ Public Class MainWindowTests
         Assert.StartsWith("Undo,", Menus())
         F.MnuUndo.PerformClick()
         Assert.Equal(3, Items(F.Project).Count)
+        ' The restore hands back the strings it put in place.
+        P.State.Save(P)
+        Dim Restored = P.State.GetLastSaved(P)
+        Assert.Same(P.Stringhe, Restored)
         F.MnuSelectAll.PerformClick()
         F.MnuInvertSelection.PerformClick()
         ClickAt(F.Project, 30, 0)

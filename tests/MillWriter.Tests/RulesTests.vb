@@ -53,6 +53,7 @@ Public Class RulesTests
                    C.SetHeight(5)
                    Assert.Equal(5, C.Width)
                    Assert.Equal("-2.5,-2.5", Pt(C.Tokens(6)))
+                   Assert.True(C.UpdatePath())
                    C.ClearIsoCode()
                    Assert.Equal(6, C.Tokens.Count)
                End Sub)

@@ -36,6 +36,11 @@ Public Class StandardMachineTests
                    Assert.Equal("G1C0.000S0.020", Lines(7))
                End Sub)
         UI.Run(Sub() Assert.DoesNotContain("M7", Generate(SquareProject(), "[Cooling]" & vbCrLf & "DryRun=True")))
+        ' With the slave scaled, a lift to the height already reached is not written again.
+        UI.Run(Sub()
+                   Dim Lines = Generate(SquareProject(), "[Formatting]" & vbCrLf & "RepeatSlave=True" & vbCrLf & "ScaleSlave=True" & vbCrLf & "ScaleSlaveFactor=2").Split({vbCrLf}, StringSplitOptions.None)
+                   Assert.Equal({"   C     2.000", "   A    25.000 B    15.000", "G1 C     0.000 F     0.020"}, Lines.Skip(5).Take(3))
+               End Sub)
     End Sub
 
     <Fact>
@@ -57,6 +62,12 @@ Public Class StandardMachineTests
                    Dim Third = TempFile(".ini")
                    Again.Save(Third)
                    Assert.Equal(File.ReadAllText(Second), File.ReadAllText(Third))
+                   ' The G2/G3 swap of a machine that is not right-hand compliant holds for its run only.
+                   Dim Swapping As New StandardMachine(SquareProject())
+                   Swapping.Iso_RightHandRuleCompliant = False
+                   Swapping.Run()
+                   Swapping.Save(Third)
+                   Assert.Contains("MyIso_G2Code=G2", File.ReadAllText(Third))
                End Sub)
     End Sub
 End Class
