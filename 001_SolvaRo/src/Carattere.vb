@@ -64,14 +64,14 @@ Public Class Carattere
   ''' </summary>
   Public Property Selected() As Boolean
     Get
-      Dim BooleFormerValue As Boolean = MySelected
+      Dim WasSelected As Boolean = MySelected
       If Not Tool Is Nothing Then
         If Not Tool.Active Then
           MySelected = False
         End If
       End If
 
-      If BooleFormerValue <> MySelected Then RaiseEvent SelChange(MySelected)
+      If WasSelected <> MySelected Then RaiseEvent SelChange(MySelected)
       Return MySelected
     End Get
     Set(ByVal newValue As Boolean)
@@ -79,9 +79,9 @@ Public Class Carattere
       ' A selection can never be set while the tool is inactive; SelChange is raised only when the
       ' stored value actually changes.
       Dim BeforeTrue As Boolean = True
-      Dim BooleFormerValue As Boolean = MySelected
+      Dim WasSelected As Boolean = MySelected
 
-      If BooleFormerValue = False Then
+      If WasSelected = False Then
         If Not Tool Is Nothing Then
           If Not Tool.Active Then
             MySelected = False
@@ -94,7 +94,7 @@ Public Class Carattere
         MySelected = newValue
         RaiseEvent SelChange(newValue)
 
-      ElseIf BooleFormerValue = BeforeTrue Then
+      ElseIf WasSelected = BeforeTrue Then
         If Not Tool Is Nothing Then
           If Not Tool.Active Then
             MySelected = False
@@ -168,22 +168,22 @@ Public Class Carattere
 
   Public Function ConvertToLine(ByVal StepAngle As Single)
     'funzione che ridefinisce il carattere con solo tratti rettilinei
-    Dim ArcToConvert As ArrayList
+    Dim ArcLines As ArrayList
     Dim I As Integer = 0
 
     Do Until I > Tokens.Count - 1
 
       Select Case DirectCast(Tokens(I), Token).RunMode
 
-        Case 2, 3 'solo se è cerchio 
+        Case GlobalConst.G2, GlobalConst.G3 'solo se è cerchio 
           ' The arc starts at the previous token; index 0 is the origin, never an arc.
           Dim S_Arco As New Geom2D.Arco(Tokens(I - 1), Tokens(I))
-          ArcToConvert = S_Arco.ArcToLine(StepAngle)
+          ArcLines = S_Arco.ArcToLine(StepAngle)
           Tokens.RemoveAt(I)
-          Tokens.InsertRange(I, ArcToConvert)
+          Tokens.InsertRange(I, ArcLines)
           ' Skips the inserted line tokens so they are not examined again; the loop reads
           ' Tokens.Count on each pass because the list grows.
-          I += ArcToConvert.Count
+          I += ArcLines.Count
 
         Case Else
           I += 1
@@ -195,25 +195,25 @@ Public Class Carattere
   Public Function GetLimits() As Limits
 
     ' Works on a deep copy so converting arcs to lines leaves this character unchanged.
-    Dim Box As Carattere = Me.Clone
+    Dim Copy As Carattere = Me.Clone
     Dim S_Tok As Token
     Dim R As New Limits
 
     ' Only index 6 onward is toolpath, so fewer than seven tokens give an empty Limits. Primary is
     ' Y, secondary X, and only modes 0 and 1 count.
-    If Box.Tokens.Count <= 6 Then Return R
-    Box.ConvertToLine(5)
+    If Copy.Tokens.Count <= GlobalConst.NO_OF_RESERVED_TOKENS Then Return R
+    Copy.ConvertToLine(5)
 
-    S_Tok = Box.Tokens(6)
+    S_Tok = Copy.Tokens(GlobalConst.NO_OF_RESERVED_TOKENS)
 
     R.PrimaryMax = S_Tok.Y
     R.PrimaryMin = S_Tok.Y
     R.SecondaryMax = S_Tok.X
     R.SecondaryMin = S_Tok.X
 
-    For I As Integer = 6 To Box.Tokens.Count - 1
-      S_Tok = Box.Tokens(I)
-      If S_Tok.RunMode <> 0 AndAlso S_Tok.RunMode <> 1 Then Continue For
+    For I As Integer = GlobalConst.NO_OF_RESERVED_TOKENS To Copy.Tokens.Count - 1
+      S_Tok = Copy.Tokens(I)
+      If S_Tok.RunMode <> GlobalConst.G100 AndAlso S_Tok.RunMode <> GlobalConst.G1 Then Continue For
 
       If S_Tok.Y > R.PrimaryMax Then R.PrimaryMax = S_Tok.Y
       If S_Tok.Y < R.PrimaryMin Then R.PrimaryMin = S_Tok.Y
@@ -268,7 +268,6 @@ Public Class Carattere
     Dim path2 As New GraphicsPath
     Dim path3 As New GraphicsPath
     Dim I As Integer
-    Dim Region As Region
 
     ' Index 0 is the origin and 1 the first bound corner, so starting at 2 lets each bound line
     ' (mode 4) join its corner to the previous one.
@@ -276,15 +275,15 @@ Public Class Carattere
     Do Until I > Tokens.Count - 1
 
       Select Case DirectCast(Tokens(I), Token).RunMode
-        Case 4 'retta
+        Case GlobalConst.BOUNDS 'bounds
           GraphBounds.AddLine(Tokens(I - 1).x, Tokens(I - 1).y, Tokens(I).x, Tokens(I).y)
 
-        Case 0 'MoveXY 
+        Case GlobalConst.G100 'MoveXY 
           Path100.StartFigure()
 
           ' The first move after the bounds corners gets only a 0.01 stub, so no rapid line is
           ' drawn from a bounds corner into the path.
-          If DirectCast(Tokens(I - 1), Token).RunMode = 4 Then
+          If DirectCast(Tokens(I - 1), Token).RunMode = GlobalConst.BOUNDS Then
             Path100.AddLine(Tokens(I).x, Tokens(I).y, Tokens(I).x + 0.01F, Tokens(I).y + 0.01F)
 
             Path1.StartFigure()
@@ -297,20 +296,20 @@ Public Class Carattere
 
           End If
 
-        Case 1 'MoviXY digit
+        Case GlobalConst.G1 'MoviXY digit
 
           ' Each feed segment is its own figure, so segments are never joined to each other when
           ' drawn.
           Path1.StartFigure()
           Path1.AddLine(Tokens(I - 1).x, Tokens(I - 1).y, Tokens(I).x, Tokens(I).y)
 
-        Case 2 'cerchioOrario
+        Case GlobalConst.G2 'cerchioOrario
           Dim S_Arco As New Geom2D.Arco(Tokens(I - 1), Tokens(I))
           ' The enlarged radius is written back into the token, so it persists, is serialized, and
           ' grows again on every later call where Draw returns 1.
           If S_Arco.Draw(path2, True) = 1 Then Tokens(I).R += 0.0005
 
-        Case 3 'CerchioAntiorario
+        Case GlobalConst.G3 'CerchioAntiorario
           Dim S_Arco As New Geom2D.Arco(Tokens(I - 1), Tokens(I))
           If S_Arco.Draw(path3, True) = 1 Then Tokens(I).R += 0.0005
 
@@ -334,8 +333,6 @@ Public Class Carattere
     BoundsPoints = GraphBounds.PathData.Points
     BoundsTypes = GraphBounds.PathData.Types
 
-    Region = New Region(GraphBounds)
-    Region.Dispose()
     GraphBounds.Dispose()
     Path100.Dispose()
     Path1.Dispose()
@@ -436,7 +433,7 @@ Public Class Carattere
   Public Function IsOriginInRect(ByVal GraphicObj As Object, ByVal Graphic As Graphics, ByVal Rectangle As Rectangle) As Boolean
 
     'calcoli di compensazione dello zoom in base allo zoom
-    Dim PointF As PointF = GetOrigin
+    Dim Origin As PointF = GetOrigin
     Dim ScaledRect As RectangleF = Nothing
     Dim CurrentRegion As Region
     Dim ElementArray() As Single
@@ -472,9 +469,9 @@ Public Class Carattere
     'Agiungo ed oppure la condizione del Tool 
     Try
       If Tool Is Nothing Then
-        Return CurrentRegion.IsVisible(PointF)
+        Return CurrentRegion.IsVisible(Origin)
       Else
-        Return (CBool(Tool.Active)) AndAlso CurrentRegion.IsVisible(PointF)
+        Return (Tool.Active) AndAlso CurrentRegion.IsVisible(Origin)
       End If
     Finally
       CurrentRegion.Dispose()
@@ -493,7 +490,7 @@ Public Class Carattere
       If Tool Is Nothing Then
         Return Region.IsVisible(X, Y)
       Else
-        Return (CBool(Tool.Active)) AndAlso Region.IsVisible(X, Y)
+        Return (Tool.Active) AndAlso Region.IsVisible(X, Y)
       End If
     Finally
       Region.Dispose()
@@ -504,10 +501,10 @@ Public Class Carattere
 
   Public Function IsMouseOnRegion(ByVal GraphicObj As Object, ByVal Graphic As Graphics) As Boolean
     'Ritorna true se le coordinate del mouse in rispetto al formGrafix sono all'interno della Region dell'oggetto.
-    Dim PointF As PointF
+    Dim MousePoint As PointF
 
-    PointF = MouseCoordinates(GraphicObj, Graphic)
-    Return IsInRegion(PointF.X, PointF.Y)
+    MousePoint = MouseCoordinates(GraphicObj, Graphic)
+    Return IsInRegion(MousePoint.X, MousePoint.Y)
 
   End Function
 
@@ -517,17 +514,17 @@ Public Class Carattere
   ''' </summary>
   Private Function MouseCoordinates(ByVal GraphicObj As Object, ByVal Graphic As Graphics) As PointF
     'Funziona per il mouse all'interno del graphic e nel suo font(compensate dal'utilizzo della transform)
-    Dim PointF As Point
+    Dim ClientPoint As Point
     Dim ElementArray() As Single
 
     ElementArray = Graphic.Transform.Elements
 
     'Punto del mouse senza zoom
-    PointF = GraphicObj.PointToClient(Cursor.Position)
+    ClientPoint = GraphicObj.PointToClient(Cursor.Position)
 
     'punto compensato da ritornare
-    MouseCoordinates.X = (PointF.X - ElementArray(4)) / ElementArray(0)
-    MouseCoordinates.Y = (PointF.Y - ElementArray(5)) / ElementArray(3)
+    MouseCoordinates.X = (ClientPoint.X - ElementArray(4)) / ElementArray(0)
+    MouseCoordinates.Y = (ClientPoint.Y - ElementArray(5)) / ElementArray(3)
 
   End Function
 
@@ -604,9 +601,9 @@ Public Class Carattere
       If HighLightBorders Then
         ' Filled first so the paths drawn next lie on top of the highlight.
         Dim GP As New GraphicsPath(BoundsPoints, BoundsTypes)
-        Dim SolidBrush As New SolidBrush(Color.FromArgb(200, 255, 255, 0))
-        Gr.FillPath(SolidBrush, GP)
-        SolidBrush.Dispose()
+        Dim HighlightBrush As New SolidBrush(Color.FromArgb(200, 255, 255, 0))
+        Gr.FillPath(HighlightBrush, GP)
+        HighlightBrush.Dispose()
         GP.Dispose()
       End If
 
@@ -716,7 +713,7 @@ Public Class Carattere
     For Each S_Tok In Tokens
       ' Origin (mode 5) and bounds (mode 4) stay in place, so only the toolpath moves against
       ' them.
-      If S_Tok.RunMode = 1 Or S_Tok.RunMode = 2 Or S_Tok.RunMode = 3 Or S_Tok.RunMode = 0 Then
+      If S_Tok.RunMode = GlobalConst.G1 Or S_Tok.RunMode = GlobalConst.G2 Or S_Tok.RunMode = GlobalConst.G3 Or S_Tok.RunMode = GlobalConst.G100 Then
         S_Tok.X += Offset
       End If
     Next
@@ -724,7 +721,7 @@ Public Class Carattere
   Public Sub ShiftRelY(ByVal Offset As Single)
     Dim S_Tok As Token
     For Each S_Tok In Tokens
-      If S_Tok.RunMode = 1 Or S_Tok.RunMode = 2 Or S_Tok.RunMode = 3 Or S_Tok.RunMode = 0 Then
+      If S_Tok.RunMode = GlobalConst.G1 Or S_Tok.RunMode = GlobalConst.G2 Or S_Tok.RunMode = GlobalConst.G3 Or S_Tok.RunMode = GlobalConst.G100 Then
         S_Tok.Y += Offset
       End If
     Next
@@ -751,19 +748,19 @@ Public Class Carattere
 
     'array of points, se non esiste
     If Tokens.Count <= 1 Then
-      AddToken(New Token(4, Y, X, 0, Single.NaN))
-      AddToken(New Token(4, Y, -X, 0, Single.NaN))
-      AddToken(New Token(4, -Y, -X, 0, Single.NaN))
-      AddToken(New Token(4, -Y, X, 0, Single.NaN))
-      AddToken(New Token(4, Y, X, 0, Single.NaN))
+      AddToken(New Token(GlobalConst.BOUNDS, Y, X, 0, Single.NaN))
+      AddToken(New Token(GlobalConst.BOUNDS, Y, -X, 0, Single.NaN))
+      AddToken(New Token(GlobalConst.BOUNDS, -Y, -X, 0, Single.NaN))
+      AddToken(New Token(GlobalConst.BOUNDS, -Y, X, 0, Single.NaN))
+      AddToken(New Token(GlobalConst.BOUNDS, Y, X, 0, Single.NaN))
       Exit Sub
     End If
 
-    Tokens(1).SetT(CByte(4), Y, X, 0)
-    Tokens(2).SetT(CByte(4), Y, -X, 0)
-    Tokens(3).SetT(CByte(4), -Y, -X, 0)
-    Tokens(4).SetT(CByte(4), -Y, X, 0)
-    Tokens(5).SetT(CByte(4), Y, X, 0)
+    Tokens(1).SetT(GlobalConst.BOUNDS, Y, X, 0)
+    Tokens(2).SetT(GlobalConst.BOUNDS, Y, -X, 0)
+    Tokens(3).SetT(GlobalConst.BOUNDS, -Y, -X, 0)
+    Tokens(4).SetT(GlobalConst.BOUNDS, -Y, X, 0)
+    Tokens(5).SetT(GlobalConst.BOUNDS, Y, X, 0)
 
   End Sub
 
@@ -772,7 +769,7 @@ Public Class Carattere
   ''' </summary>
   Public Sub ClearIsoCode()
     'tolgo tutti i token dopo SCR_SEQ_END
-    If Tokens.Count > 6 Then Tokens.RemoveRange(6, Tokens.Count - 6)
+    If Tokens.Count > GlobalConst.NO_OF_RESERVED_TOKENS Then Tokens.RemoveRange(GlobalConst.NO_OF_RESERVED_TOKENS, Tokens.Count - GlobalConst.NO_OF_RESERVED_TOKENS)
   End Sub
 
   'Costruttori vecchia milanesata
@@ -781,7 +778,7 @@ Public Class Carattere
     Me.Height = Height
     Me.Tokens.Clear()
     ' The origin token, mode 5 at (0, 0), must be index 0 before the bounds are added.
-    Me.AddToken(New Token(5, 0, 0, 0, Single.NaN))
+    Me.AddToken(New Token(GlobalConst.ORIGIN, 0, 0, 0, Single.NaN))
     ' Example: Width 20, Height 10 gives corners at X ±10, Y ±5.
     Me.ReSetBounds(Me.Width / 2, Me.Height / 2)
   End Sub

@@ -242,13 +242,13 @@ Public Module Geom2D
         Public c As Double
         Public s(2) As Double
 
-        Private Function d() As Boolean
-            Dim f As Double
-            f = b * b - 4 * a * c
+        Private Function Solve() As Boolean
+            Dim Delta As Double
+            Delta = b * b - 4 * a * c
             ' A zero discriminant gives two equal roots.
-            If f >= 0 Then
-                s(0) = (-b + Sqrt(f)) / (2 * a)
-                s(1) = (-b - Sqrt(f)) / (2 * a)
+            If Delta >= 0 Then
+                s(0) = (-b + Sqrt(Delta)) / (2 * a)
+                s(1) = (-b - Sqrt(Delta)) / (2 * a)
             Else
                 GeomError = True
                 s(0) = Double.NaN
@@ -260,7 +260,7 @@ Public Module Geom2D
             Me.a = a
             Me.b = b
             Me.c = c
-            d()
+            Solve()
         End Sub
     End Class
 
@@ -344,7 +344,7 @@ Public Module Geom2D
 
             ' An arc no wider than one step becomes one segment straight to the end.
             If Abs(StepAngle) >= Abs(SweepAngle) Then
-                t = New Token(1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
+                t = New Token(GlobalConst.G1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
                 L.Add(t)
                 Return L
             End If
@@ -370,16 +370,16 @@ Public Module Geom2D
 
                 If i = Pezzi Then
                     If Abs(TollValue) <= 0.00005 Then
-                        t = New Token(1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
+                        t = New Token(GlobalConst.G1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
                         L.Add(t)
                         Return L
                     End If
                 End If
-                t = New Token(1, ArcPoint.Y, ArcPoint.X, 0, Single.NaN)
+                t = New Token(GlobalConst.G1, ArcPoint.Y, ArcPoint.X, 0, Single.NaN)
                 L.Add(t)
             Next i
 
-            t = New Token(1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
+            t = New Token(GlobalConst.G1, EndPoint.Y, EndPoint.X, 0, Single.NaN)
             L.Add(t)
 
             Return L
@@ -506,7 +506,7 @@ Public Module Geom2D
                     ' For a half circle both candidate centres coincide, so the sign cannot
                     ' come from the centre choice. RunMode 2 makes it negative.
                     Case 180
-                        If RunMode = 2 Then
+                        If RunMode = GlobalConst.G2 Then
                             SweepAngle = -Angle
                         Else
                             SweepAngle = Angle
@@ -553,10 +553,10 @@ Public Module Geom2D
 
             SetAngles(P1, P2)
 
-            ' The values 2 and 3 match GlobalConst.G2 and G3. Switching to the other centre
+            ' Switching to the other centre
             ' reverses the sweep's sign, so mode 2 keeps the centre with a negative Angle and
             ' mode 3 the one with a positive Angle. Other modes leave CentroArco as it was.
-            If RunMode = 2 Then
+            If RunMode = GlobalConst.G2 Then
                 If Angle > 0 Then
                     CentroArco = DP.P2
                     P1.UnTraslation(DP.P1)
@@ -567,7 +567,7 @@ Public Module Geom2D
                 Else
                     CentroArco = DP.P1
                 End If
-            ElseIf RunMode = 3 Then
+            ElseIf RunMode = GlobalConst.G3 Then
                 If Angle > 0 Then
                     CentroArco = DP.P1
                 Else
@@ -605,11 +605,11 @@ Public Module Geom2D
         ''' current one.
         ''' </summary>
         Public Sub New(ByVal PrevToken As Token, ByVal CurToken As Token)
-            StartPoint.X = Convert.ToDouble(PrevToken.X)
-            StartPoint.Y = Convert.ToDouble(PrevToken.Y)
-            EndPoint.X = Convert.ToDouble(CurToken.X)
-            EndPoint.Y = Convert.ToDouble(CurToken.Y)
-            Raggio = Convert.ToDouble(CurToken.R)
+            StartPoint.X = PrevToken.X
+            StartPoint.Y = PrevToken.Y
+            EndPoint.X = CurToken.X
+            EndPoint.Y = CurToken.Y
+            Raggio = CurToken.R
             CentroArco = New Punto(0.0, 0.0)
             RunMode = CurToken.RunMode
             GeomError = False

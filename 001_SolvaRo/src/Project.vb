@@ -91,7 +91,7 @@ Public Class Project
         MyState = State
         Me.SelectAllString = SelectAllString
         Me.GraphicQuality = GraphicQuality
-        PixelsPerMm = CSng(1 / ScreenScale.g)
+        PixelsPerMm = CSng(1 / ScreenScale.MmPerPixel)
         MyDraw = Draw
         MyDraw.BackColor = Color.Black
         MyDraw.Cursor = Cursors.Cross

@@ -35,7 +35,7 @@ Public Class Format
 End Class
 
 Public Class ScreenScale
-    Public Shared ReadOnly Property g As Double
+    Public Shared ReadOnly Property MmPerPixel As Double
         Get
             Return SolvaRo.VideoFunc.ScreenAdapting(14.095)
         End Get
@@ -96,22 +96,22 @@ End Class
 
     Sub New(ByVal Ray As Single)
         Carattere = New Carattere(2 * Ray, 2 * Ray)
-        Carattere.AddToken(New Token(0, 0, Ray, 0, Single.NaN))
-        Carattere.AddToken(New Token(3, Ray, 0, Ray, Single.NaN))
-        Carattere.AddToken(New Token(3, 0, -Ray, Ray, Single.NaN))
-        Carattere.AddToken(New Token(3, -Ray, 0, Ray, Single.NaN))
-        Carattere.AddToken(New Token(3, 0, Ray, Ray, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G100, 0, Ray, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G3, Ray, 0, Ray, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G3, 0, -Ray, Ray, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G3, -Ray, 0, Ray, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G3, 0, Ray, Ray, Single.NaN))
         Carattere.UpdatePath()
         Type = "Circle"
     End Sub
 
     Sub New(ByVal Width As Single, ByVal Height As Single)
         Carattere = New Carattere(Width, Height)
-        Carattere.AddToken(New Token(0, -Height / 2, -Width / 2, 0, Single.NaN))
-        Carattere.AddToken(New Token(1, -Height / 2, Width / 2, 0, Single.NaN))
-        Carattere.AddToken(New Token(1, Height / 2, Width / 2, 0, Single.NaN))
-        Carattere.AddToken(New Token(1, Height / 2, -Width / 2, 0, Single.NaN))
-        Carattere.AddToken(New Token(1, -Height / 2, -Width / 2, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G100, -Height / 2, -Width / 2, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G1, -Height / 2, Width / 2, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G1, Height / 2, Width / 2, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G1, Height / 2, -Width / 2, 0, Single.NaN))
+        Carattere.AddToken(New Token(GlobalConst.G1, -Height / 2, -Width / 2, 0, Single.NaN))
         Carattere.UpdatePath()
         Type = "Rectangle"
     End Sub
@@ -197,16 +197,13 @@ End Class
 
 
     Public Function AddCar(ByVal C As Carattere) As Boolean
-        Dim Car2 As Carattere
-        Car2 = C.Clone
-        Car.Add(Car2)
+        Car.Add(C.Clone)
         Return True
     End Function
 
 
     Public Function AddCar(ByVal C As Carattere, ByVal Size As Single, ByRef Tool As Tool, Optional ByVal ToolCompensation As Boolean = True) As Boolean
         Dim Car2 As Carattere
-        Dim Car3 As Carattere
         Car2 = C.Clone
         Car2.Tool = Tool
 
@@ -215,8 +212,7 @@ End Class
         Select Case TypeOfString
             Case StringType.HORIZONTAL_GCODE
                 If ToolCompensation Then
-                    Car3 = Car2
-                    Car3.Width += 2 * Car2.Tool.Diameter
+                    Car2.Width += 2 * Car2.Tool.Diameter
                     Car2.ReSetBounds(Car2.Width / 2, Car2.Height / 2)
                 End If
                 Car2.ShiftX(Me.GetLenght(CurrentRow) + (Car2.Width) / 2)

@@ -63,10 +63,10 @@ Public Class StandardMachine
 
     '---
 
-    Private MyIso_G1Code As String = G.GetMode(1)
-    Private MyIso_G2Code As String = G.GetMode(2)
-    Private MyIso_G3Code As String = G.GetMode(3)
-    Private MyIso_G0Code As String = G.GetMode(0)
+    Private MyIso_G1Code As String = G.GetMode(GlobalConst.G1)
+    Private MyIso_G2Code As String = G.GetMode(GlobalConst.G2)
+    Private MyIso_G3Code As String = G.GetMode(GlobalConst.G3)
+    Private MyIso_G0Code As String = G.GetMode(GlobalConst.G100)
 
     ''' <summary>
     ''' Reading this property changes state: it records G0 as the last mode and G0_FEED as the last
@@ -78,14 +78,14 @@ Public Class StandardMachine
             If Single.IsNaN(MyLastProgrammedMode) Then
                 AddComment("(Last Programmed Mode Is Nothing)")
                 MyLastProgrammedFeed = G0_FEED
-                MyLastProgrammedMode = 0
+                MyLastProgrammedMode = GlobalConst.G100
                 Return MyIso_G0Code
             Else
-                If RepeatMode = False AndAlso MyLastProgrammedMode = 0 Then
+                If RepeatMode = False AndAlso MyLastProgrammedMode = GlobalConst.G100 Then
                     Return VoidTabString(MyIso_G0Code)
                 Else
                     MyLastProgrammedFeed = G0_FEED
-                    MyLastProgrammedMode = 0
+                    MyLastProgrammedMode = GlobalConst.G100
                     Return MyIso_G0Code
                 End If
             End If
@@ -103,13 +103,13 @@ Public Class StandardMachine
         Get
             If Single.IsNaN(MyLastProgrammedMode) Then
                 AddComment("(Last Programmed Mode Is Nothing)")
-                MyLastProgrammedMode = 1
+                MyLastProgrammedMode = GlobalConst.G1
                 Return MyIso_G1Code
             Else
-                If RepeatMode = False AndAlso MyLastProgrammedMode = 1 Then
+                If RepeatMode = False AndAlso MyLastProgrammedMode = GlobalConst.G1 Then
                     Return VoidTabString(MyIso_G1Code)
                 Else
-                    MyLastProgrammedMode = 1
+                    MyLastProgrammedMode = GlobalConst.G1
                     Return MyIso_G1Code
                 End If
             End If
@@ -123,13 +123,13 @@ Public Class StandardMachine
         Get
             If Single.IsNaN(MyLastProgrammedMode) Then
                 AddComment("(Last Programmed Mode Is Nothing)")
-                MyLastProgrammedMode = 2
+                MyLastProgrammedMode = GlobalConst.G2
                 Return MyIso_G2Code
             Else
-                If RepeatMode = False AndAlso MyLastProgrammedMode = 2 Then
+                If RepeatMode = False AndAlso MyLastProgrammedMode = GlobalConst.G2 Then
                     Return VoidTabString(MyIso_G2Code)
                 Else
-                    MyLastProgrammedMode = 2
+                    MyLastProgrammedMode = GlobalConst.G2
                     Return MyIso_G2Code
                 End If
             End If
@@ -143,13 +143,13 @@ Public Class StandardMachine
         Get
             If Single.IsNaN(MyLastProgrammedMode) Then
                 AddComment("(Last Programmed Mode Is Nothing)")
-                MyLastProgrammedMode = 3
+                MyLastProgrammedMode = GlobalConst.G3
                 Return MyIso_G3Code
             Else
-                If RepeatMode = False AndAlso MyLastProgrammedMode = 3 Then
+                If RepeatMode = False AndAlso MyLastProgrammedMode = GlobalConst.G3 Then
                     Return VoidTabString(MyIso_G3Code)
                 Else
-                    MyLastProgrammedMode = 3
+                    MyLastProgrammedMode = GlobalConst.G3
                     Return MyIso_G3Code
                 End If
             End If
@@ -164,7 +164,7 @@ Public Class StandardMachine
     ''' </summary>
     Default Public ReadOnly Property Iso_GetPrimary(ByVal Y As Single, Optional ByVal Scale As Boolean = True) As String
         Get
-            Dim T As New Token(CType(0, Byte), Y, 0, 0, 0)
+            Dim T As New Token(GlobalConst.G100, Y, 0, 0, 0)
             Return Iso_GetPrimary(T, Scale)
         End Get
     End Property
@@ -195,7 +195,7 @@ Public Class StandardMachine
 
     Public ReadOnly Property Iso_GetSecondary(ByVal X As Single, Optional ByVal Scale As Boolean = True) As String
         Get
-            Dim T As New Token(CType(0, Byte), 0, X, 0, 0)
+            Dim T As New Token(GlobalConst.G100, 0, X, 0, 0)
             Return Iso_GetSecondary(T, Scale)
         End Get
     End Property
@@ -221,7 +221,7 @@ Public Class StandardMachine
 
     Public ReadOnly Property Iso_GetSlave(ByVal Z As Single, Optional ByVal Scale As Boolean = True) As String
         Get
-            Dim T As New Token(CType(0, Byte), 0, 0, 0, Z)
+            Dim T As New Token(GlobalConst.G100, 0, 0, 0, Z)
             Return Iso_GetSLave(T, Scale)
         End Get
     End Property
@@ -514,9 +514,9 @@ Public Class StandardMachine
             If ScaleRay Then Ray *= ScaleRayFactor
             With Me
                 Select Case Token.RunMode
-                    Case 0, 1
+                    Case GlobalConst.G100, GlobalConst.G1
                         Return ""
-                    Case 2, 3
+                    Case GlobalConst.G2, GlobalConst.G3
                         Return "R" & Project.Format(Ray, "", "")
                     Case Else
                         Return "R is not defined for this Token!"
@@ -586,7 +586,7 @@ Public Class StandardMachine
             ' the last written primary and secondary. Those are stored scaled and must be divided
             ' back, because WarningTest scales again: with factor 2, a stored 10 becomes 5 here
             ' and 10 again inside the test.
-            If PrevToken.RunMode = 4 Then ' Se la modalita precedente è riservata, devo cercare le vere coordinate secondarie
+            If PrevToken.RunMode = GlobalConst.BOUNDS Then ' Se la modalita precedente è riservata, devo cercare le vere coordinate secondarie
                 AddComment("(Reserved Token Detect)")
                 Dim ITokenY, ITokenX As Single
                 ITokenY = MyLastProgrammedPrimary
@@ -598,7 +598,7 @@ Public Class StandardMachine
                     ITokenX /= ScaleSecondaryFactor
                 End If
                 ' A NaN Z keeps the slave axis out of this rebuilt point.
-                Dim ITokenReal As New Token(0, ITokenY, ITokenX, 0, Single.NaN)
+                Dim ITokenReal As New Token(GlobalConst.G100, ITokenY, ITokenX, 0, Single.NaN)
                 If WarningTest(ITokenReal, CurrToken) Then Cf = WarningZoneFeed
             Else
                 If WarningTest(PrevToken, CurrToken) Then Cf = WarningZoneFeed
@@ -606,15 +606,15 @@ Public Class StandardMachine
             ' Each Add joins the words left to right, so mode, axes, R and feed update their
             ' stored state in that order.
             Select Case CurrToken.RunMode
-                Case 1
+                Case GlobalConst.G1
                     Add(Iso_G1Code & Iso_GetPrimary(CurrToken) & Iso_GetSecondary(CurrToken) & Iso_GetSLave(CurrToken) & Iso_GetRay(CurrToken) & Iso_GetFeed(Cf))
-                Case 2
+                Case GlobalConst.G2
                     Add(Iso_G2Code & Iso_GetPrimary(CurrToken) & Iso_GetSecondary(CurrToken) & Iso_GetSLave(CurrToken) & Iso_GetRay(CurrToken) & Iso_GetFeed(Cf))
-                Case 3
+                Case GlobalConst.G3
                     Add(Iso_G3Code & Iso_GetPrimary(CurrToken) & Iso_GetSecondary(CurrToken) & Iso_GetSLave(CurrToken) & Iso_GetRay(CurrToken) & Iso_GetFeed(Cf))
                 ' A rapid is lift, move in plane, plunge: release height first, then the move,
                 ' then working depth at the tool feed.
-                Case 0
+                Case GlobalConst.G100
                     With Project
                         AddComment("(Rapid Mode Programmed)")
                         Add(Iso_GetZeroReleaseRef(T))
@@ -638,9 +638,9 @@ Public Class StandardMachine
         Add("(--DEMO VERSION--)")
         ' The stored G2 and G3 codes are swapped for this run only and swapped back at its end.
         If Not Iso_RightHandRuleCompliant Then
-            Dim TempVarName As String = MyIso_G2Code
+            Dim G2Code As String = MyIso_G2Code
             MyIso_G2Code = MyIso_G3Code
-            MyIso_G3Code = TempVarName
+            MyIso_G3Code = G2Code
             AddComment("(Mode G2/G3 Was Swapped)")
         End If
         Try
@@ -655,12 +655,11 @@ Public Class StandardMachine
                 Exit Sub
             Else
                 Dim C As Carattere
-                Dim T, LastTool As Tool
+                Dim LastTool As Tool
                 ' The first item's tool is used by ProgramStart. LastTool starts as Nothing, so no
                 ' tool change is written before the first item.
                 C = CType(Items.Item(0), Carattere)
-                T = C.Tool
-                ProgramStart(T)
+                ProgramStart(C.Tool)
                 LastTool = Nothing
                 For ItemIndex As Integer = 0 To Items.Count - 1
                     C = CType(Items.Item(ItemIndex), Carattere)
@@ -672,12 +671,12 @@ Public Class StandardMachine
                     ' Each step pairs token I-1 with token I, so token 5 is only ever a previous
                     ' point. With 20 tokens T1 is 10 and the pairs run from 5→6 to 9→10; with fewer
                     ' than 12 tokens the loop goes on to the last token.
-                    If T1 >= 6 Then
-                        For I As Integer = 6 To T1
+                    If T1 >= GlobalConst.NO_OF_RESERVED_TOKENS Then
+                        For I As Integer = GlobalConst.NO_OF_RESERVED_TOKENS To T1
                             AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
                         Next
                     Else
-                        For I As Integer = 6 To C.Tokens.Count - 1
+                        For I As Integer = GlobalConst.NO_OF_RESERVED_TOKENS To C.Tokens.Count - 1
                             AddToken(CType(C.Tokens(I - 1), Token), CType(C.Tokens(I), Token), C.Tool)
                         Next
                     End If
@@ -690,9 +689,9 @@ Public Class StandardMachine
             End If
         Finally
             If Not Iso_RightHandRuleCompliant Then
-                Dim TempVarName As String = MyIso_G2Code
+                Dim G2Code As String = MyIso_G2Code
                 MyIso_G2Code = MyIso_G3Code
-                MyIso_G3Code = TempVarName
+                MyIso_G3Code = G2Code
             End If
         End Try
     End Sub
@@ -753,10 +752,10 @@ Public Class StandardMachine
             Iso_CoolantActivateCode = Myini.GetString("Cooling", "Iso_CoolantActivateCode", "M7")
             Iso_CoolantDeActivateCode = Myini.GetString("Cooling", "Iso_CoolantDeActivateCode", "M9")
 
-            MyIso_G1Code = Myini.GetString("Modes", "MyIso_G1Code", G.GetMode(1))
-            MyIso_G2Code = Myini.GetString("Modes", "MyIso_G2Code", G.GetMode(2))
-            MyIso_G3Code = Myini.GetString("Modes", "MyIso_G3Code", G.GetMode(3))
-            MyIso_G0Code = Myini.GetString("Modes", "MyIso_G0Code", G.GetMode(0))
+            MyIso_G1Code = Myini.GetString("Modes", "MyIso_G1Code", G.GetMode(GlobalConst.G1))
+            MyIso_G2Code = Myini.GetString("Modes", "MyIso_G2Code", G.GetMode(GlobalConst.G2))
+            MyIso_G3Code = Myini.GetString("Modes", "MyIso_G3Code", G.GetMode(GlobalConst.G3))
+            MyIso_G0Code = Myini.GetString("Modes", "MyIso_G0Code", G.GetMode(GlobalConst.G100))
 
             DeleteSpaces = Myini.GetBoolean("Formatting", "DeleteSpaces", False)
             RepeatMode = Myini.GetBoolean("Formatting", "RepeatMode", False)

@@ -52,32 +52,30 @@ Public Class State
         'Se la lista è vuota non faccio nulla
         If List.Count = 0 Then Return Project.Stringhe
 
-        Dim PreviousState As ArrayList
-        Dim PreviousState2 As New StateObj
-        PreviousState2.InvertX = List(List.Count - 1).InvertX
-        PreviousState2.InvertY = List(List.Count - 1).InvertY
+        Dim PreviousState As New StateObj
+        PreviousState.InvertX = List(List.Count - 1).InvertX
+        PreviousState.InvertY = List(List.Count - 1).InvertY
 
 
         ' Clone is a shallow copy, so the restored strings are the snapshot's own objects.
-        PreviousState2.Lista = List(List.Count - 1).Lista.Clone
+        PreviousState.Lista = List(List.Count - 1).Lista.Clone
         List.RemoveAt(List.Count - 1)
 
         'Invertire i comandi se diversi
-        For Each Stringa As Stringa In PreviousState2.Lista
+        For Each Stringa As Stringa In PreviousState.Lista
             For Each c As Carattere In Stringa.Car
                 ' Mirror only when the flags differ: a state saved unmirrored and restored while
                 ' InvertX is set is flipped once.
-                If Project.InvertX Xor PreviousState2.InvertX Then c.MirrorX()
-                If Project.InvertY Xor PreviousState2.InvertY Then c.MirrorY()
+                If Project.InvertX Xor PreviousState.InvertX Then c.MirrorX()
+                If Project.InvertY Xor PreviousState.InvertY Then c.MirrorY()
                 ' Rebind each character to the current tool table entry with the same ID.
                 c.Tool = CType(Project.ToolTable.Tol(c.Tool.ID), Tool)
                 c.UpdatePath()
             Next
         Next
-        Project.Stringhe = PreviousState2.Lista
+        Project.Stringhe = PreviousState.Lista
         Project.Refresh()
-        PreviousState = PreviousState2.Lista
-        Return PreviousState
+        Return PreviousState.Lista
     End Function
 
     Public Function Clear()

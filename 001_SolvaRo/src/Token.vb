@@ -47,8 +47,7 @@ End Enum
         End If
     End Sub
     Public Overrides Function ToString() As String
-        Dim tCost As New GlobalConst
-        Return tCost.GetMode(RunMode)
+        Return New GlobalConst().GetMode(RunMode)
     End Function
 
     Public Sub Reset()
@@ -64,10 +63,10 @@ End Enum
     ''' </summary>
     Public Sub SwapMode()
         Select Case RunMode
-            Case 2
-                RunMode = 3
-            Case 3
-                RunMode = 2
+            Case GlobalConst.G2
+                RunMode = GlobalConst.G3
+            Case GlobalConst.G3
+                RunMode = GlobalConst.G2
         End Select
     End Sub
 
@@ -93,16 +92,16 @@ End Enum
     End Sub
 
     Public Function GetText() As String
-        Dim Dummy As String
+        Dim Text As String
         ' R is printed only for modes 2 and 3, the modes the zone test treats as arcs.
         Select Case Me.RunMode
-            Case 0, 1
-                Dummy = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString
-            Case 2, 3
-                Dummy = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString & " R:" & Me.R.ToString
+            Case GlobalConst.G100, GlobalConst.G1
+                Text = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString
+            Case GlobalConst.G2, GlobalConst.G3
+                Text = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString & " R:" & Me.R.ToString
             Case Else
-                Dummy = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString
+                Text = Me.ToString & " Y:" & Me.Y.ToString & " X:" & Me.X.ToString & " Z:" & Me.Z.ToString
         End Select
-        Return Dummy
+        Return Text
     End Function
 End Class

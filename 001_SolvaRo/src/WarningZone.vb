@@ -106,10 +106,10 @@ Public Class WarningZone
     ''' crossing itself.
     ''' </summary>
     Private Function MakeRect(ByVal P As GraphicsPath, ByVal PStart As PointF, ByVal PEnd As PointF, ByVal DX As Single, ByVal DY As Single)
-        Dim Point1 As New PointF(CSng((PStart.X - DX)), CSng((PStart.Y + DY)))   'Punto 1
-        Dim Point2 As New PointF(CSng((PStart.X + DX)), CSng((PStart.Y - DY)))   'Punto 2
-        Dim Point3 As New PointF(CSng((PEnd.X + DX)), CSng((PEnd.Y - DY)))   ' Punto 3
-        Dim Point4 As New PointF(CSng((PEnd.X - DX)), CSng((PEnd.Y + DY)))   'Punto 4
+        Dim Point1 As New PointF(PStart.X - DX, PStart.Y + DY)   'Punto 1
+        Dim Point2 As New PointF(PStart.X + DX, PStart.Y - DY)   'Punto 2
+        Dim Point3 As New PointF(PEnd.X + DX, PEnd.Y - DY)   ' Punto 3
+        Dim Point4 As New PointF(PEnd.X - DX, PEnd.Y + DY)   'Punto 4
         P.StartFigure()
         P.AddLine(Point1, Point2)
         P.AddLine(Point2, Point3)
@@ -141,13 +141,13 @@ Public Class WarningZone
 
         MyPath = New GraphicsPath
         Select Case CurrToken.RunMode
-            Case 0, 1
+            Case GlobalConst.G100, GlobalConst.G1
                 CreateRectLine(MyPath, New PointF(PrevToken.X, PrevToken.Y), New PointF(CurrToken.X, CurrToken.Y))
 
                 MyPath.StartFigure()
-            Case 2, 3
+            Case GlobalConst.G2, GlobalConst.G3
                 TempCarattere = New Carattere(1, 1)
-                TempCarattere.AddToken(New Token(CType(1, Byte), PrevToken.Y, PrevToken.X, PrevToken.R))
+                TempCarattere.AddToken(New Token(GlobalConst.G1, PrevToken.Y, PrevToken.X, PrevToken.R))
                 TempCarattere.AddToken(New Token(CurrToken.RunMode, CurrToken.Y, CurrToken.X, CurrToken.R))
                 TempCarattere.ConvertToLine(5)
                 For J As Integer = 7 To TempCarattere.Tokens.Count - 1

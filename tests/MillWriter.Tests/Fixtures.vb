@@ -51,7 +51,7 @@ Public Module Fixtures
     End Function
     ''' <summary>The client pixel of Draw where a drawing point is painted at the project's view.</summary>
     Public Function PixelOf(ByVal P As Project, ByVal X As Single, ByVal Y As Single) As Point
-        Dim S As Double = P.GraphicScale / ScreenScale.g
+        Dim S As Double = P.GraphicScale / ScreenScale.MmPerPixel
         Return New Point(CInt(P.Draw.ClientSize.Width / 2 + X * S), CInt(P.Draw.ClientSize.Height / 2 - Y * S))
     End Function
 

@@ -20,7 +20,7 @@ Public Class MainWindowTests
 
     ''' <summary>The drawing point that the mouse at the pixel of (X, Y) stands for.</summary>
     Private Shared Function Snapped(ByVal F As MainForm, ByVal X As Single, ByVal Y As Single) As PointF
-        Dim S As Double = F.Project.GraphicScale / ScreenScale.g, Px = PixelOf(F.Project, X, Y)
+        Dim S As Double = F.Project.GraphicScale / ScreenScale.MmPerPixel, Px = PixelOf(F.Project, X, Y)
         Return New PointF(CSng((Px.X - F.Output.ClientSize.Width / 2) / S), CSng((F.Output.ClientSize.Height / 2 - Px.Y) / S))
     End Function
 
