@@ -10,16 +10,14 @@ Public Class About
     Private Sub About_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Versions come from the assemblies defining these types, so they match the libraries
         ' actually loaded.
-        Dim ag As Version = System.Reflection.Assembly.GetAssembly(GetType(SolvaRo.Project)).GetName().Version
-        Dim dn As Version = System.Reflection.Assembly.GetAssembly(GetType(DoNetRun.ExecuteScript)).GetName().Version
+        Dim SolvaRoVersion As Version = System.Reflection.Assembly.GetAssembly(GetType(SolvaRo.Project)).GetName().Version
+        Dim DoNetRunVersion As Version = System.Reflection.Assembly.GetAssembly(GetType(DoNetRun.ExecuteScript)).GetName().Version
 
         ' Only the bracketed number comes from the build; the rest is fixed text.
         App.Text = "MillWriter V.1.1.8 (" & _
         System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString & ")" & vbCrLf
 
-        Dim out1 As String = "SolvaRo.dll  : " & ag.ToString() & vbCrLf
-        Dim out2 As String = "DoNetRun.dll    : " & dn.ToString() & vbCrLf
-        Info.Text = out1 & out2
+        Info.Text = "SolvaRo.dll  : " & SolvaRoVersion.ToString() & vbCrLf & "DoNetRun.dll    : " & DoNetRunVersion.ToString() & vbCrLf
         Button1.Focus()
 
     End Sub

@@ -1,6 +1,6 @@
 Public Class Code
 
-    Private b As String
+    Private CodeText As String
     Public Sub New()
         MyBase.New()
 
@@ -12,7 +12,7 @@ Public Class Code
     End Sub
     Public Sub New(ByVal S As String)
         Me.new()
-        b = S
+        CodeText = S
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
@@ -21,6 +21,6 @@ Public Class Code
 
     Private Sub Code_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer's resource text with the string passed to the constructor.
-        Codes.Text = b
+        Codes.Text = CodeText
     End Sub
 End Class

@@ -38,7 +38,7 @@ Partial Public Class Converting
     Private Sub Converting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DxfConvert = New DxfConvert(Project, Language)
         AddHandler DxfConvert.CurrentState, AddressOf SetStatus
-        AddHandler DxfConvert.ExitCode, AddressOf ShowCloseButton
+        AddHandler DxfConvert.ExitCode, AddressOf ConversionEnded
         AddHandler DxfConvert.DtogOutPut, AddressOf Output
     End Sub
 	Private Sub SetStatus(ByVal Msg As String, ByVal PercentCompleted As Integer)
@@ -51,7 +51,7 @@ Partial Public Class Converting
 		' mid-conversion.
 		Application.DoEvents()
 	End Sub
-	Private Sub ShowCloseButton(ByVal ExitCode As Integer)
+	Private Sub ConversionEnded(ByVal ExitCode As Integer)
 		' Exit code -1 stops the converter and keeps the dialog open; any other code closes it.
 		If ExitCode = -1 Then
 			DxfConvert.Kill()
@@ -63,8 +63,8 @@ Partial Public Class Converting
         DxfConvert.Kill()
         Me.Close()
     End Sub
-    Private Sub Output(ByVal TmpString As String)
-        OutPutWindow.Text = TmpString
+    Private Sub Output(ByVal Line As String)
+        OutPutWindow.Text = Line
         Application.DoEvents()
     End Sub
 

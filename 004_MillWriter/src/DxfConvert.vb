@@ -211,8 +211,8 @@ Public Class DxfConvert
         Temp3 = System.IO.Path.GetTempFileName()
 
         Try
-            ' PlatformID 2 is Win32NT. Lower values are Win32S and Win32Windows.
-            If System.Environment.OSVersion.Platform >= 2 Then
+            ' Values below Win32NT are Win32S and Win32Windows.
+            If System.Environment.OSVersion.Platform >= PlatformID.Win32NT Then
                 'Use "Cmd.exe" if running Windows 2000 or higher
                 DtoG.StartInfo.FileName = "Cmd.exe"
 
@@ -267,21 +267,21 @@ Public Class DxfConvert
         ' Nothing means GetObj has already reported the error.
         If MioCar Is Nothing Then Exit Sub
 
-        Dim DistX, Height As Single
-        Dim Offset, DistY As Object
+        Dim ShapeWidth, Height As Single
+        Dim OffsetX, OffsetY As Object
         Dim strObj As Stringa
         With MioCar.GetLimits()
-            DistX = Math.Abs(.SecondaryMax - .SecondaryMin)
+            ShapeWidth = Math.Abs(.SecondaryMax - .SecondaryMin)
             Height = Math.Abs(.PrimaryMax - .PrimaryMin)
-            Offset = -(.SecondaryMin + ((.SecondaryMax - .SecondaryMin) / 2))
-            DistY = -(.PrimaryMin + ((.PrimaryMax - .PrimaryMin) / 2))
+            OffsetX = -(.SecondaryMin + ((.SecondaryMax - .SecondaryMin) / 2))
+            OffsetY = -(.PrimaryMin + ((.PrimaryMax - .PrimaryMin) / 2))
         End With
         With MioCar
-            .Width = DistX
+            .Width = ShapeWidth
             .Height = Height
-            .ReSetBounds(DistX / 2, Height / 2)
-            .ShiftRelX(Offset)
-            .ShiftRelY(DistY)
+            .ReSetBounds(ShapeWidth / 2, Height / 2)
+            .ShiftRelX(OffsetX)
+            .ShiftRelY(OffsetY)
             .Tool = Project.ToolTable.Tol(0)
             .FontName = "Noname"
             .Row = 0
@@ -306,7 +306,6 @@ Public Class DxfConvert
         Dim objCaratt As New Carattere(0, 0)
         Dim numFmt As New Format(" {0,9:0.000} ", "")
         Dim istruct() As String
-        Dim TypeInst As Byte
         Dim lin As String
 
         RaiseEvent CurrentState(Language.Items(11), 66)
@@ -323,19 +322,16 @@ Public Class DxfConvert
                     Case "G100" 'move
                         ' A line with fewer than four fields throws, which ends parsing and
                         ' returns Nothing.
-                        Call nuovo.SetT(0, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
+                        Call nuovo.SetT(SolvaRo.Token.Type.G0, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
                         objCaratt.AddToken(nuovo)
                     Case "G1"
-                        TypeInst = 1
-                        Call nuovo.SetT(1, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
+                        Call nuovo.SetT(SolvaRo.Token.Type.G1, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
                         objCaratt.AddToken(nuovo)
                     Case "G2" 'arc
-                        TypeInst = 2
-                        Call nuovo.SetT(2, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
+                        Call nuovo.SetT(SolvaRo.Token.Type.G2, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
                         objCaratt.AddToken(nuovo)
                     Case "G3"
-                        TypeInst = 3
-                        Call nuovo.SetT(3, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
+                        Call nuovo.SetT(SolvaRo.Token.Type.G3, numFmt.Format(istruct(1)), numFmt.Format(istruct(2)), numFmt.Format(istruct(3)), Single.NaN)
                         objCaratt.AddToken(nuovo)
                 End Select
             End While

@@ -32,7 +32,7 @@ Partial Public Class MainForm
         Output.Dock = DockStyle.Fill
 
         'Inizializza classe Project
-        Project = New Project(Me, Output, State, MnuStringSel.Checked, 1)
+        Project = New Project(Me, Output, State, MnuStringSel.Checked, SolvaRo.GlobalConst.HIGHT_SPEED)
 
         Properties = New Properties(Project)
 
@@ -109,7 +109,7 @@ Partial Public Class MainForm
             AddHandler Geom2D.DrawError, AddressOf Errlog
 
         Catch ex As Exception
-            MsgBox(ex.Message, 0)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             End
         End Try
 
@@ -130,7 +130,7 @@ Partial Public Class MainForm
             Me.Text = CStr(Language.Items(14))
 
         Catch ex As Exception
-            MsgBox(ex.Message, 0)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         End Try
 
     End Sub
@@ -167,15 +167,13 @@ Partial Public Class MainForm
     Private Sub CreateToolsTable()
 
         'Tools.Populate
-        Dim lormerTools As New ArrayList
+        Dim ColorNames As New ArrayList
         Dim Prop As PropertyInfo
-        Dim Txt As String
 
         ' The names of the static public Color properties supply the colours for the placeholder
         ' tools.
         For Each Prop In GetType(System.Drawing.Color).GetProperties(BindingFlags.Static Or BindingFlags.Public)
-            Txt = Prop.Name
-            lormerTools.Add(Txt)
+            ColorNames.Add(Prop.Name)
         Next
 
         ' Slot 0 holds the only usable tool at startup. Its eighth argument, 0, matches its slot
@@ -191,7 +189,7 @@ Partial Public Class MainForm
         ' i + 1, so i = 1 uses entry 2 and i = 31 uses entry 32. The first two names are never
         ' used, and the list needs at least 33 entries.
         For i = 1 To 31
-            Dim ToolEmpty As New Tool(0, "Void", 0, 0, 0, Color.FromName(CStr(lormerTools(i + 1))), CStr(Language.Items(1)), i, False, 0)
+            Dim ToolEmpty As New Tool(0, "Void", 0, 0, 0, Color.FromName(CStr(ColorNames(i + 1))), CStr(Language.Items(1)), i, False, 0)
             Project.ToolTable.AddTool(ToolEmpty)
         Next
 
@@ -245,7 +243,7 @@ Partial Public Class MainForm
         MnuAntialias.Checked = False
         MnuHightSpeed.Checked = True
 
-        Project.GraphicQuality = 1
+        Project.GraphicQuality = SolvaRo.GlobalConst.HIGHT_SPEED
         Project.Refresh()
 
     End Sub
@@ -256,7 +254,7 @@ Partial Public Class MainForm
         MnuHightSpeed.Checked = False
         MnuHightQuality.Checked = True
 
-        Project.GraphicQuality = 2
+        Project.GraphicQuality = SolvaRo.GlobalConst.HIGHT_QUALITY
         Project.Refresh()
 
     End Sub
@@ -267,7 +265,7 @@ Partial Public Class MainForm
         MnuHightQuality.Checked = False
         MnuAntialias.Checked = True
 
-        Project.GraphicQuality = 4
+        Project.GraphicQuality = SolvaRo.GlobalConst.ANTIALIAS
         Project.Refresh()
 
     End Sub
@@ -509,18 +507,18 @@ Partial Public Class MainForm
 
     Private Sub MnuFreeRotation_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MnuFreeRotation.Click
 
-        Dim Slash As String
-        Slash = InputBox(CStr(Language.Items(2)))
-        Slash = Slash.Trim
+        Dim AngleText As String
+        AngleText = InputBox(CStr(Language.Items(2)))
+        AngleText = AngleText.Trim
 
         ' Blank input, including Cancel, does nothing. Valid numeric text is converted with
         ' Convert.ToSingle and the current culture, so "30" rotates by 30.
-        If Slash = "" Then Exit Sub
+        If AngleText = "" Then Exit Sub
 
-        If Input_Validate.IsNumber(Slash) Then
-            Rotate(Convert.ToSingle(Slash))
+        If Input_Validate.IsNumber(AngleText) Then
+            Rotate(Convert.ToSingle(AngleText))
         Else
-            MsgBox(CStr(Language.Items(3)), 48)
+            MsgBox(CStr(Language.Items(3)), MsgBoxStyle.Exclamation)
         End If
 
     End Sub
@@ -655,7 +653,7 @@ Partial Public Class MainForm
 
         Else
 
-            MsgBox(CStr(Language.Items(4)), 48)
+            MsgBox(CStr(Language.Items(4)), MsgBoxStyle.Exclamation)
             Exit Sub
 
         End If
@@ -672,7 +670,7 @@ Partial Public Class MainForm
             Dim MyDirectory As DirectoryInfo = New DirectoryInfo(path)
 
             Dim MyMenu As MenuItem
-            Dim SelectMachinesHandler As New EventHandler(AddressOf SelectFunctions)
+            Dim SelectFunctionsHandler As New EventHandler(AddressOf SelectFunctions)
 
             Dim Counter As Integer = 0
 
@@ -682,7 +680,7 @@ Partial Public Class MainForm
             MnuCustomFunctions.MenuItems.Clear()
             For Each dir As DirectoryInfo In MyDirectory.GetDirectories
 
-                MyMenu = New MenuItem(dir.Name, SelectMachinesHandler)
+                MyMenu = New MenuItem(dir.Name, SelectFunctionsHandler)
                 MyMenu.RadioCheck = True
                 MnuCustomFunctions.MenuItems.Add(MyMenu)
                 Counter += 1
@@ -693,7 +691,7 @@ Partial Public Class MainForm
 
                 ' With no subfolders, a single disabled entry is shown. Being disabled, its
                 ' handler never fires.
-                MyMenu = New MenuItem(CStr(Language.Items(5)), SelectMachinesHandler)
+                MyMenu = New MenuItem(CStr(Language.Items(5)), SelectFunctionsHandler)
                 MyMenu.Enabled = False
                 MnuCustomFunctions.MenuItems.Add(MyMenu)
 
@@ -701,7 +699,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            MsgBox(ex.Message, 0)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
 
         End Try
 
@@ -764,7 +762,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            MsgBox(ex.Message, 0)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
 
         End Try
 
@@ -781,17 +779,17 @@ Partial Public Class MainForm
         Next
 
         'Checka il menu selezionato ed imposta la macchina
-        Dim MyMenu_ As MenuItem = DirectCast(sender, MenuItem)
-        MyMenu_.Checked = True
-        Project.MachineName = MyMenu_.Text
+        Dim ClickedItem As MenuItem = DirectCast(sender, MenuItem)
+        ClickedItem.Checked = True
+        Project.MachineName = ClickedItem.Text
 
     End Sub
 
     Private Sub Wizard(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim MyMenu_ As MenuItem = DirectCast(sender, MenuItem)
+        Dim ClickedItem As MenuItem = DirectCast(sender, MenuItem)
 
-        Select Case MyMenu_.Text
+        Select Case ClickedItem.Text
             ' Wizard tells its items apart only by caption, so the captions must stay equal to
             ' Language.Items(18) and (19) as built in MnuMachines_PopUp.
             Case CStr(Language.Items(18))
@@ -802,7 +800,7 @@ Partial Public Class MainForm
                     Dim Explorer As New Machine_Explorer.Explorer
                     Explorer.Show()
                 Catch ex As Exception
-                    MsgBox(ex.Message, 48)
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
         End Select
 
@@ -818,7 +816,7 @@ Partial Public Class MainForm
         Dim Path As String = AppDomain.CurrentDomain.BaseDirectory & "Machines"
 
         'Seleziona Action
-        MsgBox(CStr(Language.Items(17)), 64)
+        MsgBox(CStr(Language.Items(17)), MsgBoxStyle.Information)
 
         ' Only the checked machine entry is used. If none is checked, ActionName stays empty and
         ' File.Exists returns False, which leads to the error branch below.
@@ -843,7 +841,7 @@ Partial Public Class MainForm
 
         Else
 
-            MsgBox(CStr(Language.Items(6)), 48)
+            MsgBox(CStr(Language.Items(6)), MsgBoxStyle.Exclamation)
             ' Clearing MachineName means the next rebuild of the Machines menu checks no entry.
             ' That keeps Generate disabled until a machine is chosen again.
             Project.MachineName = ""

@@ -85,24 +85,24 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MnuEditMachine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuEditMachine.Click
-        Dim CategoryPath As String = ""
+        Dim ScriptPath As String = ""
         Dim MachinePath As String = AppDomain.CurrentDomain.BaseDirectory & "Machines"
         ' BaseDirectory already ends with a separator, so none is added before "Machines". For
         ' a machine named M the path is ...\Machines\M\M.vb.
-        CategoryPath = MachinePath & "\" & Project.MachineName & "\" & Project.MachineName & ".vb"
-        If File.Exists(CategoryPath) Then
+        ScriptPath = MachinePath & "\" & Project.MachineName & "\" & Project.MachineName & ".vb"
+        If File.Exists(ScriptPath) Then
             MsgBox(Language.Items(8), MsgBoxStyle.Exclamation)
             Try
                 ' This opens the file with whatever program the shell associates with .vb. If
                 ' that throws, Notepad is tried instead. A second failure is reported and
                 ' nothing else happens.
-                System.Diagnostics.Process.Start(CategoryPath)
+                System.Diagnostics.Process.Start(ScriptPath)
             Catch Ex As Exception
                 Try
-                    Dim ProcessRefreshProjects As New System.Diagnostics.Process
-                    ProcessRefreshProjects.StartInfo.FileName = "Notepad.exe"
-                    ProcessRefreshProjects.StartInfo.Arguments = """" & CategoryPath & """"
-                    ProcessRefreshProjects.Start()
+                    Dim NotepadProcess As New System.Diagnostics.Process
+                    NotepadProcess.StartInfo.FileName = "Notepad.exe"
+                    NotepadProcess.StartInfo.Arguments = """" & ScriptPath & """"
+                    NotepadProcess.Start()
                 Catch Ex1 As Exception
                     MsgBox(Ex1.Message)
                     Exit Sub
@@ -125,22 +125,22 @@ Partial Public Class MainForm
 #Region " Machines Config "
     Private Sub MnuEditMachineConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuEditMachineConfig.Click
         Dim MachinePath As String = AppDomain.CurrentDomain.BaseDirectory & "Machines"
-        Dim ME1 As New System.Windows.Forms.OpenFileDialog
-        ME1.Filter = Language.Items(10)
-        ME1.DefaultExt = "ini"
+        Dim ConfigFileDialog As New System.Windows.Forms.OpenFileDialog
+        ConfigFileDialog.Filter = Language.Items(10)
+        ConfigFileDialog.DefaultExt = "ini"
         ' The dialog opens in the folder of the current machine, beside the file used by
         ' MnuEditMachine.
-        ME1.InitialDirectory = MachinePath & "\" & Project.MachineName
-        If ME1.ShowDialog() = DialogResult.Cancel Then Exit Sub
+        ConfigFileDialog.InitialDirectory = MachinePath & "\" & Project.MachineName
+        If ConfigFileDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Try
-            Dim ProcessRefreshProjects As New System.Diagnostics.Process
-            ProcessRefreshProjects.StartInfo.FileName = "Notepad.exe"
-            ProcessRefreshProjects.StartInfo.Arguments = """" & ME1.FileName & """"
-            ProcessRefreshProjects.Start()
+            Dim NotepadProcess As New System.Diagnostics.Process
+            NotepadProcess.StartInfo.FileName = "Notepad.exe"
+            NotepadProcess.StartInfo.Arguments = """" & ConfigFileDialog.FileName & """"
+            NotepadProcess.Start()
         Catch Ex As Exception
             MsgBox(Ex.Message)
         End Try
-        ME1.Dispose()
+        ConfigFileDialog.Dispose()
     End Sub
 #End Region
 
@@ -173,15 +173,12 @@ Partial Public Class MainForm
 #Region " Help "
     Private Sub MnuContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuContents.Click
         Try
-            ' This Language is a string scoped to the Try block only. The Language in the
-            ' Catch below is the ListBox field again, so the message still comes from the
-            ' localized items.
-            Dim Language As String = GetSetting(Application.ProductName, "Settings", "Language", "").Trim
-            If Language = "" Then
+            Dim LanguageSetting As String = GetSetting(Application.ProductName, "Settings", "Language", "").Trim
+            If LanguageSetting = "" Then
                 System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "Manual.pdf")
                 Exit Sub
             End If
-            System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "Manual-" & Language & ".pdf")
+            System.Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "Manual-" & LanguageSetting & ".pdf")
         Catch ex As Exception
             MsgBox(Language.Items(11))
             Exit Sub
@@ -220,8 +217,7 @@ Partial Public Class MainForm
         If IsNothing(C) Then
             Exit Sub
         End If
-        Dim Text As String = C.GetText.ToString
-        Code1 = New Code(Text)
+        Code1 = New Code(C.GetText.ToString)
         Code1.ShowDialog()
     End Sub
 #End Region
@@ -238,7 +234,7 @@ Partial Public Class MainForm
         If T.Diameter < 1 Then D = 1 Else D = T.Diameter
         C = New Carattere(D, D)
 
-        C.AddToken(New Token((0), 0, 0, 0, System.Single.NaN))
+        C.AddToken(New Token(SolvaRo.Token.Type.G0, 0, 0, 0, System.Single.NaN))
         C.Tool = Project.ToolTable.Tol(0)
         C.FontName = "POINT"
         C.UpdatePath()
@@ -258,9 +254,9 @@ Partial Public Class MainForm
         ' zero.
         C = New Carattere(1, 1)
 
-        C.AddToken(New Token((0), 0, 0.5, 0, System.Single.NaN))
-        C.AddToken(New Token((3), 0, -0.5, 0.5, System.Single.NaN))
-        C.AddToken(New Token((3), 0, 0.5, 0.5, System.Single.NaN))
+        C.AddToken(New Token(SolvaRo.Token.Type.G0, 0, 0.5, 0, System.Single.NaN))
+        C.AddToken(New Token(SolvaRo.Token.Type.G3, 0, -0.5, 0.5, System.Single.NaN))
+        C.AddToken(New Token(SolvaRo.Token.Type.G3, 0, 0.5, 0.5, System.Single.NaN))
 
         C.Tool = Project.ToolTable.Tol(0)
         C.FontName = "CIRCLE"
@@ -299,8 +295,8 @@ Partial Public Class MainForm
                 C = New Carattere(Num, D)
                 ' The endpoints sit at -Num/2 and +Num/2, so a length of 10 gives -5 and 5.
                 ' The segment is centred on zero and spans exactly Num.
-                C.AddToken(New Token((0), 0, -Num / 2, 0, System.Single.NaN))
-                C.AddToken(New Token((1), 0, Num / 2, 0, System.Single.NaN))
+                C.AddToken(New Token(SolvaRo.Token.Type.G0, 0, -Num / 2, 0, System.Single.NaN))
+                C.AddToken(New Token(SolvaRo.Token.Type.G1, 0, Num / 2, 0, System.Single.NaN))
                 C.Tool = Project.ToolTable.Tol(0)
                 C.FontName = "LINE"
                 C.UpdatePath()

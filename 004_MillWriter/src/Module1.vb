@@ -11,7 +11,7 @@ Try
 
         'Apro il database DW
         Dim Stringa As New SolvaRo.Stringa(SolvaRo.StringType.Mill), dba As DAO.Database, dbe As DAO.DBEngine, rsa As DAO.Recordset
-        Dim FU As New SolvaRo.Format(" {0,9:0.000} ", ""), wp As Single
+        Dim NumFmt As New SolvaRo.Format(" {0,9:0.000} ", ""), OriginX As Single
 
         dbe = New DAO.DBEngineClass
         dba = dbe.OpenDatabase(Filename & ".dwf")
@@ -21,7 +21,7 @@ Try
         descr = System.IO.Path.GetFileName(Filename)
         'Ricavo il punto X origine
         rsa.Move(2)
-        wp = FU.Format(rsa.Fields(1).Value)
+        OriginX = NumFmt.Format(rsa.Fields(1).Value)
         ' Codes 32 to 255 are read by position, so record N past the first must be character N.
         For ind = 32 To 255
             Dim tok As SolvaRo.Token
@@ -35,15 +35,15 @@ Try
                 ' Each '#' separates one move, so every move lands on its own line.
                 x = x.Replace("#", vbCrLf).Trim
                 x = x.Replace(" ", "")
-                Dim bw As Single, aw As Single
-                bw = FU.Format(rsa.Fields(3).Value)
-                aw = FU.Format(rsa.Fields(4).Value)
-                Dim car As New SolvaRo.Carattere(bw, aw)
+                Dim CharWidth As Single, CharHeight As Single
+                CharWidth = NumFmt.Format(rsa.Fields(3).Value)
+                CharHeight = NumFmt.Format(rsa.Fields(4).Value)
+                Dim car As New SolvaRo.Carattere(CharWidth, CharHeight)
                 car.KeyCode = Convert.ToInt32(rsa.Fields(0).Value)
                 Dim sr As System.IO.StreamWriter = New StreamWriter("C:\Out.txt")
                 sr.Write(x)
                 sr.Close()
-                Dim b As Byte, sr1 As System.IO.StreamReader = New StreamReader("C:\Out.txt")
+                Dim RunMode As Byte, sr1 As System.IO.StreamReader = New StreamReader("C:\Out.txt")
 
                 Dim s() As String, funz As String
                 While sr1.Peek <> -1
@@ -52,23 +52,23 @@ Try
                     ' the whole conversion.
                     s = Split(x, ",", -1, CompareMethod.Text)
                     funz = s(0)
-                    ' Codes other than these four are skipped. Example: with wp 5, X 1.2 is stored
+                    ' Codes other than these four are skipped. Example: with OriginX 5, X 1.2 is stored
                     ' as 6.2.
-                    If funz = "G100" Then 'G0
-                        b = 0
-                        tok.SetT(b, FU.Format(s(1)) + wp, FU.Format(s(2)), FU.Format(s(3)), Single.NaN)
+                    If funz = "G100" Then
+                        RunMode = SolvaRo.Token.Type.G0
+                        tok.SetT(RunMode, NumFmt.Format(s(1)) + OriginX, NumFmt.Format(s(2)), NumFmt.Format(s(3)), Single.NaN)
                         car.AddToken(tok)
-                    ElseIf funz = "G1" Then 'G1
-                        b = 1
-                        tok.SetT(b, FU.Format(s(1)) + wp, FU.Format(s(2)), FU.Format(s(3)), Single.NaN)
+                    ElseIf funz = "G1" Then
+                        RunMode = SolvaRo.Token.Type.G1
+                        tok.SetT(RunMode, NumFmt.Format(s(1)) + OriginX, NumFmt.Format(s(2)), NumFmt.Format(s(3)), Single.NaN)
                         car.AddToken(tok)
-                    ElseIf funz = "G2" Then 'G2
-                        b = 2
-                        tok.SetT(b, FU.Format(s(1)) + wp, FU.Format(s(2)), FU.Format(s(3)), Single.NaN)
+                    ElseIf funz = "G2" Then
+                        RunMode = SolvaRo.Token.Type.G2
+                        tok.SetT(RunMode, NumFmt.Format(s(1)) + OriginX, NumFmt.Format(s(2)), NumFmt.Format(s(3)), Single.NaN)
                         car.AddToken(tok)
-                    ElseIf funz = "G3" Then 'G3
-                        b = 3
-                        tok.SetT(b, FU.Format(s(1)) + wp, FU.Format(s(2)), FU.Format(s(3)), Single.NaN)
+                    ElseIf funz = "G3" Then
+                        RunMode = SolvaRo.Token.Type.G3
+                        tok.SetT(RunMode, NumFmt.Format(s(1)) + OriginX, NumFmt.Format(s(2)), NumFmt.Format(s(3)), Single.NaN)
                         car.AddToken(tok)
                     End If
                 End While

@@ -42,12 +42,12 @@ Public Class Overlap
         OverlapItems.Items.Clear()
 
         Dim j As Int32
-        Dim temp As SolvaRo.Carattere
+        Dim Car As SolvaRo.Carattere
         For j = 0 To Project.Overlap_Items.Count - 1
             If TypeOf Project.Overlap_Items.Item(j) Is SolvaRo.Carattere Then
-                temp = CType(Project.Overlap_Items.Item(j), SolvaRo.Carattere)
-                OverlapItems.Items.Add(temp)
-                OverlapItems.SetItemChecked(OverlapItems.Items.Count - 1, temp.Selected)
+                Car = CType(Project.Overlap_Items.Item(j), SolvaRo.Carattere)
+                OverlapItems.Items.Add(Car)
+                OverlapItems.SetItemChecked(OverlapItems.Items.Count - 1, Car.Selected)
             End If
         Next
 
@@ -57,8 +57,8 @@ Public Class Overlap
 
     Private Sub OverlapItems_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OverlapItems.SelectedValueChanged
         If TypeOf OverlapItems.SelectedItem Is SolvaRo.Carattere Then
-            Dim temp As SolvaRo.Carattere = CType(OverlapItems.SelectedItem, SolvaRo.Carattere)
-            temp.Selected = OverlapItems.GetItemChecked(OverlapItems.SelectedIndex)
+            Dim Car As SolvaRo.Carattere = CType(OverlapItems.SelectedItem, SolvaRo.Carattere)
+            Car.Selected = OverlapItems.GetItemChecked(OverlapItems.SelectedIndex)
             ' Redraws so the drawing shows the new selection.
             Project.Refresh()
         End If

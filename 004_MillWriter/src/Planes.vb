@@ -45,7 +45,7 @@ Partial Public Class Planes
 
 
   Public Function GetAxisFromMachine(ByVal Combo As System.Windows.Forms.ComboBox) As Boolean
-    Dim MachinesPath, AxisLabels, AxisLabel As String
+    Dim MachinesPath, ScriptText, AxisLabel As String
     Dim AxisFilePath As String
     MachinesPath = (System.AppDomain.CurrentDomain.BaseDirectory() & "Machines")
     Machine.Text = Project.MachineName
@@ -53,13 +53,13 @@ Partial Public Class Planes
       AxisFilePath = MachinesPath & "\" & Project.MachineName.Trim() & "\" & Project.MachineName.Trim() & ".vb"
       Dim oSR As System.IO.StreamReader
       oSR = System.IO.File.OpenText(AxisFilePath)
-      AxisLabels = oSR.ReadToEnd
+      ScriptText = oSR.ReadToEnd
       oSR.Close()
       ' Matches three non-empty fields between double braces, e.g. "{{X; Y; Z}}" becomes "X Y Z"
       ' below.
       Dim oRE As New System.Text.RegularExpressions.Regex("[{][{][^;]+[;][^;]+[;][^;]+[}][}]")
       Dim oMC As System.Text.RegularExpressions.MatchCollection
-      oMC = oRE.Matches(AxisLabels)
+      oMC = oRE.Matches(ScriptText)
       Dim N As Int32
       N = 0
       Combo.Items.Clear()

@@ -26,7 +26,7 @@ Public Class Play
 #Region "Methods"
 
     Dim Items As ArrayList
-    Dim I As Integer = 0
+    Dim Current As Integer = 0
 
     Private Sub Play_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With Project
@@ -73,7 +73,7 @@ Public Class Play
             Items.Clear()
         End If
         Items = Project.SortItems
-        I = 0
+        Current = 0
         HiLight()
     End Sub
 
@@ -84,18 +84,18 @@ Public Class Play
         If Items.Count = 0 Then
             Exit Sub
         End If
-        If I > (Items.Count - 1) Then
-            I = I - 1
+        If Current > (Items.Count - 1) Then
+            Current = Current - 1
             Exit Sub
         End If
-        If I < 0 Then
-            I = I + 1
+        If Current < 0 Then
+            Current = Current + 1
             Exit Sub
         End If
         For Each Item As solvaro.Carattere In Items
             Item.HighLightBorders = False
         Next
-        Dim Chr As solvaro.carattere = Items(I)
+        Dim Chr As solvaro.carattere = Items(Current)
         Chr.HighLightBorders = True
         Project.Refresh()
     End Sub
@@ -112,13 +112,13 @@ Public Class Play
     ''' <summary>
     ''' Up moves to the next item in the sorted order and Down moves to the previous one.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Up.Click
-        I = I + 1
+    Private Sub Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Up.Click
+        Current = Current + 1
         HiLight()
     End Sub
 
     Private Sub Down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Down.Click
-        I = I - 1
+        Current = Current - 1
         HiLight()
     End Sub
 

@@ -79,23 +79,23 @@ Public Class Poligon
     Private Sub CreateCar(ByVal SourceFile As String)
         Dim Obj As SolvaRo.Carattere = GetObj(SourceFile)
         If Obj Is Nothing Then Return
-        Dim Column As Single
+        Dim ShapeHeight As Single
         Dim L As SolvaRo.Limits = Obj.GetLimits
-        Dim DX As Single
-        Dim X, Y
+        Dim ShapeWidth As Single
+        Dim OffsetX, OffsetY
         Dim WorkObject As SolvaRo.Stringa
 
-        DX = Math.Abs(L.SecondaryMax - L.SecondaryMin)
-        Column = Math.Abs(L.PrimaryMax - L.PrimaryMin)
+        ShapeWidth = Math.Abs(L.SecondaryMax - L.SecondaryMin)
+        ShapeHeight = Math.Abs(L.PrimaryMax - L.PrimaryMin)
         ' The shift moves the box centre to the origin. For example, SecondaryMin 2 and
-        ' SecondaryMax 10 give X = -6, so the outline then spans -4 to 4.
-        X = -(L.SecondaryMin + ((L.SecondaryMax - L.SecondaryMin) / 2))
-        Y = -(L.PrimaryMin + ((L.PrimaryMax - L.PrimaryMin) / 2))
-        Obj.Width = DX
-        Obj.Height = Column
-        Obj.ReSetBounds(DX / 2, Column / 2)
-        Obj.ShiftRelX(X)
-        Obj.ShiftRelY(Y)
+        ' SecondaryMax 10 give OffsetX = -6, so the outline then spans -4 to 4.
+        OffsetX = -(L.SecondaryMin + ((L.SecondaryMax - L.SecondaryMin) / 2))
+        OffsetY = -(L.PrimaryMin + ((L.PrimaryMax - L.PrimaryMin) / 2))
+        Obj.Width = ShapeWidth
+        Obj.Height = ShapeHeight
+        Obj.ReSetBounds(ShapeWidth / 2, ShapeHeight / 2)
+        Obj.ShiftRelX(OffsetX)
+        Obj.ShiftRelY(OffsetY)
         Obj.Tool = Project.ToolTable.Tol(0)
         Obj.FontName = "Noname"
         Obj.Row = 0
@@ -113,10 +113,9 @@ Public Class Poligon
         Dim SR As New System.IO.StreamReader(SourceFile)
         Dim T As New SolvaRo.Token
         Dim C As New SolvaRo.Carattere(0, 0)
-        Dim ID As New SolvaRo.Format(" {0,9:0.000} ", "")
+        Dim NumFmt As New SolvaRo.Format(" {0,9:0.000} ", "")
         Dim S As String
-        Dim Split() As String
-        Dim PenUp As Byte
+        Dim Fields() As String
         Try
             Do Until SR.Peek = -1
                 S = SR.ReadLine
@@ -126,24 +125,21 @@ Public Class Poligon
                 S = S.Replace(" ", "")
                 ' A recognised line with fewer than four comma fields throws. The catch then
                 ' returns Nothing, and CreateCar does nothing.
-                Split = Strings.Split(S, ",", -1, CompareMethod.Text)
+                Fields = Strings.Split(S, ",", -1, CompareMethod.Text)
                 ' Lines whose first field is not G100, G1, G2 or G3 are skipped. G100 becomes a G0
                 ' token.
-                Select Case Split(0)
+                Select Case Fields(0)
                     Case "G100"
-                        T.SetT(SolvaRo.Token.Type.G0, ID.Format(Split(1)), ID.Format(Split(2)), ID.Format(Split(3)), Single.NaN)
+                        T.SetT(SolvaRo.Token.Type.G0, NumFmt.Format(Fields(1)), NumFmt.Format(Fields(2)), NumFmt.Format(Fields(3)), Single.NaN)
                         C.AddToken(T)
                     Case "G1"
-                        PenUp = 1
-                        T.SetT(SolvaRo.Token.Type.G1, ID.Format(Split(1)), ID.Format(Split(2)), ID.Format(Split(3)), Single.NaN)
+                        T.SetT(SolvaRo.Token.Type.G1, NumFmt.Format(Fields(1)), NumFmt.Format(Fields(2)), NumFmt.Format(Fields(3)), Single.NaN)
                         C.AddToken(T)
                     Case "G2"
-                        PenUp = 2
-                        T.SetT(SolvaRo.Token.Type.G2, ID.Format(Split(1)), ID.Format(Split(2)), ID.Format(Split(3)), Single.NaN)
+                        T.SetT(SolvaRo.Token.Type.G2, NumFmt.Format(Fields(1)), NumFmt.Format(Fields(2)), NumFmt.Format(Fields(3)), Single.NaN)
                         C.AddToken(T)
                     Case "G3"
-                        PenUp = 3
-                        T.SetT(SolvaRo.Token.Type.G3, ID.Format(Split(1)), ID.Format(Split(2)), ID.Format(Split(3)), Single.NaN)
+                        T.SetT(SolvaRo.Token.Type.G3, NumFmt.Format(Fields(1)), NumFmt.Format(Fields(2)), NumFmt.Format(Fields(3)), Single.NaN)
                         C.AddToken(T)
                 End Select
             Loop

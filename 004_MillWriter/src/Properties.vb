@@ -71,7 +71,7 @@ Public Class Properties
         ' Rebuilt on every selection change. Apply works on this snapshot.
         SelectedChar = New Collection
 
-        Dim Chars As Integer = 0
+        Dim TokenCount As Integer = 0
         Dim [Char] As SolvaRo.Carattere
 
         For Each Strg As SolvaRo.Stringa In Project.Stringhe
@@ -80,12 +80,12 @@ Public Class Properties
                     SelectedChar.Add([Char])
                     ' Each selected character adds its token count minus 6 to the title total. A
                     ' character with 10 tokens adds 4.
-                    Chars += [Char].Tokens.Count - 6
+                    TokenCount += [Char].Tokens.Count - SolvaRo.GlobalConst.NO_OF_RESERVED_TOKENS
                 End If
             Next
         Next
 
-        Text = "Tokens: " & Chars.ToString
+        Text = "Tokens: " & TokenCount.ToString
 
         ' With nothing selected, every box shows Void and the tool list is disabled.
         If SelectedChar.Count = 0 Then
@@ -235,8 +235,8 @@ Public Class Properties
         LblOriginSecondary.Text = Project.SecondaryAxes.Trim
     End Sub
     Private Sub ReturnPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Character code 13 is the Enter key. A valid number applies all fields at once.
-        If Asc(e.KeyChar) = 13 Then
+        ' A carriage return is the Enter key. A valid number applies all fields at once.
+        If e.KeyChar = ControlChars.Cr Then
             If Not Input_Validate.IsNumber(sender.text) Then
                 sender.text = LatestText
             Else

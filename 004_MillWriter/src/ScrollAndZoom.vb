@@ -17,7 +17,7 @@ Public Class ScrollAndZoom
     ''' Increments are written with Convert.ToString and read back with Convert.ToSingle in the same
     ''' culture, so the decimal separator matches on both ends.
     ''' </summary>
-    Private Sub ToolBox_Load(ByVal sender As Object, ByVal args As System.EventArgs) Handles MyBase.Load
+    Private Sub ScrollAndZoom_Load(ByVal sender As Object, ByVal args As System.EventArgs) Handles MyBase.Load
         ScrollIncrement.Items.Add(Convert.ToString(0.001))
         ScrollIncrement.Items.Add(Convert.ToString(0.01))
         ScrollIncrement.Items.Add(Convert.ToString(0.1))
@@ -77,7 +77,7 @@ Public Class ScrollAndZoom
         Dim Increment As Single = Convert.ToSingle(ScrollIncrement.Text)
         Dim HFactor As Single = 1
         Dim VFactor As Single = 1
-        Dim I As Object
+        Dim Direction As Object
         ' Scroll mode moves the view opposite to the arrow (N lowers GraphicVShift). Inversion is
         ' not applied there, because the factors stay 1.
         If ScrollBtn.Checked Then
@@ -111,29 +111,29 @@ Public Class ScrollAndZoom
             If Project.InvertY Then VFactor = -1
             If Project.InvertX Then HFactor = -1
             ' Calculate cursor offset
-            I = sender.tag
-            If I = 0 Then
+            Direction = sender.tag
+            If Direction = 0 Then
                 Project.VShift = Increment * VFactor
                 Project.HShift = 0
-            ElseIf I = 1 Then
+            ElseIf Direction = 1 Then
                 Project.VShift = Increment * VFactor
                 Project.HShift = Increment * HFactor
-            ElseIf I = 2 Then
+            ElseIf Direction = 2 Then
                 Project.VShift = 0
                 Project.HShift = Increment * HFactor
-            ElseIf I = 3 Then
+            ElseIf Direction = 3 Then
                 Project.VShift = -Increment * VFactor
                 Project.HShift = Increment * HFactor
-            ElseIf I = 4 Then
+            ElseIf Direction = 4 Then
                 Project.VShift = -Increment * VFactor
                 Project.HShift = 0
-            ElseIf I = 5 Then
+            ElseIf Direction = 5 Then
                 Project.VShift = -Increment * VFactor
                 Project.HShift = -Increment * HFactor
-            ElseIf I = 6 Then
+            ElseIf Direction = 6 Then
                 Project.VShift = 0
                 Project.HShift = -Increment * HFactor
-            ElseIf I = 7 Then
+            ElseIf Direction = 7 Then
                 Project.VShift = Increment * VFactor
                 Project.HShift = -Increment * HFactor
             End If
@@ -185,9 +185,8 @@ Public Class ScrollAndZoom
     End Sub
     Private Sub ScaleFactor_SelectedIndexChanged(ByVal sender As System.Object, _
       ByVal args As System.EventArgs) Handles ScaleFactor.SelectedIndexChanged
-        Dim ScaleText As String = ScaleFactor.Text
         ' Percent to factor: "150%" gives 1.5.
-        Project.GraphicScale = Convert.ToSingle(ScaleText.Replace("%", "")) / 100
+        Project.GraphicScale = Convert.ToSingle(ScaleFactor.Text.Replace("%", "")) / 100
         Project.Draw.Invalidate()
     End Sub
     ' Handle scroll Reset button

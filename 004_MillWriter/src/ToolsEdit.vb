@@ -21,13 +21,13 @@ Partial Public Class ToolsEdit
     Private Sub ToolsEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGrid1.SuspendLayout()
         DataGrid1.DataSource = Project.ToolTable.Tol
-        Dim TableStyles2 As New DataGridTableStyle()
+        Dim TableStyle As New DataGridTableStyle()
         Dim C As DataGridBoolColumn
         Dim cs As DataGridTextBoxColumn
         ' For a list data source the style applies only when this matches the list's type name, so
         ' Tol must be an ArrayList or the grid shows default columns.
-        TableStyles2.MappingName = "ArrayList"
-        TableStyles2.HeaderFont = New Font("Verdana", 7, FontStyle.Bold)
+        TableStyle.MappingName = "ArrayList"
+        TableStyle.HeaderFont = New Font("Verdana", 7, FontStyle.Bold)
         ToolTip1.AutoPopDelay = 8000
         ' Setting AutomaticDelay resets the other delays from it, so this overrides the line
         ' above: the tip pops after 8000 ms and stays 80000 ms.
@@ -35,36 +35,36 @@ Partial Public Class ToolsEdit
         'Aggiungo le colonne
         cs = New DataGridTextBoxColumn()
         ' ID stays read-only because closing uses it as the index into the tool table.
-        cs.MappingName = "ID" : cs.HeaderText = "ID" : cs.Width = 20 : cs.ReadOnly = True : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "ID" : cs.HeaderText = "ID" : cs.Width = 20 : cs.ReadOnly = True : TableStyle.GridColumnStyles.Add(cs)
         C = New DataGridBoolColumn()
-        C.MappingName = "Active" : C.HeaderText = "Enabled" : C.AllowNull = False : C.Width = 50 : TableStyles2.GridColumnStyles.Add(C)
+        C.MappingName = "Active" : C.HeaderText = "Enabled" : C.AllowNull = False : C.Width = 50 : TableStyle.GridColumnStyles.Add(C)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "Label" : cs.HeaderText = "Tool" : cs.Width = 50 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "Label" : cs.HeaderText = "Tool" : cs.Width = 50 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "Diameter" : cs.HeaderText = "Dia" : cs.Width = 30 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "Diameter" : cs.HeaderText = "Dia" : cs.Width = 30 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "Feed" : cs.HeaderText = "Feed" : cs.Width = 35 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "Feed" : cs.HeaderText = "Feed" : cs.Width = 35 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "PrimaryStartPos" : cs.HeaderText = "init (" & Project.PrimaryAxes.Trim & ")" : cs.Width = 70 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "PrimaryStartPos" : cs.HeaderText = "init (" & Project.PrimaryAxes.Trim & ")" : cs.Width = 70 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "SecondaryStartPos" : cs.HeaderText = "Init (" & Project.SecondaryAxes.Trim & ")" : cs.Width = 70 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "SecondaryStartPos" : cs.HeaderText = "Init (" & Project.SecondaryAxes.Trim & ")" : cs.Width = 70 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "SlaveStartPos" : cs.HeaderText = "Init (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "SlaveStartPos" : cs.HeaderText = "Init (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "SlaveWorkPos" : cs.HeaderText = "Work (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "SlaveWorkPos" : cs.HeaderText = "Work (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "SlaveReleasePos" : cs.HeaderText = "Rel (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "SlaveReleasePos" : cs.HeaderText = "Rel (" & Project.SlaveAxes.Trim & ")" : cs.Width = 70 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "Spindle" : cs.HeaderText = "Rpm" : cs.Width = 40 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "Spindle" : cs.HeaderText = "Rpm" : cs.Width = 40 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "Description" : cs.HeaderText = "Description" : cs.Width = 100 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "Description" : cs.HeaderText = "Description" : cs.Width = 100 : TableStyle.GridColumnStyles.Add(cs)
         cs = New DataGridTextBoxColumn()
-        cs.MappingName = "VideoColor" : cs.HeaderText = "Color" : cs.Width = 80 : TableStyles2.GridColumnStyles.Add(cs)
+        cs.MappingName = "VideoColor" : cs.HeaderText = "Color" : cs.Width = 80 : TableStyle.GridColumnStyles.Add(cs)
 
-        TableStyles2.PreferredRowHeight = 18
+        TableStyle.PreferredRowHeight = 18
         ' Only one style is kept, which lets TableStyles(0) below refer to it.
         DataGrid1.TableStyles.Clear()
-        DataGrid1.TableStyles.Add(TableStyles2)
+        DataGrid1.TableStyles.Add(TableStyle)
         DataGrid1.TableStyles(0).AlternatingBackColor = System.Drawing.Color.WhiteSmoke
         ShowDisabled.Checked = Project.ShowHideTool
         DataGrid1.ResumeLayout()
@@ -99,13 +99,11 @@ Partial Public Class ToolsEdit
 
     Private Sub DataGrid1_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGrid1.CurrentCellChanged
         Project.SetStatus(CStr(DataGrid1.CurrentCell.ColumnNumber))
-        Dim tip As String
         Select Case DataGrid1.CurrentCell.ColumnNumber
             ' LanguageTips holds 13 items, one per grid column in the order they are added on load
             ' (ID = 0 ... Color = 12). A new column needs a new tip item and a wider range here.
             Case 0 To 12
-                tip = CStr(LanguageTips.Items(DataGrid1.CurrentCell.ColumnNumber))
-                ToolTip1.SetToolTip(DataGrid1, tip)
+                ToolTip1.SetToolTip(DataGrid1, CStr(LanguageTips.Items(DataGrid1.CurrentCell.ColumnNumber)))
 
             Case Else
                 ToolTip1.SetToolTip(DataGrid1, "Unknown")
