@@ -16,9 +16,7 @@ namespace DoNetRun
 		private bool Run(SolvaRo.Project Project)
 		{
   	  string AssemblyPath;
-	    string AssemblyName;
 	    Microsoft.Vsa.IVsaCodeItem CodeItem;
-	    string file_path;
 	    Microsoft.Vsa.IVsaGlobalItem global_item;
 	    Microsoft.Vsa.IVsaItems items;
 	    System.Reflection.MethodInfo method_info;
@@ -73,24 +71,20 @@ namespace DoNetRun
 	    global_item.TypeString = "SolvaRo.Project";
 
 	    // Adding assemblies from the application directory
-	    file_path = AppDomain.CurrentDomain.BaseDirectory;
 
 	    try
 	    {
 	        System.IO.DirectoryInfo di;
-	        di = new DirectoryInfo(file_path);
+	        di = new DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory);
 	        Microsoft.Vsa.IVsaReferenceItem referenceitem;
-	        System.IO.FileInfo fi;
 
 	        // Load MW_ Dlls
-	        foreach (FileInfo tempLoopVar_fi in di.GetFiles("MW_*.dll"))
+	        foreach (FileInfo fi in di.GetFiles("MW_*.dll"))
 	        {
-	            fi = tempLoopVar_fi;
 	            referenceitem = (Microsoft.Vsa.IVsaReferenceItem)items.CreateItem(fi.Name, Microsoft.Vsa.VsaItemType.Reference, Microsoft.Vsa.VsaItemFlag.None);
-	            AssemblyName = System.IO.Path.GetFileNameWithoutExtension(fi.Name);
 	            // The reference uses the bare assembly name, resolved through the ApplicationBase
 	            // set earlier.
-	            referenceitem.AssemblyName = AssemblyName;
+	            referenceitem.AssemblyName = System.IO.Path.GetFileNameWithoutExtension(fi.Name);
 	        }
 	    }
 	    catch (Exception)

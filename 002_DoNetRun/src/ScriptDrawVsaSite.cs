@@ -45,7 +45,7 @@ namespace DoNetRun
 			{
 				// Any failure in the lookup is rethrown as the engine's own exception type,
 				// carrying the fixed error code.
-				throw new Microsoft.Vsa.VsaException(unchecked((Microsoft.Vsa.VsaError)0x8013301D));
+				throw new Microsoft.Vsa.VsaException(Microsoft.Vsa.VsaError.EventSourceInvalid);
 			}
 		}
 
@@ -57,7 +57,7 @@ namespace DoNetRun
 			}
 			catch (Exception)
 			{
-				throw new Microsoft.Vsa.VsaException(unchecked((Microsoft.Vsa.VsaError)0x8013301F));
+				throw new Microsoft.Vsa.VsaException(Microsoft.Vsa.VsaError.GlobalInstanceInvalid);
 			}
 		}
 

@@ -6,7 +6,7 @@ Module Ext_Functions
 
     '--Add Nodes
     Public Function MakeNodes(ByVal T As TreeView) As Boolean
-        Dim dirComponetFolder As DirectoryInfo
+        Dim dirComponentFolder As DirectoryInfo
         Dim fileComponentFile As FileInfo
         Dim dirComponentSubFolder As DirectoryInfo
         Dim strRootDir As String
@@ -21,16 +21,16 @@ Module Ext_Functions
             T.Nodes.Clear()
 
             '--Scan the Rootdirectory
-            For Each dirComponetFolder In dirRootDirectory.GetDirectories()
+            For Each dirComponentFolder In dirRootDirectory.GetDirectories()
                 '--Add current folder to the treeview root
-                T.Nodes.Add(dirComponetFolder.Name)
+                T.Nodes.Add(dirComponentFolder.Name)
 
-                dirComponentSubFolder = New DirectoryInfo(strRootDir & "\" & dirComponetFolder.Name.Trim())
-                If System.IO.File.Exists(strRootDir & "\" & dirComponetFolder.Name.Trim() & "\" & dirComponetFolder.Name.Trim() & ".vb") = True Then
-                    T.Nodes(i + 1).Nodes.Add(dirComponetFolder.Name.Trim() & ".vb")
+                dirComponentSubFolder = New DirectoryInfo(strRootDir & "\" & dirComponentFolder.Name.Trim())
+                If System.IO.File.Exists(strRootDir & "\" & dirComponentFolder.Name.Trim() & "\" & dirComponentFolder.Name.Trim() & ".vb") = True Then
+                    T.Nodes(i + 1).Nodes.Add(dirComponentFolder.Name.Trim() & ".vb")
                 End If
                 For Each fileComponentFile In dirComponentSubFolder.GetFiles()
-                    If fileComponentFile.Name.ToUpper <> dirComponetFolder.Name.ToUpper & ".VB" Then
+                    If fileComponentFile.Name.ToUpper <> dirComponentFolder.Name.ToUpper & ".VB" Then
                         T.Nodes(i + 1).Nodes.Add(fileComponentFile.Name)
                     End If
                 Next

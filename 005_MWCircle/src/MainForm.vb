@@ -53,7 +53,7 @@ Public Class MainForm
         ' in every spacing mode.
         For Each Control As Windows.Forms.Control In Controls
             If TypeOf Control Is TextBox Then
-                If Not IsNumber(Convert.ToString(Control.Text)) Then
+                If Not IsNumber(Control.Text) Then
                     MsgBox(Language.Items(0), MsgBoxStyle.Exclamation, "Warning")
                     Exit Sub
                 End If
@@ -99,61 +99,61 @@ Public Class MainForm
         Project.Draw.Cursor = Cursors.WaitCursor
         Project.SetStatus("Applying macro..")
 
-        Dim AngleIncrement, Angle, LastAngle, FixAngle, MaxAngle As Single, X0Sign As Single, Delta As Single
+        Dim AngleIncrement, NextPrevWidth, PrevWidth, SpacedWidth, TangentOffset As Single, StepSign As Single, Delta As Single
         ' Fixed spacing splits the full turn evenly, so 4 characters are pi / 2 (90 degrees)
         ' apart.
         AngleIncrement = Math.PI * 2 / Caratteri.Count
-        LastAngle = 0
-        FixAngle = 0
-        Angle = 0
+        PrevWidth = 0
+        SpacedWidth = 0
+        NextPrevWidth = 0
 
         Dim First As Boolean = True
         ' Each axis inversion mirrors the drawing, so the step sign and the ±90 tangent offset
         ' flip with it.
         If Cw Then
             If Project.InvertX Xor Project.InvertY Then
-                X0Sign = 1
+                StepSign = 1
             Else
-                X0Sign = -1
+                StepSign = -1
             End If
             If Project.InvertY Then
-                MaxAngle = 90
+                TangentOffset = 90
             Else
-                MaxAngle = -90
+                TangentOffset = -90
             End If
         Else
             If (Not Project.InvertX) Xor Project.InvertY Then
-                X0Sign = 1
+                StepSign = 1
             Else
-                X0Sign = -1
+                StepSign = -1
             End If
             If Project.InvertY Then
-                MaxAngle = -90
+                TangentOffset = -90
             Else
-                MaxAngle = 90
+                TangentOffset = 90
             End If
         End If
 
         For Each Car As Carattere In Caratteri
-            LastAngle = Angle
-            FixAngle = Car.Width + Car.Width * ExtraSpacePerCent / 100
+            PrevWidth = NextPrevWidth
+            SpacedWidth = Car.Width + Car.Width * ExtraSpacePerCent / 100
             If SpacingFix.Checked Then
                 Delta = AngleIncrement
             Else
                 ' Arc step in radians: half the previous spaced width plus half the current
                 ' one, divided by the radius. Widths 10 and 10 with radius 50 give (10 + 10) /
                 ' (2 * 50) = 0.2.
-                Delta = (LastAngle + FixAngle) / (2 * Ray)
+                Delta = (PrevWidth + SpacedWidth) / (2 * Ray)
             End If
 
             ' The first character sits exactly at the start angle; each later one steps on
             ' from the one before.
             If Not First Then
-                StartAngle = StartAngle + Delta * X0Sign
+                StartAngle = StartAngle + Delta * StepSign
             End If
             ' Rotation is in degrees; adding ±90 to the position angle turns the character
             ' tangent to the circle.
-            Dim Rotate As Single = Convert.ToSingle(StartAngle * (180 / Math.PI)) + MaxAngle
+            Dim Rotate As Single = Convert.ToSingle(StartAngle * (180 / Math.PI)) + TangentOffset
             Dim NewX, NewY As Single
             NewX = Convert.ToSingle(Ray * Math.Cos(StartAngle) + OX)
             NewY = Convert.ToSingle(Ray * Math.Sin(StartAngle) + OY)
@@ -163,9 +163,9 @@ Public Class MainForm
             Car.Rotate(-Car.GetAngle)
             Car.Rotate(Rotate)
             Car.UpdatePath()
-            ' LastAngle carries the previous character's spaced width, not an angle; it is 0
+            ' The current spaced width becomes PrevWidth for the next character; PrevWidth is 0
             ' for the first character.
-            Angle = FixAngle
+            NextPrevWidth = SpacedWidth
             First = False
         Next
 

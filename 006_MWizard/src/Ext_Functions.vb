@@ -26,7 +26,7 @@ Module Ext_Functions
     Public Function FillMachineList(ByRef MachineList As ComboBox) As Boolean
         Dim obj As IO.DirectoryInfo
         Dim sPath As String
-        Dim sFiles As String
+        Dim sScript As String
         Dim iCount As Integer
 
         Try
@@ -37,8 +37,8 @@ Module Ext_Functions
                 For Each obj In .GetDirectories()
                     ' A folder counts as a machine only if it holds a file named after itself, as
                     ' in Machines\Port12\Port12.vb.
-                    sFiles = sPath & "\" & obj.Name & "\" & obj.Name & ".vb"
-                    If IO.File.Exists(sFiles) Then
+                    sScript = sPath & "\" & obj.Name & "\" & obj.Name & ".vb"
+                    If IO.File.Exists(sScript) Then
                         MachineList.Items.Add(obj.Name)
                         iCount = iCount + 1
                     End If
@@ -149,7 +149,6 @@ Module Ext_Functions
         Dim rx As Regex
         Dim ms As MatchCollection
         Dim cnt As Integer
-        Dim icnt As Integer
         Dim ntemp As Integer
         Dim nOpen As Integer
         Dim nClose As Integer
@@ -183,7 +182,6 @@ Module Ext_Functions
             ' one pass.
             ms = rx.Matches(sList)
 
-            icnt = 0
             ntemp = 0
             cnt = 0
 
