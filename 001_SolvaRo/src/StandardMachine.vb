@@ -638,9 +638,7 @@ Public Class StandardMachine
         Add("(--DEMO VERSION--)")
         ' The stored G2 and G3 codes are swapped for this run only and swapped back at its end.
         If Not Iso_RightHandRuleCompliant Then
-            Dim G2Code As String = MyIso_G2Code
-            MyIso_G2Code = MyIso_G3Code
-            MyIso_G3Code = G2Code
+            SwapArcCodes()
             AddComment("(Mode G2/G3 Was Swapped)")
         End If
         Try
@@ -688,12 +686,14 @@ Public Class StandardMachine
                 ProgramEnd()
             End If
         Finally
-            If Not Iso_RightHandRuleCompliant Then
-                Dim G2Code As String = MyIso_G2Code
-                MyIso_G2Code = MyIso_G3Code
-                MyIso_G3Code = G2Code
-            End If
+            If Not Iso_RightHandRuleCompliant Then SwapArcCodes()
         End Try
+    End Sub
+
+    Private Sub SwapArcCodes()
+        Dim G2Code As String = MyIso_G2Code
+        MyIso_G2Code = MyIso_G3Code
+        MyIso_G3Code = G2Code
     End Sub
 
     Public Function GetStream() As String

@@ -39,7 +39,6 @@ Public Module UI
         Catch ex As Exception
             Broken = ex
             Marshal = Nothing
-        Finally
             Started.Set()
         End Try
     End Sub
